@@ -1,0 +1,75 @@
+Imports C1.Win.C1FlexGrid
+Imports C1.C1Preview
+Partial Public Class QualityMeasures
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+    Friend WithEvents cmbVisitType As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents lblVisitType As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cmbPneumonia As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel11 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwGroupBox4 As Melralin.Solutions.swWindowControls.swGroupBox
+    Friend WithEvents cmbFallRiskExclusion As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel13 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwCheckBox1 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents SwLabel14 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents dtpBedBoundEndDt As Melralin.Solutions.swWindowControls.swDateTimePicker
+    Friend WithEvents SwLabel12 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents dtpBedBoundStartDt As Melralin.Solutions.swWindowControls.swDateTimePicker
+    Friend WithEvents SwLabel15 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents SwLabel23 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cmbReferralCommReceived As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel22 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel20 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents fgPlan As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents pbRemoveReferral As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents pbUpdateReferral As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents dtpReferralReceivedDt As Melralin.Solutions.swWindowControls.swDateTimePicker
+    Friend WithEvents SwGroupBox6 As Melralin.Solutions.swWindowControls.swGroupBox
+    Friend WithEvents SwCheckBox3 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cmbCurMedExceptions As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel17 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwGroupBox10 As Melralin.Solutions.swWindowControls.swGroupBox
+    Friend WithEvents SwLabel21 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwCheckBox12 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents SwCheckBox8 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cmbFootExceptions As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel19 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwCheckBox6 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cmbInfuenza As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel24 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cmbTobaccoIntervention As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel3 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel9 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel25 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cmbImagingStudyCode As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel6 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwGroupBox3 As Melralin.Solutions.swWindowControls.swGroupBox
+    Friend WithEvents cmbBloodPressureExclusion As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel27 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwGroupBox2 As Melralin.Solutions.swWindowControls.swGroupBox
+    Friend WithEvents txtWeight As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtHeight As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents cmbBMIAction As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel2 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cmbBMIException As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents SwLabel1 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel16 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtBMI As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents SwLabel8 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel5 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtBP As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtYearEnd As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents SwLabel31 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtYearStart As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents SwLabel30 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtSmokerPacks As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents SwLabel29 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtSnomed As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtSmoker As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents SwLabel28 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel26 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel32 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents bmiInfo As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cbMeaslesVaccine As Melralin.Solutions.swWindowControls.swCheckBox
+End Class

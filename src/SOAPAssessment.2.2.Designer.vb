@@ -1,0 +1,4 @@
+Partial Class SOAPAssessment
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class SOAPAssessment
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+    Friend WithEvents SwRadioButton199 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint7 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel7 As UIComponents.ItemLayoutPanel
+    Friend WithEvents lblDoing7 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF7 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton183 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton184 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton185 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint6 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel6 As UIComponents.ItemLayoutPanel
+    Friend WithEvents lblDoing6 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF6 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton169 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton170 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton171 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint5 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel5 As UIComponents.ItemLayoutPanel
+    Friend WithEvents lblDoing5 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF5 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton155 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton156 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton157 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint4 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel4 As UIComponents.ItemLayoutPanel
+    Friend WithEvents lblDoing4 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF4 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton141 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton142 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton143 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint3 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel3 As UIComponents.ItemLayoutPanel
+    Friend WithEvents lblDoing3 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF3 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton127 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton128 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton129 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint2 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel2 As UIComponents.ItemLayoutPanel
+    Friend WithEvents lblDoing2 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF2 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton113 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton114 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton115 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint1 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel1 As UIComponents.ItemLayoutPanel
+    Friend WithEvents pnlF1 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton88 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton89 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton90 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpPGAssessment As UIComponents.XPPanelGroup
+    Friend WithEvents lblDoing1 As Melralin.Solutions.swWindowControls.swLabel
+End Class

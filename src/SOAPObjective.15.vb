@@ -1,0 +1,4 @@
+Partial Public Class SOAPObjective
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+End Class

@@ -1,0 +1,11 @@
+Imports Melralin.Solutions.CycleButton
+
+Partial Public Class SOAPObjective
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+
+End Class

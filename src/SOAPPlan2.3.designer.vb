@@ -1,0 +1,4 @@
+Partial Class SOAPPlan2
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+End Class

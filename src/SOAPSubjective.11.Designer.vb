@@ -1,0 +1,54 @@
+Partial Public Class SOAPSubjective
+    Inherits Melralin.solutions.swfrmWfStandard.swfrmWfStandard
+
+    Friend WithEvents pbShowDetails49 As Melralin.solutions.swWindowControls.swButton
+    Friend WithEvents pbComplaintDetails49 As Melralin.solutions.swWindowControls.swButton
+    Friend WithEvents SwLabel161 As Melralin.solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel162 As Melralin.solutions.swWindowControls.swLabel
+    Friend WithEvents pnlP49 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel170 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel171 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel172 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton718 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton719 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton720 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton721 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton722 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton723 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton724 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton725 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton726 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton727 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton728 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwLabel163 As Melralin.solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF49 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton729 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton730 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton731 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint50 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel50 As UIComponents.ItemLayoutPanel
+    Friend WithEvents pbShowDetails50 As Melralin.solutions.swWindowControls.swButton
+    Friend WithEvents pbComplaintDetails50 As Melralin.solutions.swWindowControls.swButton
+    Friend WithEvents SwLabel164 As Melralin.solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel165 As Melralin.solutions.swWindowControls.swLabel
+    Friend WithEvents pnlP50 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel173 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel174 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel175 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton732 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton733 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton734 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton735 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton736 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton737 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton738 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton739 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton740 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton741 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton742 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwLabel166 As Melralin.solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF50 As Melralin.solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton743 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton744 As Melralin.solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton745 As Melralin.solutions.swWindowControls.swRadioButton
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class SOAPSubjective
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+End Class

@@ -1,0 +1,5 @@
+Imports melralin.solutions.swglobals
+Partial Public Class SOAPSubjective
+    Inherits melralin.solutions.swfrmWfStandard.swfrmWfStandard
+
+End Class

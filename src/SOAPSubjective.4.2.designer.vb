@@ -1,0 +1,4 @@
+Partial Class SOAPSubjective
+	Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+End Class

@@ -1,0 +1,77 @@
+Imports Melralin.Solutions.swWindowControls
+
+Partial Public Class SOAPSubjective
+    Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
+
+    Friend WithEvents SwRadioButton451 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint34 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel34 As UIComponents.ItemLayoutPanel
+    Friend WithEvents pbShowDetails34 As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents pbComplaintDetails34 As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents SwLabel116 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel117 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlP34 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel119 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel120 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel124 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton508 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton509 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton510 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton511 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton512 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton513 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton514 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton515 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton516 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton517 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton518 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwLabel118 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF34 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton519 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton520 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton521 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint33 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel33 As UIComponents.ItemLayoutPanel
+    Friend WithEvents pbShowDetails33 As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents pbComplaintDetails33 As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents SwLabel113 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel114 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlP33 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel110 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel114 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel115 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton494 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton495 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton496 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton497 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton498 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton499 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton500 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton501 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton502 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton503 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton504 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwLabel115 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlF33 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton505 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton506 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton507 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents XpComplaint32 As UIComponents.XPPanel
+    Friend WithEvents ItemLayoutPanel32 As UIComponents.ItemLayoutPanel
+    Friend WithEvents pbShowDetails32 As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents pbComplaintDetails32 As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents SwLabel110 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents SwLabel111 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pnlP32 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel104 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel105 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwPanel109 As Melralin.Solutions.swWindowControls.swPanel
+    Friend WithEvents SwRadioButton480 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton481 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton482 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton483 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton484 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton485 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton486 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwRadioButton487 As Melralin.Solutions.swWindowControls.swRadioButton
+End Class
