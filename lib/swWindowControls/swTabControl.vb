@@ -1,0 +1,7 @@
+Namespace Melralin.Solutions.swWindowControls
+
+    Public Class swTabControl
+        Inherits TabControl
+    End Class
+
+End Namespace

@@ -1,0 +1,30 @@
+Imports Melralin.Solutions.swWindowControls
+
+Namespace Melralin.Solutions.swfrmWfStandard
+
+    ''' <summary>
+    ''' A SOAP workflow screen: Save and Close, plus Erase (clear the screen) and Reset (show the
+    ''' stored values again).
+    ''' </summary>
+    Public Class swfrmWfStandard
+        Inherits swfrmStandardSave.swfrmStandardSave
+
+        Public WithEvents swButtonErase As swButton
+        Public WithEvents swButtonReset As swButton
+
+        Public Sub New()
+            swButtonErase = AddStandardButton("swButtonErase", "Erase", 2)
+            swButtonReset = AddStandardButton("swButtonReset", "Reset", 3)
+        End Sub
+
+        Private Sub swButtonErase_Click(ByVal sender As Object, ByVal e As EventArgs) Handles swButtonErase.Click
+            Me.EraseScreen()
+        End Sub
+
+        Private Sub swButtonReset_Click(ByVal sender As Object, ByVal e As EventArgs) Handles swButtonReset.Click
+            Me.ResetScreen()
+        End Sub
+
+    End Class
+
+End Namespace
