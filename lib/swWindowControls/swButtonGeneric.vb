@@ -1,0 +1,9 @@
+Namespace Melralin.Solutions.swWindowControls
+
+    Public Class swButtonGeneric
+        Inherits Button
+
+        Public Property ZControlId As Integer
+    End Class
+
+End Namespace
