@@ -1,0 +1,150 @@
+-- The program's tables, in T-SQL as SQL Server accepts it. One CREATE TABLE per table.
+-- Check boxes save a text value, so their columns are varchar.
+
+CREATE TABLE patients (
+    patient_id int IDENTITY(1,1) PRIMARY KEY,
+    first_name varchar(50),
+    last_name varchar(50),
+    title varchar(20),
+    sex char(1),
+    birth_date datetime
+)
+GO
+
+CREATE TABLE cases (
+    case_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    description varchar(100),
+    accident_date datetime
+)
+GO
+
+CREATE TABLE visit_type (
+    visit_type_id int PRIMARY KEY,
+    description varchar(50)
+)
+GO
+
+CREATE TABLE visits (
+    visit_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int,
+    visit_type_id int,
+    visit_date datetime
+)
+GO
+
+CREATE TABLE providers (
+    provider_id int PRIMARY KEY,
+    first_name varchar(50),
+    last_name varchar(50)
+)
+GO
+
+CREATE TABLE system_settings (
+    setting_id int PRIMARY KEY
+)
+GO
+
+CREATE TABLE audit_trail (
+    audit_id int IDENTITY(1,1) PRIMARY KEY,
+    screen_id int,
+    patient_id int,
+    case_id int,
+    visit_id int,
+    original_value varchar(4000),
+    new_value varchar(4000),
+    table_name varchar(100),
+    column_name varchar(100),
+    audit_type char(1),
+    audit_date datetime
+)
+GO
+
+CREATE TABLE soap (
+    visit_id int PRIMARY KEY,
+    patient_id int,
+    case_id int,
+    hot varchar(50),
+    Cold varchar(50),
+    accupuncture varchar(50),
+    Massage varchar(50),
+    Paraffin varchar(50),
+    Swiss varchar(50),
+    Tens_unit varchar(50),
+    Ultrasound varchar(50),
+    Diathermy varchar(50),
+    Iontophoreses varchar(50),
+    Myofacial varchar(50),
+    Russian varchar(50),
+    Spray varchar(50),
+    Therapeutic varchar(50),
+    Activities varchar(50),
+    Electrical varchar(50),
+    Joint varchar(50),
+    Neuro varchar(50),
+    Spinal varchar(50),
+    Exercises varchar(50),
+    Traction varchar(50),
+    Wobble varchar(50),
+    interferential varchar(50),
+    ObjectivePlan varchar(50),
+    Plan_Comments varchar(2000)
+)
+GO
+
+CREATE TABLE visits_large_text (
+    visit_id int PRIMARY KEY,
+    patient_id int,
+    case_id int,
+    mri_results text
+)
+GO
+
+CREATE TABLE phys_exam_red_yellow_flags (
+    visit_id int PRIMARY KEY,
+    patient_id int,
+    case_id int,
+    red_over50 varchar(50),
+    red_unremitting varchar(50),
+    red_neurological varchar(50),
+    red_steriods varchar(50),
+    red_weight varchar(50),
+    red_fever varchar(50),
+    red_history varchar(50),
+    red_trauma varchar(50),
+    red_cauda varchar(50),
+    red_other varchar(max),
+    yellow_support varchar(50),
+    yellow_shiftwork varchar(50),
+    yellow_history varchar(50),
+    yellow_claim varchar(50),
+    yellow_beliefs varchar(50),
+    yellow_moods varchar(50),
+    yellow_sickness varchar(50),
+    yellow_probwork varchar(50),
+    yellow_jobsat varchar(50),
+    yellow_heavywork varchar(50),
+    yellow_social varchar(50),
+    yellow_harmful varchar(50),
+    yellow_other varchar(max),
+    progression_location varchar(50),
+    progression_change varchar(50),
+    older_over40 varchar(50),
+    onset_thunderclap varchar(50),
+    onset_worst varchar(50),
+    neurologic_dysarthria varchar(50),
+    neurologic_hemisensory varchar(50),
+    neurologic_diplopia varchar(50),
+    neurologic_hemiparesis varchar(50),
+    systemic_hiv varchar(50),
+    systemic_weight varchar(50),
+    systemic_malignancy varchar(50),
+    systemic_meningismus varchar(50),
+    systemic_fever varchar(50),
+    risk_smoking varchar(50),
+    risk_oral varchar(50),
+    risk_aura varchar(50),
+    risk_under45 varchar(50)
+)
+GO

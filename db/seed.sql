@@ -1,0 +1,26 @@
+-- Rows the screens start from: one patient with one case and two visits.
+
+INSERT INTO patients (first_name, last_name, title, sex, birth_date) VALUES ('Jane', 'Doe', 'Ms.', 'F', '1980-03-15')
+
+INSERT INTO cases (patient_id, description, accident_date) VALUES (1, 'Auto accident', '2026-01-02')
+
+INSERT INTO visit_type (visit_type_id, description) VALUES (1, 'Initial Exam')
+INSERT INTO visit_type (visit_type_id, description) VALUES (2, 'Daily Visit')
+
+INSERT INTO visits (patient_id, case_id, visit_type_id, visit_date) VALUES (1, 1, 1, '2026-01-05 09:00:00')
+INSERT INTO visits (patient_id, case_id, visit_type_id, visit_date) VALUES (1, 1, 2, '2026-01-08 10:30:00')
+
+INSERT INTO providers (provider_id, first_name, last_name) VALUES (1, 'John', 'Smith')
+INSERT INTO providers (provider_id, first_name, last_name) VALUES (2, 'Mary', 'Jones')
+
+INSERT INTO system_settings (setting_id) VALUES (1)
+
+INSERT INTO soap (visit_id, patient_id, case_id, hot, Massage, Ultrasound, Plan_Comments)
+VALUES (1, 1, 1, 'Y', 'Y', 'Y', 'Three visits a week for four weeks.')
+
+INSERT INTO visits_large_text (visit_id, patient_id, case_id, mri_results)
+VALUES (1, 1, 1, 'MRI of the lumbar spine: mild disc bulge at L4-L5, no nerve root compression.')
+
+INSERT INTO phys_exam_red_yellow_flags (visit_id, patient_id, case_id, red_trauma, yellow_moods)
+VALUES (1, 1, 1, 'Y', 'Y')
+GO
