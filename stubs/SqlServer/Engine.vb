@@ -146,6 +146,8 @@ Friend Class Engine
         If m.Success Then num = 208 : text = "Invalid object name '" & m.Groups(1).Value & "'."
         m = Regex.Match(text, "no such column: (\S+)")
         If m.Success Then num = 207 : text = "Invalid column name '" & m.Groups(1).Value & "'."
+        m = Regex.Match(text, "ambiguous column name: (\S+)")
+        If m.Success Then num = 209 : text = "Ambiguous column name '" & m.Groups(1).Value & "'."
         If text.Contains("syntax error") OrElse text.Contains("incomplete input") Then num = 102 : text = "Incorrect syntax: " & text
         If text.Contains("UNIQUE constraint") Then num = 2627 : text = "Violation of PRIMARY KEY or UNIQUE constraint: " & text
         If text.Contains("NOT NULL constraint") Then num = 515 : text = "Cannot insert the value NULL: " & text

@@ -25,7 +25,6 @@ Module Program
             Return 1
         End Try
         Dim listener As New TcpListener(IPAddress.Loopback, port)
-        listener.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
         listener.Start()
         Console.WriteLine("listening on " & port)
         Console.Out.Flush()

@@ -300,13 +300,24 @@ Friend Module TSql
                 If l <> "number" AndAlso r <> "number" AndAlso (l = "text" OrElse r = "text") Then t(i) = O("||")
             End If
         Next
-        For i = 1 To t.Count - 1
-            If t(i).K = "o" AndAlso Array.IndexOf({"=", "<>", "!=", "<", ">", "<=", ">="}, t(i).T) >= 0 AndAlso i + 1 < t.Count Then
-                If t(i + 1).K = "s" AndAlso OperandKind(t, i - 1, False, kind, params) = "datetime" Then t(i + 1) = DateLiteral(t(i + 1))
-                If t(i - 1).K = "s" AndAlso OperandKind(t, i + 1, True, kind, params) = "datetime" Then t(i - 1) = DateLiteral(t(i - 1))
+        ' a date in a string compared with a datetime column: the literal in ISO form, a parameter through tsql_datetime()
+        Dim dates As New List(Of Integer)
+        For i = 1 To t.Count - 2
+            If t(i).K = "o" AndAlso Array.IndexOf({"=", "<>", "!=", "<", ">", "<=", ">="}, t(i).T) >= 0 Then
+                If OperandKind(t, i - 1, False, kind, params) = "datetime" Then dates.Add(i + 1)
+                If OperandKind(t, i + 1, True, kind, params) = "datetime" Then dates.Add(i - 1)
             ElseIf t(i).Is("BETWEEN") AndAlso i + 3 < t.Count AndAlso OperandKind(t, i - 1, False, kind, params) = "datetime" Then
-                If t(i + 1).K = "s" Then t(i + 1) = DateLiteral(t(i + 1))
-                If t(i + 3).K = "s" Then t(i + 3) = DateLiteral(t(i + 3))
+                dates.Add(i + 1) : dates.Add(i + 3)
+            End If
+        Next
+        dates.Sort()
+        For d = dates.Count - 1 To 0 Step -1
+            Dim i = dates(d)
+            Dim v As Object = Nothing
+            If t(i).K = "s" Then
+                t(i) = DateLiteral(t(i))
+            ElseIf t(i).K = "p" AndAlso params IsNot Nothing AndAlso params.TryGetValue(t(i).T, v) AndAlso TypeOf v Is String Then
+                t.Insert(i + 1, O(")")) : t.InsertRange(i, {W("tsql_datetime"), O("(")})
             End If
         Next
         Return t

@@ -141,11 +141,7 @@ End Class
 Friend Class ConvertFunction
     Inherits SqliteFunction
     Public Overrides Function Invoke(args() As Object) As Object
-        Try
-            Return Values.Convert(CStr(args(0)), args(1), If(args.Length > 2, args(2), Nothing))
-        Catch ex As SqlError
-            Return DBNull.Value ' SQLite callbacks cannot raise here; a failed conversion gives NULL
-        End Try
+        Return Values.Convert(CStr(args(0)), args(1), If(args.Length > 2, args(2), Nothing))
     End Function
 End Class
 
