@@ -292,7 +292,6 @@ Friend Module TSql
         ConvertCasts(t)
         TopToLimit(t)
         OuterJoins(t)
-        ' + between strings, date literals compared with datetime columns
         For i = 1 To t.Count - 2
             ' as on SQL Server, a number on either side makes + arithmetic; otherwise text on either side joins strings
             If t(i).K = "o" AndAlso t(i).T = "+" Then
@@ -300,7 +299,8 @@ Friend Module TSql
                 If l <> "number" AndAlso r <> "number" AndAlso (l = "text" OrElse r = "text") Then t(i) = O("||")
             End If
         Next
-        ' a date in a string compared with a datetime column: the literal in ISO form, a parameter through tsql_datetime()
+        ' a date in a string compared with a datetime column: the literal in ISO form, a parameter through tsql_datetime().
+        ' Not handled (a later concern): dates in IN (...) lists, or compared with an expression rather than a column.
         Dim dates As New List(Of Integer)
         For i = 1 To t.Count - 2
             If t(i).K = "o" AndAlso Array.IndexOf({"=", "<>", "!=", "<", ">", "<=", ">="}, t(i).T) >= 0 Then

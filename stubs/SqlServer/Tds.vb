@@ -14,7 +14,6 @@ Friend Class TdsSession
     Private database As String = "master"
     Private packetId As Byte
 
-
     Public Sub New(client As TcpClient, engine As Engine)
         Me.client = client
         Me.stream = client.GetStream()
@@ -29,7 +28,7 @@ Friend Class TdsSession
                 If payload Is Nothing Then Exit While
                 Dim w As New TokenWriter()
                 ' the first request after a pooled connection is reused carries the reset flag
-                If (status And &H18) <> 0 Then w.EnvChange(18, New Byte() {}, New Byte() {})
+                If (status And &H18) <> 0 Then w.EnvChange(18, {0}, {0})
                 Select Case type
                     Case &H12 : Send(PreloginAnswer())
                     Case &H10 : Login(payload, w)
@@ -45,6 +44,8 @@ Friend Class TdsSession
         Catch ex As IOException
         Catch ex As SocketException
         Catch ex As ObjectDisposedException
+        Catch ex As Exception
+            Console.Error.WriteLine("connection dropped: " & ex.ToString())
         Finally
             client.Close()
         End Try
@@ -165,34 +166,40 @@ Friend Class TdsSession
         Send(w.ToArray())
     End Sub
 
+    ' One or more procedure calls; only sp_executesql is known.
     Private Sub Rpc(p As Byte(), w As TokenWriter)
         Dim r As New ParamReader(p, SkipHeaders(p))
-        Dim nameLen = r.U16()
-        Dim proc = If(nameLen = &HFFFF, If(r.U16() = 10, "sp_executesql", "procid"), r.Chars(nameLen))
-        r.U16() ' option flags
-        Dim args As New List(Of KeyValuePair(Of String, Object))
-        Try
-            While r.More AndAlso r.Peek() <> &HFF AndAlso r.Peek() <> &H80
-                Dim pname = r.Chars(r.U8()).ToLowerInvariant()
-                r.U8() ' status
-                args.Add(New KeyValuePair(Of String, Object)(pname, r.Value()))
-            End While
-        Catch ex As SqlError
-            w.Error(ex.Number, ex.Message)
-        End Try
-        If Not w.Failed Then
+        Do
+            Dim nameLen = r.U16()
+            Dim proc = If(nameLen = &HFFFF, "procedure id " & r.U16(), r.Chars(nameLen))
+            If proc = "procedure id 10" Then proc = "sp_executesql"
+            r.U16() ' option flags
+            Dim args As New List(Of Object)
+            Dim params As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+            w.Failed = False
+            Try
+                While r.More AndAlso r.Peek() <> &HFF AndAlso r.Peek() <> &H80
+                    Dim pname = r.Chars(r.U8()).ToLowerInvariant()
+                    r.U8() ' status
+                    Dim v = r.Value()
+                    args.Add(v)
+                    If args.Count > 2 Then params(If(pname.StartsWith("@"), pname, "@" & pname)) = v
+                End While
+            Catch ex As SqlError
+                w.Error(ex.Number, ex.Message)
+                w.Done(&HFE, 2, 0, 0)
+                Exit Do
+            End Try
             If Not proc.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) OrElse args.Count = 0 Then
                 w.Error(2812, "Could not find stored procedure '" & proc & "'.")
             Else
-                Dim params As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-                For i = 2 To args.Count - 1
-                    params(If(args(i).Key.StartsWith("@"), args(i).Key, "@" & args(i).Key)) = args(i).Value
-                Next
-                Answer(engine.Execute(CStr(args(0).Value), params), w, &HFF)
+                Answer(engine.Execute(CStr(args(0)), params), w, &HFF)
                 If Not w.Failed Then w.ReturnStatus(0)
             End If
-        End If
-        w.Done(&HFE, If(w.Failed, 2, 0), 0, 0)
+            w.Done(&HFE, If(w.Failed, 2, 0), 0, 0)
+            If Not r.More Then Exit Do
+            r.U8() ' batch separator
+        Loop
         Send(w.ToArray())
     End Sub
 
@@ -285,8 +292,10 @@ Friend Class ParamReader
                 If n = 0 Then Return DBNull.Value
                 Select Case type
                     Case &H26
-                        Dim v = UInt(n)
-                        Return If(n = 1, v, If(n = 2, CLng(CShort(v And &HFFFF)), If(n = 4, CLng(CInt(v And &HFFFFFFFFL)), v)))
+                        If n = 1 Then Return CLng(U8())
+                        Dim v = If(n = 2, CLng(BitConverter.ToInt16(b, pos)), If(n = 4, CLng(BitConverter.ToInt32(b, pos)), BitConverter.ToInt64(b, pos)))
+                        pos += n
+                        Return v
                     Case &H68 : Return UInt(n) <> 0
                     Case &H6D
                         Dim v = If(n = 4, CDbl(BitConverter.ToSingle(b, pos)), BitConverter.ToDouble(b, pos))
@@ -400,7 +409,6 @@ Friend Class TokenWriter
         body(0) = CByte(type)
         Buffer.BlockCopy(newValue, 0, body, 1, newValue.Length)
         Buffer.BlockCopy(oldValue, 0, body, 1 + newValue.Length, oldValue.Length)
-        If type = 18 Then body = {18, 0, 0}
         Token(&HE3, body)
     End Sub
 
