@@ -17,6 +17,15 @@ Namespace Melralin.Solutions.swfrmWfStandard
             swButtonReset = AddStandardButton("swButtonReset", "Reset", 3)
         End Sub
 
+        ''' <summary>
+        ''' The screen's own layout fills the client area its designer gave it; the standard panel
+        ''' goes beside it.
+        ''' </summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            Me.ClientSize = New Size(Me.ClientSize.Width + pnlStandard.Width, Me.ClientSize.Height)
+            MyBase.OnLoad(e)
+        End Sub
+
         Private Sub swButtonErase_Click(ByVal sender As Object, ByVal e As EventArgs) Handles swButtonErase.Click
             Me.EraseScreen()
         End Sub
