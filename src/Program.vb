@@ -56,6 +56,7 @@ Public Module Program
     ''' Creates the screen class of this program with the given name.
     ''' </summary>
     Public Function CreateScreen(ByVal sName As String) As Form
+        If String.Equals(sName, "SOAP", StringComparison.OrdinalIgnoreCase) Then Return New SOAP(gnCurrentVisitId)
         Dim oType As Type = GetType(Program).Assembly.GetTypes().FirstOrDefault(
             Function(t) String.Equals(t.Name, sName, StringComparison.OrdinalIgnoreCase) AndAlso GetType(Form).IsAssignableFrom(t))
         If oType Is Nothing Then Throw New ArgumentException("No screen named " & sName)

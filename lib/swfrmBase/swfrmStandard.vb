@@ -3,7 +3,8 @@ Imports Melralin.Solutions.swWindowControls
 Namespace Melralin.Solutions.swfrmStandard
 
     ''' <summary>
-    ''' A screen with the standard button panel down its right side; Close is its first button.
+    ''' A screen with the standard button panel down its left side (its designer lays the screen out
+    ''' beside it); Close is its first button.
     ''' </summary>
     Public Class swfrmStandard
         Inherits swfrmBase.swfrmBase
@@ -16,7 +17,7 @@ Namespace Melralin.Solutions.swfrmStandard
         Public Sub New()
             pnlStandard = New swPanel()
             pnlStandard.Name = "pnlStandard"
-            pnlStandard.Dock = DockStyle.Right
+            pnlStandard.Dock = DockStyle.Left
             pnlStandard.Width = 80
             swButtonClose = AddStandardButton("swButtonClose", "Close", 0)
             Me.Controls.Add(pnlStandard)

@@ -3,8 +3,8 @@ Imports Melralin.Solutions.swWindowControls
 Namespace Melralin.Solutions.swfrmWfStandard
 
     ''' <summary>
-    ''' A SOAP workflow screen: Save and Close, plus Erase (clear the screen) and Reset (show the
-    ''' stored values again).
+    ''' A SOAP workflow screen: the standard panel on its right with Save and Close, plus Erase (clear
+    ''' the screen) and Reset (show the stored values again).
     ''' </summary>
     Public Class swfrmWfStandard
         Inherits swfrmStandardSave.swfrmStandardSave
@@ -15,6 +15,7 @@ Namespace Melralin.Solutions.swfrmWfStandard
         Public Sub New()
             swButtonErase = AddStandardButton("swButtonErase", "Erase", 2)
             swButtonReset = AddStandardButton("swButtonReset", "Reset", 3)
+            pnlStandard.Dock = DockStyle.Right
         End Sub
 
         ''' <summary>
