@@ -25,6 +25,20 @@ Namespace Melralin.Solutions.globals
         Public gCurrentVisitDate As Date
 #End Region
 
+#Region " Settings and shared state"
+        ''' <summary>Hours added to the server's clock for this clinic (dbo.offsetdate).</summary>
+        Public gTimeOffset As Integer
+        ''' <summary>True while an automated run drives the screens; screens then skip report building.</summary>
+        Public gRunningQuixote As Boolean
+        Public gEnableSOAPAutoGenForQuixote As Boolean
+        ''' <summary>Report parts are built one at a time.</summary>
+        Public gReportLock As New Object
+        ''' <summary>Hands a result from a dialog back to the screen that opened it.</summary>
+        Public gTempString1 As String = ""
+        Public gExpandNotesText As Boolean
+        Public gVersion2Only As Boolean
+#End Region
+
         ''' <summary>
         ''' Which additional-details side panel a screen shows.
         ''' </summary>
