@@ -41,6 +41,13 @@ CREATE TABLE providers (
 )
 GO
 
+-- The lists of the swComboBox controls: for each ZComboBoxId, the query giving value and text.
+CREATE TABLE combo_boxes (
+    combo_box_id int NOT NULL PRIMARY KEY,
+    query_text varchar(2000) NOT NULL
+)
+GO
+
 CREATE TABLE system_settings (
     setting_id int PRIMARY KEY
 )

@@ -13,6 +13,8 @@ INSERT INTO visits (patient_id, case_id, visit_type_id, visit_date) VALUES (1, 1
 INSERT INTO providers (provider_id, first_name, last_name) VALUES (1, 'John', 'Smith')
 INSERT INTO providers (provider_id, first_name, last_name) VALUES (2, 'Mary', 'Jones')
 
+INSERT INTO combo_boxes (combo_box_id, query_text) VALUES (5, 'select provider_id, last_name + '', '' + first_name from providers order by last_name, first_name')
+
 INSERT INTO system_settings (setting_id) VALUES (1)
 
 INSERT INTO soap (visit_id, patient_id, case_id, hot, Massage, Ultrasound, Plan_Comments)
