@@ -220,3 +220,159 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_under45 varchar(50)
 )
 GO
+
+-- SOAPPlan2 (Plan): the visit's plan (soap2), its treatments and detailed goals, and what it lists
+ALTER TABLE system_settings ADD treatment_row_move char(1), plan_sort_order varchar(10), enable_plan_counter char(1), hide_ink_edit_fields char(1)
+GO
+
+-- No patient_id or case_id: the plan counter joins it with visits and names those unqualified.
+CREATE TABLE soap2 (
+    visit_id int PRIMARY KEY,
+    ObjectivePlan varchar(50),
+    Plan_number_of_visits smallint,
+    plan_start_dt datetime,
+    Plan_Comments varchar(2000),
+    Plan_goals varchar(2000),
+    short_term_goal_duration int,
+    short_term_goal_period varchar(20),
+    long_term_goal_duration int,
+    long_term_goal_period varchar(20),
+    detail_goals_comment varchar(2000)
+)
+GO
+
+CREATE TABLE treatment_categories (
+    treatment_cat_id int PRIMARY KEY,
+    description varchar(50)
+)
+GO
+
+CREATE TABLE treatments (
+    treatment_id int IDENTITY(1,1) PRIMARY KEY,
+    treatment_cat_id int,
+    description varchar(100),
+    status varchar(10),
+    sequence_no int,
+    freq_count varchar(20),
+    freq_time varchar(20),
+    freq_duration varchar(20),
+    purpose varchar(255),
+    auto_purpose char(1)
+)
+GO
+
+CREATE TABLE plans (
+    plan_id int IDENTITY(1,1) PRIMARY KEY,
+    description varchar(100),
+    status varchar(10),
+    sequence_no int,
+    plan_comments varchar(2000),
+    plan_goals varchar(2000)
+)
+GO
+
+CREATE TABLE plan_treatments (
+    plan_treatment_id int IDENTITY(1,1) PRIMARY KEY,
+    plan_id int NOT NULL,
+    treatment_id int NOT NULL,
+    freq_count varchar(20),
+    freq varchar(50),
+    freq_time varchar(20),
+    freq_duration varchar(20),
+    freq_duration_span varchar(20),
+    diagnostic_id int,
+    purpose varchar(255),
+    plan_order int
+)
+GO
+
+CREATE TABLE phys_exam_treatments (
+    phys_exam_treatment_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    treatment_id int NOT NULL,
+    freq_count varchar(20),
+    freq varchar(50),
+    freq_time varchar(20),
+    freq_duration varchar(20),
+    freq_duration_span varchar(20),
+    diagnostic_id int,
+    purpose varchar(255),
+    plan_order int,
+    row_version int
+)
+GO
+
+CREATE TABLE diagnostic_codes (
+    diagnostic_id int IDENTITY(1,1) PRIMARY KEY,
+    code varchar(20),
+    description varchar(255)
+)
+GO
+
+CREATE TABLE phys_exam_diagnosis (
+    visit_id int NOT NULL,
+    diagnostic_id int NOT NULL,
+    sequence_no int,
+    PRIMARY KEY (visit_id, diagnostic_id)
+)
+GO
+
+-- option_type_id: 1 action, 2 description, 3 amount qualifier
+CREATE TABLE goal_options (
+    option_id int IDENTITY(1,1) PRIMARY KEY,
+    option_type_id int NOT NULL,
+    description varchar(100),
+    status varchar(10)
+)
+GO
+
+-- treatment_area_cat_id: 1 spine, 2 extremities, 3 other
+CREATE TABLE treatment_area (
+    treatment_area_id int IDENTITY(1,1) PRIMARY KEY,
+    treatment_area_cat_id int,
+    area varchar(50),
+    major_group varchar(50),
+    seq_no int,
+    status varchar(10)
+)
+GO
+
+CREATE TABLE functional_items (
+    functional_item_id int IDENTITY(1,1) PRIMARY KEY,
+    functional_level_id int,
+    functional_sub_level_id int,
+    description varchar(255),
+    sequence_no int,
+    status varchar(10)
+)
+GO
+
+CREATE TABLE phys_exam_function_limits (
+    visit_id int NOT NULL,
+    functional_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime
+)
+GO
+
+-- The Detailed Goals grid: one row per goal line; the *_id columns keep the goal option (or
+-- treatment area) chosen, NULL when the text was written with "Other".
+CREATE TABLE phys_exam_plan_goals (
+    goal_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    sequence_no int,
+    term varchar(20),
+    action_id int,
+    action varchar(255),
+    body_part_id int,
+    body_part varchar(255),
+    description_id int,
+    description varchar(255),
+    amount varchar(50),
+    amount_qualifier_id int,
+    amount_qualifier varchar(255),
+    status varchar(20),
+    status_dt datetime,
+    row_version int
+)
+GO
