@@ -82,6 +82,16 @@ Partial Public Class SOAPPlan2
     ''' </summary>
     Dim bAllowTreatmentRowMove As Boolean = False
 
+    ''' <summary>
+    ''' One queued audit entry. Column holds the action label, either "Add Plan Item" or "Remove
+    ''' Plan Item".
+    ''' </summary>
+    Private Structure StructAudits
+        Dim OriginalValue As String
+        Dim CurrentValue As String
+        Dim Column As String
+    End Structure
+
 #End Region
 
 #Region "Controls..."

@@ -121,15 +121,6 @@ Partial Public Class SOAPPlan2
     End Sub
 
     ''' <summary>
-    ''' One queued audit entry. Column holds the action label, either "Add Plan Item" or "Remove
-    ''' Plan Item".
-    ''' </summary>
-    Private Structure StructAudits
-        Dim OriginalValue As String
-        Dim CurrentValue As String
-        Dim Column As String
-    End Structure
-    ''' <summary>
     ''' Writes the queued entries in the order they were added, each against the "visits" table
     ''' for the current patient, case and visit.
     ''' </summary>
