@@ -148,3 +148,40 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_under45 varchar(50)
 )
 GO
+
+-- CustomSOAP: the phrase buttons set up for each custom screen, the phrases chosen for a visit,
+-- and the visit-change log written when they change.
+CREATE TABLE custom_screens (
+    screen_id int NOT NULL,
+    button_id int NOT NULL,
+    button_text varchar(100),
+    button_phrase varchar(5000),
+    button_color int,
+    category varchar(50),
+    button_color_name varchar(50),
+    allow_phrase_edit char(1),
+    PRIMARY KEY (screen_id, button_id)
+)
+GO
+
+CREATE TABLE phys_exam_custom (
+    visit_id int NOT NULL,
+    screen_id int NOT NULL,
+    button_id int NOT NULL,
+    phrase varchar(5000),
+    row_version int,
+    category varchar(50),
+    PRIMARY KEY (visit_id, screen_id, button_id)
+)
+GO
+
+CREATE TABLE visit_changes (
+    change_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int,
+    table_name varchar(100),
+    key_value varchar(100),
+    new_value varchar(5000),
+    old_value varchar(5000),
+    change_date datetime
+)
+GO

@@ -200,8 +200,8 @@ Public Class CustomSOAP
             For Each ctlControl In ctl.Controls
                 If TypeOf ctlControl Is swCheckBoxCustom Then
                     tempControl = DirectCast(ctlControl, swCheckBoxCustom)
+                    nButton_Id = tempControl.MyButtonId
                     If tempControl.Checked = True Then
-                        nButton_Id = tempControl.MyButtonId
                         sSelect = "insert into phys_exam_custom (visit_id, screen_id, button_id, phrase, row_version, category) values (" & _
                             gnCurrentVisitId.ToString & ", " & _
                             Me.ZScreenId.ToString & ", " & _
@@ -248,8 +248,8 @@ Public Class CustomSOAP
         Dim tempControl As swCheckBoxCustom
         Dim tempPhrase As String
         Dim tempPhrase2 As String
-        Dim frmSub As Melralin.Solutions.swAdditionalDetails.Substituter
-        Dim frmSub2 As Melralin.Solutions.swAdditionalDetails.CustomEdit
+        Dim frmSub As Substituter
+        Dim frmSub2 As CustomEdit
         Dim nEnd, nStartNext, nStartCaret, nStartWorx As Integer
 
         ' LoadSelectedButtons sets Checked = True while bLoading is set, so saved phrases are

@@ -3,21 +3,22 @@ Imports System.Data.SqlClient
 Imports Melralin.Solutions.globals
 
 ''' <summary>
-''' The start: chirowrite.SOAP.exe screen patient_id case_id visit_id.
+''' The start: chirowrite.SOAP.exe screen patient_id case_id visit_id [screen_id].
 ''' Opens the connections named in App.config, makes that patient, case and visit current,
-''' and runs the screen.
+''' and runs the screen. screen_id, when given, is the ZScreenId the screen runs as (CustomSOAP
+''' shows the buttons set up for that id in custom_screens).
 ''' </summary>
 Public Module Program
 
     Public Sub Main(ByVal args() As String)
         If args.Length < 4 Then
-            MessageBox.Show("Usage: chirowrite.SOAP.exe screen patient_id case_id visit_id", "chirowrite")
+            MessageBox.Show("Usage: chirowrite.SOAP.exe screen patient_id case_id visit_id [screen_id]", "chirowrite")
             Exit Sub
         End If
         Application.EnableVisualStyles()
         OpenConnections(ConfigurationManager.ConnectionStrings("chirowrite").ConnectionString)
         SetCurrentVisit(CInt(args(1)), CInt(args(2)), CInt(args(3)))
-        Application.Run(CreateScreen(args(0)))
+        Application.Run(CreateScreen(args(0), If(args.Length > 4, CInt(args(4)), 0)))
     End Sub
 
     Public Sub OpenConnections(ByVal sConnectionString As String)
@@ -44,6 +45,8 @@ Public Module Program
                 gCurrentPatientLastName = sNullToEmpty(dr("last_name"))
                 gCurrentPatientTitle = sNullToEmpty(dr("title"))
                 gCurrentPatientSex = sNullToEmpty(dr("sex"))
+                If gCurrentPatientSex = "M" Then gCurrentPatientSex = "Male"
+                If gCurrentPatientSex = "F" Then gCurrentPatientSex = "Female"
                 gnCurrentPatientName = gCurrentPatientFirstName & " " & gCurrentPatientLastName
             End If
         End Using
@@ -53,13 +56,16 @@ Public Module Program
     End Sub
 
     ''' <summary>
-    ''' Creates the screen class of this program with the given name.
+    ''' Creates the screen class of this program with the given name; a screen id other than 0
+    ''' becomes its ZScreenId.
     ''' </summary>
-    Public Function CreateScreen(ByVal sName As String) As Form
+    Public Function CreateScreen(ByVal sName As String, Optional ByVal nScreenId As Integer = 0) As Form
         Dim oType As Type = GetType(Program).Assembly.GetTypes().FirstOrDefault(
             Function(t) String.Equals(t.Name, sName, StringComparison.OrdinalIgnoreCase) AndAlso GetType(Form).IsAssignableFrom(t))
         If oType Is Nothing Then Throw New ArgumentException("No screen named " & sName)
-        Return DirectCast(Activator.CreateInstance(oType), Form)
+        Dim f As Form = DirectCast(Activator.CreateInstance(oType), Form)
+        If nScreenId <> 0 Then DirectCast(f, swfrmBase.swfrmBase).ZScreenId = nScreenId
+        Return f
     End Function
 
 End Module
