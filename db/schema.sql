@@ -220,3 +220,132 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_under45 varchar(50)
 )
 GO
+
+-- SOAPObjective: its findings on soap, the subluxation and fixation areas and their listings,
+-- the visit's chosen subluxations and fixations, the visit's screen history and its settings
+ALTER TABLE soap ADD
+    mftcerwnl varchar(50), imtcerwnl varchar(50), tencerwnl varchar(50), mftcerlev_det varchar(50), mftcersub_det varchar(50), mftcerscm_det varchar(50),
+    mftcerscal_det varchar(50), mftcertrp_det varchar(50), imtcersub_det varchar(50), imtcerscm_det varchar(50), imtcerscal_det varchar(50), imtcertrpz_det varchar(50),
+    Tencerspin_det varchar(50), tencerc1_det varchar(50), tencermas_det varchar(50), imtcerreg_det varchar(50), ten_cerv_reg_detail varchar(50), imtcerreg varchar(50),
+    romcerpain varchar(50), romcer_status varchar(50), tencerc1 varchar(50), Tencerspin_7 varchar(50), Tencerspin_4 varchar(50), Tencerspin_6 varchar(50),
+    Tencerspin_3 varchar(50), Tencerspin_2 varchar(50), Tencerspin_1 varchar(50), Tencerspin_5 varchar(50), swellcer_status varchar(50), mftcerlev varchar(50),
+    mftcersub varchar(50), imtcersub varchar(50), mftcerscm varchar(50), mftcerscal varchar(50), mftcertrp varchar(50), imtcerscm varchar(50),
+    imtcerscal varchar(50), imtcertrpz varchar(50), tencermas varchar(50), tencerreg varchar(50), mftthownl varchar(50), imtthownl varchar(50),
+    tenthownl varchar(50), mftthorom_det varchar(50), mfttholev_det varchar(50), mftthotra_det varchar(50), mftthoera_det varchar(50), Imtthorom_det varchar(50),
+    Imttholev_det varchar(50), Imtthotra_det varchar(50), Imtthoera_det varchar(50), imtthoreg_det varchar(50), Tenthospin_det varchar(50), tenthocovj_det varchar(50),
+    tenthocosj_det varchar(50), tenthoreg_det varchar(50), imtthoreg varchar(50), tenthoreg varchar(50), romthopain varchar(50), romtho_status varchar(50),
+    mftthorom varchar(50), mfttholev varchar(50), mftthotra varchar(50), mftthoera varchar(50), Imtthorom varchar(50), Tenthospin_10 varchar(50),
+    Tenthospin_12 varchar(50), Tenthospin_9 varchar(50), Tenthospin_8 varchar(50), Tenthospin_7 varchar(50), Tenthospin_11 varchar(50), Tenthospin_4 varchar(50),
+    Tenthospin_6 varchar(50), Tenthospin_3 varchar(50), Tenthospin_2 varchar(50), Tenthospin_1 varchar(50), Tenthospin_5 varchar(50), swellthor_status varchar(50),
+    Imttholev varchar(50), Imtthotra varchar(50), Imtthoera varchar(50), tenthocovj varchar(50), tenthocosj varchar(50), mftlumwnl varchar(50),
+    imtlumwnl varchar(50), tenlumwnl varchar(50), mftlumlon_det varchar(50), mftlumill_det varchar(50), mftlumqua_det varchar(50), mftlumerec_det varchar(50),
+    imtlumill_det varchar(50), imtlumqua_det varchar(50), imtlumerec_det varchar(50), imtlumreg_det varchar(50), tenlumsp_det varchar(50), tenlumqua_det varchar(50),
+    tenlumerec_det varchar(50), tenlumreg_det varchar(50), tenlumreg varchar(50), imtlumreg varchar(50), romlumpain varchar(50), romlum_status varchar(50),
+    mftlumerec varchar(50), mftlumill varchar(50), imtlumill varchar(50), swelllum_status varchar(50), tenlumspl4 varchar(50), tenlumsps1 varchar(50),
+    tenlumspl3 varchar(50), tenlumspl2 varchar(50), tenlumspl1 varchar(50), tenlumspl5 varchar(50), mftlumlon varchar(50), mftlumqua varchar(50),
+    imtlumqua varchar(50), imtlumerec varchar(50), tenlumqua varchar(50), tenlumerec varchar(50), mftsacwnl varchar(50), imtsacwnl varchar(50),
+    tensacwnl varchar(50), mftsactuberous_det varchar(50), mftsactuberous varchar(50), mftsacper_det varchar(50), mftsacglu_det varchar(50), imtsactuberous_det varchar(50),
+    imtsacper_det varchar(50), imtsacglu_det varchar(50), tensactuberous_det varchar(50), tensaccoc_det varchar(50), tensacill_det varchar(50), tensactub_det varchar(50),
+    romsacpain varchar(50), romsac_status varchar(50), mftsacper varchar(50), mftsacglu varchar(50), tensactuberous varchar(50), tensaccoc varchar(50),
+    swellsac_status varchar(50), imtsactuberous varchar(50), imtsacper varchar(50), imtsacglu varchar(50), tensacill varchar(50), tensactub varchar(50),
+    mftpelwnl varchar(50), imtpelwnl varchar(50), tenpelwnl varchar(50), mftpelill_det varchar(50), mftpelglu_det varchar(50), imtpelill_det varchar(50),
+    imtpelglu_det varchar(50), tenpelill_det varchar(50), tenpelsac_det varchar(50), rompelpain varchar(50), rompel_status varchar(50), mftpelill varchar(50),
+    mftpelglu varchar(50), tenpelill varchar(50), swellpel_status varchar(50), imtpelill varchar(50), imtpelglu varchar(50), tenpelsac varchar(50),
+    mfthipwnl_r varchar(50), mfthipwnl_l varchar(50), imthipwnl_r varchar(50), imthipwnl_l varchar(50), tenhipwnl_r varchar(50), tenhipwnl_l varchar(50),
+    imthipadd_det varchar(50), imthipadd varchar(50), imthipquad_det varchar(50), imthipquad varchar(50), mfthiplata_det varchar(50), mfthiplata varchar(50),
+    tenhipcrest_det varchar(50), tenhipcrest varchar(50), mfthippir_det varchar(50), mfthipglu_det varchar(50), imthiptib_det varchar(50), imthipglu_det varchar(50),
+    imthipham_det varchar(50), tenhiptib_det varchar(50), tenhiptro_det varchar(50), tenhippsoas_det varchar(50), tenhiping_det varchar(50), romhippain varchar(50),
+    romhip_status varchar(50), mfthippir varchar(50), mfthipglu varchar(50), tenhiptib varchar(50), tenhiptro varchar(50), swellhip_status varchar(50),
+    imthiptib varchar(50), imthipglu varchar(50), imthipham varchar(50), tenhippsoas varchar(50), tenhiping varchar(50), tenshownl_r varchar(50),
+    tenshownl_l varchar(50), tenshobig_det varchar(50), tenshobur_det varchar(50), tenshocor_det varchar(50), tenshoacr_det varchar(50), tenshobic_det varchar(50),
+    tenshoacj_det varchar(50), tenshodel_det varchar(50), tenshoinf_det varchar(50), tenshoacr varchar(50), tenshosup_det varchar(50), tenshotrm varchar(50),
+    tenshotrm_det varchar(50), tenshoter_det varchar(50), tenshobig varchar(50), romshopain varchar(50), tenshodel varchar(50), romsho_status varchar(50),
+    tenshoacj varchar(50), tenshobic varchar(50), swellsho_status varchar(50), tenshoinf varchar(50), tenshosup varchar(50), tenshoter varchar(50),
+    tenshocor varchar(50), tenshobur varchar(50), imtshownl_r varchar(50), imtshownl_l varchar(50), imtshopmi_det varchar(50), imtshopma_det varchar(50),
+    imtshotri_det varchar(50), imtshobic_det varchar(50), imtshosub_det varchar(50), imtshodel_det varchar(50), imtshoinf_det varchar(50), imtshotri varchar(50),
+    imtshosup_det varchar(50), imtshotrm varchar(50), imtshotrm_det varchar(50), imtshoter_det varchar(50), imtshodel varchar(50), imtshosub varchar(50),
+    imtshobic varchar(50), imtshoinf varchar(50), imtshosup varchar(50), imtshoter varchar(50), imtshopma varchar(50), imtshopmi varchar(50),
+    mftshownl_r varchar(50), mftshownl_l varchar(50), mftshopmi_det varchar(50), mftshopma_det varchar(50), mftshotri_det varchar(50), mftshobic_det varchar(50),
+    mftshosub_det varchar(50), mftshodel_det varchar(50), mftshoinf_det varchar(50), mftshotri varchar(50), mftshosup_det varchar(50), mftshotrm varchar(50),
+    mftshotrm_det varchar(50), mftshoter_det varchar(50), mftshodel varchar(50), mftshosub varchar(50), mftshobic varchar(50), mftshoinf varchar(50),
+    mftshosup varchar(50), mftshoter varchar(50), mftshopma varchar(50), mftshopmi varchar(50), mftelbwnl_r varchar(50), mftelbwnl_l varchar(50),
+    imtelbwnl_r varchar(50), imtelbwnl_l varchar(50), tenelbwnl_r varchar(50), tenelbwnl_l varchar(50), mftelbflxm_det varchar(50), mftelbextm_det varchar(50),
+    mftelbflxm varchar(50), mftelbextm varchar(50), imtelbflxm_det varchar(50), imtelbextm_det varchar(50), tenelbulnh_det varchar(50), tenelbradh_det varchar(50),
+    tenelbtrite_det varchar(50), tenelbolec_det varchar(50), romelbpain varchar(50), romelb_status varchar(50), swellelb_status varchar(50), imtelbflxm varchar(50),
+    imtelbextm varchar(50), tenelbulnh varchar(50), tenelbradh varchar(50), tenelbtrite varchar(50), tenelbolec varchar(50), tenwriwnl_r varchar(50),
+    tenwriwnl_l varchar(50), tenwriint_phal_Rdet varchar(50), tenwriint_phal_Ldet varchar(50), tenwrimet_prox_Rdet varchar(50), tenwrimet_prox_Ldet varchar(50), tenwrimet_distal_Rdet varchar(50),
+    tenwrimet_distal_Ldet varchar(50), tenwrilat_det varchar(50), tenwrimed_det varchar(50), tenwripos_det varchar(50), tenwriant_det varchar(50), tenwrisca_det varchar(50),
+    tenwrimet_prox_R5 varchar(50), tenwrimet_prox_R4 varchar(50), tenwrimet_prox_R3 varchar(50), tenwrimet_prox_R2 varchar(50), tenwrimet_prox_R1 varchar(50), tenwriint_phal_R5 varchar(50),
+    tenwriint_phal_R4 varchar(50), tenwriint_phal_R3 varchar(50), tenwriint_phal_R2 varchar(50), tenwriint_phal_R1 varchar(50), tenwrimet_distal_R5 varchar(50), tenwrimet_distal_R4 varchar(50),
+    tenwrimet_distal_R3 varchar(50), tenwrimet_distal_R2 varchar(50), tenwrimet_distal_R1 varchar(50), tenwrimet_prox_L5 varchar(50), tenwrimet_prox_L4 varchar(50), tenwrimet_prox_L3 varchar(50),
+    tenwrimet_prox_L2 varchar(50), tenwrimet_prox_L1 varchar(50), tenwriint_phal_L5 varchar(50), tenwriint_phal_L4 varchar(50), tenwriint_phal_L3 varchar(50), tenwriint_phal_L2 varchar(50),
+    tenwriint_phal_L1 varchar(50), tenwrimet_distal_L5 varchar(50), tenwrimet_distal_L4 varchar(50), tenwrimet_distal_L3 varchar(50), tenwrimet_distal_L2 varchar(50), tenwrimet_distal_L1 varchar(50),
+    tenwrilat varchar(50), tenwrimed varchar(50), tenwripos varchar(50), tenwriant varchar(50), tenwrisca varchar(50), tenwrinav_det varchar(50),
+    tenwrisnu_det varchar(50), romwripain varchar(50), romwri_status varchar(50), swellwri_status varchar(50), tenwrinav varchar(50), tenwrisnu varchar(50),
+    tenknewnl_r varchar(50), tenknewnl_l varchar(50), tenknefib_det varchar(50), tenkneinf_det varchar(50), tenknepop_det varchar(50), tenknetibt_det varchar(50),
+    tenknetibf_det varchar(50), romknepain varchar(50), romkne_status varchar(50), swellkne_status varchar(50), tenknefib varchar(50), tenkneinf varchar(50),
+    tenknepop varchar(50), tenknetibt varchar(50), tenknetibf varchar(50), tenfoownl_r varchar(50), tenfoownl_l varchar(50), navicular_r varchar(50),
+    navicular_l varchar(50), cuniforms_r_det varchar(50), cuniforms_l_det varchar(50), digits_r_det varchar(50), digits_l_det varchar(50), achilles_r varchar(50),
+    plantar_r varchar(50), talus_r varchar(50), cuboid_r varchar(50), calcaneous_r varchar(50), malleolus_r varchar(50), achilles_l varchar(50),
+    plantar_l varchar(50), talus_l varchar(50), cuboid_l varchar(50), calcaneous_l varchar(50), malleolus_l varchar(50), cuniforms_3_r varchar(50),
+    cuniforms_2_r varchar(50), cuniforms_1_r varchar(50), cuniforms_3_l varchar(50), cuniforms_2_l varchar(50), cuniforms_1_l varchar(50), digits_5_r varchar(50),
+    digits_4_r varchar(50), digits_3_r varchar(50), digits_2_r varchar(50), digits_1_r varchar(50), digits_5_l varchar(50), digits_4_l varchar(50),
+    digits_3_l varchar(50), digits_2_l varchar(50), digits_1_l varchar(50), romfootpain varchar(50), romfoot_status varchar(50), swellfoot_status varchar(50),
+    swellcerar varchar(2000), swellthorar varchar(2000), swelllumar varchar(2000), swellsacar varchar(2000), swellpelar varchar(2000), swellhipar varchar(2000),
+    swellshoar varchar(2000), swellelbar varchar(2000), swellwriar varchar(2000), swellknear varchar(2000), swellfoot varchar(2000), sublux_notes varchar(2000),
+    fixation_notes varchar(2000)
+GO
+
+CREATE TABLE subluxation_areas (
+    subluxation_area_id int PRIMARY KEY,
+    area varchar(50),
+    default_desc varchar(255),
+    status varchar(20),
+    seq_no int
+)
+GO
+
+CREATE TABLE subluxation_listings (
+    subluxation_listing_id int PRIMARY KEY,
+    listing varchar(50)
+)
+GO
+
+CREATE TABLE subluxation_area_listings (
+    subluxation_area_id int NOT NULL,
+    subluxation_listing_id int NOT NULL,
+    seq_no int
+)
+GO
+
+CREATE TABLE phys_exam_subluxation (
+    phys_exam_subluxation_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    subluxation_area_id int NOT NULL,
+    description varchar(255),
+    row_version int,
+    prior_subluxation char(1)
+)
+GO
+
+CREATE TABLE phys_exam_fixation (
+    phys_exam_fixation_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    fixation_area_id int NOT NULL,
+    description varchar(255),
+    row_version int,
+    prior_fixation char(1)
+)
+GO
+
+CREATE TABLE visit_screen_info (
+    patient_id int,
+    case_id int,
+    visit_id int NOT NULL,
+    screen_id int NOT NULL
+)
+GO
+
+ALTER TABLE system_settings ADD expand_notes_text char(1), sublux_show_selected_first char(1), use_joint_dysfunction char(1),
+    start_sublux_on_soap char(1), enable_prior_subluxation char(1), enable_prior_fixation char(1), one_click_combo_dropped char(1)
+GO

@@ -179,9 +179,9 @@ Partial Public Class SOAPObjective
 
         Call LoadSelectedAreas()
 
-        For Each r As C1.Win.C1FlexGrid.Row In fgSubluxation.Rows
+        For Each r As C1.Win.C1FlexGrid.Row In fgFixation.Rows
             r.Selected = False
-            r.Style = fgSubluxation.Styles("Normal")
+            r.Style = fgFixation.Styles("Normal")
         Next
 
         Call LoadSelectedAreasFix()

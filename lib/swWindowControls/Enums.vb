@@ -49,3 +49,11 @@ Namespace Melralin.Solutions.swWindowControls.Helpers
     End Module
 
 End Namespace
+
+Namespace Melralin
+
+    Public Enum ZPanelTypes
+        Unspecified = 0
+    End Enum
+
+End Namespace
