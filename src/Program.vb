@@ -17,6 +17,7 @@ Public Module Program
         End If
         Application.EnableVisualStyles()
         OpenConnections(ConfigurationManager.ConnectionStrings("chirowrite").ConnectionString)
+        LoadObjectiveSettings()
         SetCurrentVisit(CInt(args(1)), CInt(args(2)), CInt(args(3)))
         Application.Run(CreateScreen(args(0), If(args.Length > 4, CInt(args(4)), 0)))
     End Sub
@@ -60,6 +61,7 @@ Public Module Program
     ''' becomes its ZScreenId.
     ''' </summary>
     Public Function CreateScreen(ByVal sName As String, Optional ByVal nScreenId As Integer = 0) As Form
+        If String.Equals(sName, "SOAP", StringComparison.OrdinalIgnoreCase) Then Return New SOAP(gnCurrentVisitId)
         Dim oType As Type = GetType(Program).Assembly.GetTypes().FirstOrDefault(
             Function(t) String.Equals(t.Name, sName, StringComparison.OrdinalIgnoreCase) AndAlso GetType(Form).IsAssignableFrom(t))
         If oType Is Nothing Then Throw New ArgumentException("No screen named " & sName)

@@ -5,9 +5,6 @@ Namespace Melralin.Solutions.globals
     ' What the custom phrase screens (CustomSOAP) and their tag dialog (Substituter) use.
     Partial Public Module swglobals
 
-        ''' <summary>The text a dialog hands back to the screen that opened it.</summary>
-        Public gTempString1 As String = ""
-
         ''' <summary>Seconds a phrase button's tooltip stays up.</summary>
         Public gCustomHighlightTime As Integer = 8
 
