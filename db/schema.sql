@@ -148,3 +148,71 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_under45 varchar(50)
 )
 GO
+
+-- SOAPSubjective and PriorVisits: the body areas of the Subjective tab and the New Condition tab on
+-- soap, pain levels of the areas that are worse, the patient's complaints per visit (written by the
+-- complaints builder, rated on the Subjective screen), the case types PriorVisits lists cases by,
+-- and the settings the screen reads.
+ALTER TABLE soap ADD Headache varchar(50), Jaw varchar(50), Neck varchar(50), Shoulder varchar(50),
+    Arm varchar(50), Elbow varchar(50), Wrist varchar(50), Chest varchar(50), Midback varchar(50),
+    LowBack varchar(50), Hips varchar(50), Buttocks varchar(50), Leg varchar(50), Knee varchar(50),
+    Ankle varchar(50), Foot varchar(50), overall_pain varchar(10), overall_health varchar(10),
+    Subjective_Comments varchar(2000), onset datetime, nc_last datetime, palliative varchar(500),
+    provocative varchar(500), quality_sharp varchar(50), quality_dull varchar(50),
+    quality_stabbing varchar(50), quality_other varchar(50), quality_other_loc varchar(500),
+    sight varchar(500), radiating varchar(50), radiating_where varchar(50), severity varchar(50),
+    timing varchar(50), timing_other varchar(500), notablesymp varchar(500)
+GO
+
+CREATE TABLE phys_exam_additional_details (
+    visit_id int NOT NULL,
+    table_name varchar(100) NOT NULL,
+    column_name varchar(100) NOT NULL,
+    label_shown varchar(100),
+    pain_level varchar(10),
+    PRIMARY KEY (visit_id, table_name, column_name)
+)
+GO
+
+CREATE TABLE image_areas (
+    image_area_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE patient_complaints (
+    complaint_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int,
+    visit_id int NOT NULL,
+    image_area_id int,
+    complaint_text varchar(4000),
+    feeling_today varchar(10),
+    pain_level varchar(10),
+    assessment_today varchar(50)
+)
+GO
+
+ALTER TABLE cases ADD case_type_id int, ext_case_type_id int, case_description varchar(100)
+GO
+
+CREATE TABLE case_type (
+    case_type_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE external_case_type (
+    ext_case_type_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE external_case_type_map (
+    external_case_type_id int NOT NULL,
+    case_type_id int NOT NULL
+)
+GO
+
+ALTER TABLE system_settings ADD version2_only char(1), expand_notes_text char(1)
+GO

@@ -1,7 +1,7 @@
 Imports Melralin.Solutions.swfrmBase
 Imports Melralin.Solutions.globals
 Imports System.Data.SqlClient
-Imports Melralin.Solutions.[class].dbhelper
+Imports Melralin.Solutions.swdbhelper
 Imports Melralin.Solutions.swfrmStandard
 Imports Melralin.Solutions.swWindowControls
 

@@ -16,6 +16,7 @@ Public Module Program
         End If
         Application.EnableVisualStyles()
         OpenConnections(ConfigurationManager.ConnectionStrings("chirowrite").ConnectionString)
+        LoadSystemSettings()
         SetCurrentVisit(CInt(args(1)), CInt(args(2)), CInt(args(3)))
         Application.Run(CreateScreen(args(0)))
     End Sub
