@@ -6,7 +6,7 @@ Imports Melralin.Solutions.swfrmStandard
 Imports Melralin.Solutions.swfrmStandardSave
 
 Partial Public Class SOAPSubjective
-    Inherits swfrmWfStandard
+    Inherits swfrmWfStandard.swfrmWfStandard
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart26()

@@ -23,8 +23,6 @@ Namespace swAdditionalDetails
 
         Public Sub New()
             Me.Font = New Font("Microsoft Sans Serif", 6.75!)
-            Me.Padding = Padding.Empty
-            Me.Text = "..."
             For n As Integer = 0 To 10
                 mnuLevels.Items.Add(n.ToString())
             Next
@@ -56,7 +54,7 @@ Namespace swAdditionalDetails
         End Property
 
         Private Sub ShowState()
-            Me.Text = If(sPainScale = "", "...", sPainScale)
+            Me.Invalidate()
             If ZDetailType = swglobals.AdditionalDetailsType.Worse AndAlso TypeOf cColumnControl Is RadioButton Then
                 Me.Enabled = CType(cColumnControl, RadioButton).Checked
             End If
@@ -64,6 +62,14 @@ Namespace swAdditionalDetails
 
         Private Sub ColumnControl_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
             ShowState()
+        End Sub
+
+        ' The button is too small for a Button's own text margins, so the level is drawn here.
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            TextRenderer.DrawText(e.Graphics, If(sPainScale = "", "...", sPainScale), Me.Font, Me.ClientRectangle,
+                                  If(Me.Enabled, Me.ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding)
         End Sub
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)

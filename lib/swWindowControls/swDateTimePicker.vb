@@ -13,6 +13,7 @@ Namespace Melralin.Solutions.swWindowControls
         Public bStayFalse As Boolean = True
         Public bSkipValueChangedFormating As Boolean
         Public OriginalFormat As DateTimePickerFormat = DateTimePickerFormat.Short
+        Private sUncheckedText As String
 
         Public Property ZColumnName As String Implements IDataControl.ZColumnName
         Public Property ZTableName As String Implements IDataControl.ZTableName
@@ -46,7 +47,31 @@ Namespace Melralin.Solutions.swWindowControls
             If Not (bInitializing OrElse bStayFalse OrElse bSkipValueChangedFormating) AndAlso Me.Format = DateTimePickerFormat.Custom AndAlso Me.CustomFormat = " " Then
                 Me.Format = OriginalFormat
             End If
+            ShowCheckedFormat()
             MyBase.OnValueChanged(e)
+        End Sub
+
+        ' A click on the check box changes Checked without a ValueChanged.
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            ShowCheckedFormat()
+        End Sub
+
+        ''' <summary>
+        ''' A picker with a check box whose CustomFormat is a text rather than a date pattern (the
+        ''' designers' "No Value") shows that text while unchecked, and its date in OriginalFormat while checked.
+        ''' </summary>
+        Private Sub ShowCheckedFormat()
+            If Not Me.ShowCheckBox Then Exit Sub
+            If Me.Format = DateTimePickerFormat.Custom AndAlso If(Me.CustomFormat, "").Trim() <> "" AndAlso
+               Me.CustomFormat.IndexOfAny("dMyHhmst".ToCharArray()) < 0 Then sUncheckedText = Me.CustomFormat
+            If sUncheckedText Is Nothing Then Exit Sub
+            If Me.Checked Then
+                Me.Format = OriginalFormat
+            Else
+                Me.Format = DateTimePickerFormat.Custom
+                Me.CustomFormat = sUncheckedText
+            End If
         End Sub
 
         Public Sub SetDatabaseValue(ByVal oValue As Object) Implements IDataControl.SetDatabaseValue
