@@ -13,6 +13,8 @@ INSERT INTO visits (patient_id, case_id, visit_type_id, visit_date) VALUES (1, 1
 INSERT INTO providers (provider_id, first_name, last_name) VALUES (1, 'John', 'Smith')
 INSERT INTO providers (provider_id, first_name, last_name) VALUES (2, 'Mary', 'Jones')
 
+INSERT INTO combo_boxes (combo_box_id, query_text) VALUES (5, 'select provider_id, last_name + '', '' + first_name from providers order by last_name, first_name')
+
 INSERT INTO system_settings (setting_id) VALUES (1)
 
 INSERT INTO soap (visit_id, patient_id, case_id, hot, Massage, Ultrasound, Plan_Comments)
@@ -25,11 +27,46 @@ INSERT INTO phys_exam_red_yellow_flags (visit_id, patient_id, case_id, red_traum
 VALUES (1, 1, 1, 'Y', 'Y')
 GO
 
+-- SOAP and SOAPObjectiveOld: the visit's Subjective, Objective and Assessment values
+UPDATE soap SET Neck = 'Better', LowBack = 'Worse', Headache = 'Same', Subjective_Comments = 'Less neck stiffness since the last visit.',
+    TendernessPVM = 'Y', TendernessPVMLeft = 'Y', TendernessLumbar = 'Y', IMTCervical = 'Y', MFTPSuboccipitalis = 'Y',
+    SpasmLumbar = 'Y', SwellingDecreased = 'Y', SwellingArea = 'Right knee', Exacerbation = 'Y', ExacerbationText = 'Lifting boxes at work.'
+WHERE visit_id = 1
+GO
+
+-- SOAPObjective: the spine's areas and their listings, visit 1's findings, subluxations
+-- (C5 now, L5 a prior one) and fixation, and notes boxes that grow on focus
+INSERT INTO subluxation_areas (subluxation_area_id, area, default_desc, status, seq_no) VALUES
+    (1, 'Occiput', 'Upper cervical', 'Active', 1), (2, 'C1', 'Upper cervical', 'Active', 2), (3, 'C2', 'Upper cervical', 'Active', 3),
+    (4, 'C3', NULL, 'Active', 4), (5, 'C4', NULL, 'Active', 5), (6, 'C5', NULL, 'Active', 6), (7, 'C6', NULL, 'Active', 7), (8, 'C7', NULL, 'Active', 8),
+    (9, 'T1', NULL, 'Active', 9), (10, 'T2', NULL, 'Active', 10), (11, 'T3', NULL, 'Active', 11), (12, 'T4', NULL, 'Active', 12),
+    (13, 'T5', NULL, 'Active', 13), (14, 'T6', NULL, 'Active', 14), (15, 'T7', NULL, 'Active', 15), (16, 'T8', NULL, 'Active', 16),
+    (17, 'T9', NULL, 'Active', 17), (18, 'T10', NULL, 'Active', 18), (19, 'T11', NULL, 'Active', 19), (20, 'T12', NULL, 'Active', 20),
+    (21, 'L1', NULL, 'Active', 21), (22, 'L2', NULL, 'Active', 22), (23, 'L3', NULL, 'Active', 23), (24, 'L4', NULL, 'Active', 24),
+    (25, 'L5', NULL, 'Active', 25), (26, 'Sacrum', NULL, 'Active', 26), (27, 'Left Ilium', 'Sacroiliac', 'Active', 27),
+    (28, 'Right Ilium', 'Sacroiliac', 'Active', 28), (29, 'Coccyx', NULL, 'Inactive', 29)
+
+INSERT INTO subluxation_listings (subluxation_listing_id, listing) VALUES
+    (1, 'PR'), (2, 'PL'), (3, 'PRS'), (4, 'PLS'), (5, 'PRI'), (6, 'PLI'), (7, 'AS'), (8, 'PI'), (9, 'EX'), (10, 'IN')
+
+INSERT INTO subluxation_area_listings (subluxation_area_id, subluxation_listing_id, seq_no)
+SELECT a.subluxation_area_id, b.subluxation_listing_id, b.subluxation_listing_id FROM subluxation_areas a, subluxation_listings b
+WHERE (a.subluxation_area_id BETWEEN 2 AND 26 AND b.subluxation_listing_id <= 6) OR (a.subluxation_area_id IN (1, 27, 28) AND b.subluxation_listing_id >= 7)
+
+INSERT INTO phys_exam_subluxation (visit_id, subluxation_area_id, description, row_version) VALUES (1, 6, 'PRS', 1)
+INSERT INTO phys_exam_subluxation (visit_id, subluxation_area_id, description, row_version, prior_subluxation) VALUES (1, 25, 'PL', 1, 'Y')
+INSERT INTO phys_exam_fixation (visit_id, fixation_area_id, description, row_version) VALUES (1, 12, 'PR', 1)
+
+UPDATE soap SET tencerc1 = 'Right', tencerc1_det = 'Grade 2', Tencerspin_5 = 'Y', mftcerlev = 'Both', mftcerlev_det = 'Moderate',
+    swellcerar = 'Mild swelling over the right upper trapezius.'
+WHERE visit_id = 1
+
+UPDATE system_settings SET expand_notes_text = 'Y'
+
 -- SOAPSubjective and PriorVisits: visit 1's Subjective values and two complaints (one with the
 -- builder's text, one without), the body areas the complaints builder offers, case types, and a
 -- second case with an earlier visit and complaint to copy from.
-UPDATE soap SET overall_pain = '6', overall_health = '5', Subjective_Comments = 'Sleeps poorly because of the neck.'
-WHERE visit_id = 1
+UPDATE soap SET overall_pain = '6', overall_health = '5' WHERE visit_id = 1
 
 INSERT INTO image_areas (image_area_id, description) VALUES (1, 'Head')
 INSERT INTO image_areas (image_area_id, description) VALUES (2, 'Neck')
@@ -56,5 +93,5 @@ SELECT 1, case_id, 1, '2025-06-12 14:00:00' FROM cases WHERE case_description = 
 INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_text)
 SELECT 1, case_id, visit_id, 3, 'Sharp pain between the shoulder blades after lifting boxes.' FROM visits WHERE visit_date = '2025-06-12 14:00:00'
 
-UPDATE system_settings SET version2_only = 'N', expand_notes_text = 'Y'
+UPDATE system_settings SET version2_only = 'N'
 GO

@@ -2,39 +2,20 @@ Imports System.Data.SqlClient
 
 Namespace Melralin.Solutions.globals
 
-    ' What the Subjective screen and its Prior Visits dialog use: the program's settings, the report
-    ' lock, and the patient's complaints for a visit.
+    ' What the Subjective screen and its Prior Visits dialog use: the main window, the layout setting,
+    ' and the patient's complaints for a visit.
     Partial Public Module swglobals
 
 #Region " Settings"
         ''' <summary>The window the screens size themselves by; the program's main window when there is one.</summary>
         Public gMdiWindowHandle As Control = New Control()
 
-        ''' <summary>Lets one report part at a time be built.</summary>
-        Public gReportLock As New Object()
-
-        ''' <summary>Subjective always takes the complaints layout, even for a visit without complaints.</summary>
-        Public gVersion2Only As Boolean
-        ''' <summary>Comment boxes grow while they have the focus.</summary>
-        Public gExpandNotesText As Boolean
         ''' <summary>
-        ''' Set when a host program runs these screens and keeps the visit's report parts; with
-        ''' gEnableSOAPAutoGenForQuixote a saved screen then rebuilds its part. The start here leaves both off.
+        ''' Reads gVersion2Only (Subjective always takes the complaints layout) from system_settings ('Y' turns it on).
         ''' </summary>
-        Public gRunningQuixote As Boolean
-        Public gEnableSOAPAutoGenForQuixote As Boolean
-
-        ''' <summary>
-        ''' Reads gVersion2Only and gExpandNotesText from system_settings ('Y' turns one on).
-        ''' </summary>
-        Public Sub LoadSystemSettings()
-            Dim cmd As New SqlCommand("select version2_only, expand_notes_text from system_settings", gDBConnection2)
-            Using dr As SqlDataReader = cmd.ExecuteReader()
-                If dr.Read() Then
-                    gVersion2Only = sNullToEmpty(dr("version2_only")) = "Y"
-                    gExpandNotesText = sNullToEmpty(dr("expand_notes_text")) = "Y"
-                End If
-            End Using
+        Public Sub LoadSubjectiveSettings()
+            Dim cmd As New SqlCommand("select version2_only from system_settings", gDBConnection2)
+            gVersion2Only = sNullToEmpty(cmd.ExecuteScalar()) = "Y"
         End Sub
 #End Region
 
