@@ -18,6 +18,7 @@ Public Module Program
         Application.EnableVisualStyles()
         OpenConnections(ConfigurationManager.ConnectionStrings("chirowrite").ConnectionString)
         LoadObjectiveSettings()
+        LoadSubjectiveSettings()
         SetCurrentVisit(CInt(args(1)), CInt(args(2)), CInt(args(3)))
         Application.Run(CreateScreen(args(0), If(args.Length > 4, CInt(args(4)), 0)))
     End Sub
