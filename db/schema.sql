@@ -451,3 +451,93 @@ CREATE TABLE visit_changes (
     change_date datetime
 )
 GO
+
+-- QualityMeasures: the visit's quality-measure answers, the lists its combo boxes show (by combo
+-- box id), the visit's vitals and smoking history it shows, and the patient's referrals with the
+-- report received back for each.
+CREATE TABLE phys_exam_quality_measures (
+    visit_id int PRIMARY KEY,
+    patient_id int,
+    case_id int,
+    snomed_visit_type_id bigint,
+    blood_pressure_exclusion varchar(50),
+    tobacco_intervention_code varchar(50),
+    tobacco_exception_code varchar(50),
+    snomed_ct_id bigint,
+    smoker_recode varchar(50),
+    bmi_action_code varchar(50),
+    bmi_exception_code varchar(50),
+    fall_assessment_today varchar(50),
+    fall_exception_code varchar(50),
+    bed_bound_start_dt datetime,
+    bed_bound_end_dt datetime,
+    pneumonia_code varchar(50),
+    influenza_code varchar(50),
+    influenza_exclusion_code varchar(50),
+    imaging_study_code varchar(50),
+    documented_medications varchar(50),
+    med_exception_code varchar(50),
+    foot_exam_visual varchar(50),
+    foot_exam_sensory varchar(50),
+    foot_exam_pulse varchar(50),
+    foot_exam_exception_code varchar(50),
+    child_dtap varchar(50),
+    child_ipv varchar(50),
+    child_mmr varchar(50),
+    child_hib varchar(50),
+    child_hepb varchar(50),
+    child_vzv varchar(50),
+    child_pcv varchar(50),
+    child_hepa varchar(50),
+    child_rv varchar(50),
+    child_flu varchar(50),
+    child_mumps varchar(50),
+    child_rubella varchar(50),
+    child_measles varchar(50)
+)
+GO
+
+CREATE TABLE quality_measure_codes (
+    combo_box_id int NOT NULL,
+    code varchar(50) NOT NULL,
+    description varchar(200),
+    seq_no int,
+    PRIMARY KEY (combo_box_id, code)
+)
+GO
+
+CREATE TABLE smoking_status (
+    smoking_status_id int PRIMARY KEY,
+    description varchar(100),
+    snomed_ct_id bigint
+)
+GO
+
+-- Height in inches, weight in pounds.
+CREATE TABLE phys_exam_vitals (
+    visit_id int PRIMARY KEY,
+    patient_id int,
+    case_id int,
+    bp_systolic int,
+    bp_diastolic int,
+    height_inches decimal(5,1),
+    weight_lbs decimal(5,1),
+    smoking_status_id int,
+    packs_per_day decimal(4,1),
+    smoking_year_start int,
+    smoking_year_end int
+)
+GO
+
+CREATE TABLE patient_referrals (
+    referral_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int,
+    visit_id int,
+    referral_date datetime NOT NULL,
+    referred_to varchar(100),
+    reason varchar(200),
+    comm_received_code varchar(50),
+    received_dt datetime
+)
+GO

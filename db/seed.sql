@@ -116,3 +116,66 @@ VALUES (102, 6, 'Radiating pain', 'Pain radiates to the ^^Area^buttock^thigh^cal
 INSERT INTO phys_exam_custom (visit_id, screen_id, button_id, phrase, row_version, category)
 VALUES (1, 101, 1, 'Ms. Doe reports neck pain since the accident on 01/02/2026.', 1, 'History')
 GO
+
+-- QualityMeasures: the lists of its combo boxes (ids 61-75; 64 is not used), smoking statuses,
+-- visit 1's answers, vitals and smoking history, and two referrals made at visit 1 (a report
+-- back from the second only).
+INSERT INTO combo_boxes (combo_box_id, query_text) VALUES
+    (61, 'select code, description from quality_measure_codes where combo_box_id = 61 order by seq_no'),
+    (62, 'select code, description from quality_measure_codes where combo_box_id = 62 order by seq_no'),
+    (63, 'select code, description from quality_measure_codes where combo_box_id = 63 order by seq_no'),
+    (65, 'select code, description from quality_measure_codes where combo_box_id = 65 order by seq_no'),
+    (66, 'select code, description from quality_measure_codes where combo_box_id = 66 order by seq_no'),
+    (67, 'select code, description from quality_measure_codes where combo_box_id = 67 order by seq_no'),
+    (68, 'select code, description from quality_measure_codes where combo_box_id = 68 order by seq_no'),
+    (69, 'select code, description from quality_measure_codes where combo_box_id = 69 order by seq_no'),
+    (70, 'select code, description from quality_measure_codes where combo_box_id = 70 order by seq_no'),
+    (71, 'select code, description from quality_measure_codes where combo_box_id = 71 order by seq_no'),
+    (72, 'select code, description from quality_measure_codes where combo_box_id = 72 order by seq_no'),
+    (73, 'select code, description from quality_measure_codes where combo_box_id = 73 order by seq_no'),
+    (74, 'select code, description from quality_measure_codes where combo_box_id = 74 order by seq_no'),
+    (75, 'select code, description from quality_measure_codes where combo_box_id = 75 order by seq_no')
+
+INSERT INTO quality_measure_codes (combo_box_id, code, description, seq_no) VALUES
+    (61, '185349003', 'Encounter for check up', 1), (61, '390906007', 'Follow-up encounter', 2), (61, '308335008', 'Patient encounter procedure', 3),
+    (62, '4040F', 'Pneumococcal vaccine administered or previously received', 1),
+    (62, '4040F-1P', 'Pneumococcal vaccine not administered for medical reasons', 2),
+    (62, '4040F-8P', 'Pneumococcal vaccine not administered, reason not given', 3),
+    (63, '3288F-1P', 'Medical reason for not assessing fall risk (patient not ambulatory)', 1),
+    (63, '3288F-8P', 'Fall risk not assessed, reason not given', 2),
+    (65, '371530004', 'Clinical consultation report', 1), (65, '371531000', 'Report of clinical encounter', 2), (65, '373942005', 'Discharge summary', 3),
+    (66, 'G8430', 'Patient not eligible for a check of current medications', 1),
+    (66, 'G8428', 'Current medications not documented, reason not given', 2),
+    (67, 'MED', 'Medical reason (foot exam not possible)', 1), (67, 'PAT', 'Patient declined the foot exam', 2),
+    (68, 'G8482', 'Influenza immunization administered or previously received', 1),
+    (68, 'G8483', 'Influenza immunization not administered for documented reasons', 2),
+    (68, 'G8484', 'Influenza immunization not administered, reason not given', 3),
+    (69, 'ALLERGY', 'Allergy to the vaccine', 1), (69, 'DECLINED', 'Patient declined', 2), (69, 'SUPPLY', 'Vaccine not available', 3),
+    (70, '4004F', 'Screened for tobacco use, cessation intervention given to a user', 1), (70, '1036F', 'Current tobacco non-user', 2),
+    (71, '4004F-1P', 'Medical reason for not screening for tobacco use', 1),
+    (71, '4004F-8P', 'Tobacco screening or intervention not done, reason not given', 2),
+    (72, 'G8420', 'BMI within normal parameters, no follow-up plan required', 1),
+    (72, 'G8417', 'BMI above normal parameters, follow-up plan documented', 2),
+    (72, 'G8418', 'BMI below normal parameters, follow-up plan documented', 3),
+    (73, 'G8422', 'BMI not documented, patient not eligible', 1),
+    (73, 'G8938', 'BMI outside normal parameters, no follow-up plan, patient not eligible', 2),
+    (73, 'G8421', 'BMI not documented, reason not given', 3),
+    (74, 'XRAY', 'X-ray of the lumbar spine', 1), (74, 'MRI', 'MRI of the lumbar spine', 2), (74, 'CT', 'CT scan of the lumbar spine', 3),
+    (75, 'MED', 'Medical reason for not measuring blood pressure', 1), (75, 'PAT', 'Patient declined a blood pressure reading', 2)
+
+INSERT INTO smoking_status (smoking_status_id, description, snomed_ct_id) VALUES
+    (1, 'Current every day smoker', 449868002), (2, 'Current some day smoker', 428041000124106), (3, 'Former smoker', 8517006),
+    (4, 'Never smoker', 266919005), (5, 'Smoker, status unknown', 77176002), (9, 'Unknown if ever smoked', 266927001)
+
+INSERT INTO phys_exam_quality_measures (visit_id, patient_id, case_id, tobacco_intervention_code, snomed_ct_id, smoker_recode, bmi_action_code,
+    fall_assessment_today, bed_bound_start_dt, influenza_code, documented_medications, foot_exam_visual)
+VALUES (1, 1, 1, '1036F', 8517006, '3', 'G8417', 'Y', '2026-01-03', 'G8482', '428191000124101', '401191002')
+
+INSERT INTO phys_exam_vitals (visit_id, patient_id, case_id, bp_systolic, bp_diastolic, height_inches, weight_lbs, smoking_status_id, packs_per_day, smoking_year_start, smoking_year_end)
+VALUES (1, 1, 1, 128, 82, 64, 170, 3, 1, 1998, 2015)
+
+INSERT INTO patient_referrals (patient_id, case_id, visit_id, referral_date, referred_to, reason)
+VALUES (1, 1, 1, '2026-01-05', 'Dr. Alan Park, Orthopedics', 'Persistent low back pain')
+INSERT INTO patient_referrals (patient_id, case_id, visit_id, referral_date, referred_to, reason, comm_received_code, received_dt)
+VALUES (1, 1, 1, '2026-01-05', 'Valley Imaging Center', 'MRI of the lumbar spine', '371530004', '2026-01-12')
+GO

@@ -82,6 +82,7 @@ Namespace Melralin.Solutions.swWindowControls
                 Me.Value = CDate(oValue)
                 If Me.ShowCheckBox Then Me.Checked = True
             End If
+            ShowCheckedFormat()
         End Sub
 
         Public Function GetDatabaseValue() As Object Implements IDataControl.GetDatabaseValue

@@ -26,6 +26,12 @@ Namespace Melralin.Solutions.swfrmBase
 
         Private ErrorMessages As New List(Of String)
 
+        ' A designer's AutoScaleBaseSize is that of the font it laid the screen out in; the screen keeps
+        ' that layout rather than being shrunk to this machine's default font.
+        Public Sub New()
+            Me.AutoScaleMode = AutoScaleMode.None
+        End Sub
+
 #Region " Overridables"
         Public Overridable Function LoadComplete(ByVal bnew As Boolean) As Boolean
             Return True
