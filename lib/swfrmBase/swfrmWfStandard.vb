@@ -19,11 +19,15 @@ Namespace Melralin.Solutions.swfrmWfStandard
         End Sub
 
         ''' <summary>
-        ''' The screen's own layout fills the client area its designer gave it; the standard panel
-        ''' goes beside it.
+        ''' The screen's own layout fills the client area its designer gave it (or reaches past it);
+        ''' the standard panel goes beside it.
         ''' </summary>
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-            Me.ClientSize = New Size(Me.ClientSize.Width + pnlStandard.Width, Me.ClientSize.Height)
+            Dim nWidth As Integer = Me.ClientSize.Width - pnlStandard.Width
+            For Each oControl As Control In Me.Controls
+                If oControl IsNot pnlStandard AndAlso oControl.Dock = DockStyle.None Then nWidth = Math.Max(nWidth, oControl.Right)
+            Next
+            Me.ClientSize = New Size(Math.Max(Me.ClientSize.Width, nWidth) + pnlStandard.Width, Me.ClientSize.Height)
             MyBase.OnLoad(e)
         End Sub
 
