@@ -7,14 +7,8 @@ Namespace Melralin.Solutions.inkcontrols
     ''' point when ZAllowDecimals.
     ''' </summary>
     Public Class swInkEditNumbers
-        Inherits TextBox
-        Implements IDataControl
+        Inherits swTextBox
 
-        Public Property ZColumnName As String Implements IDataControl.ZColumnName
-        Public Property ZTableName As String Implements IDataControl.ZTableName
-        Public Property ZIsKey As Boolean Implements IDataControl.ZIsKey
-        Public Property ZControlId As Integer
-        Public Property ZDataType As String
         Public Property ZAllowDecimals As Boolean
 
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
@@ -22,15 +16,6 @@ Namespace Melralin.Solutions.inkcontrols
             If Not (Char.IsDigit(e.KeyChar) OrElse Char.IsControl(e.KeyChar) OrElse bDecimal) Then e.Handled = True
             MyBase.OnKeyPress(e)
         End Sub
-
-        Public Sub SetDatabaseValue(ByVal oValue As Object) Implements IDataControl.SetDatabaseValue
-            Me.Text = If(IsDBNull(oValue) OrElse oValue Is Nothing, "", oValue.ToString())
-        End Sub
-
-        Public Function GetDatabaseValue() As Object Implements IDataControl.GetDatabaseValue
-            If Me.Text = "" Then Return DBNull.Value
-            Return Me.Text
-        End Function
     End Class
 
 End Namespace
