@@ -65,6 +65,23 @@ CREATE TABLE soap (
     visit_id int PRIMARY KEY,
     patient_id int,
     case_id int,
+    -- SOAPAssessment
+    assessment_status varchar(50),
+    assessment_change varchar(50),
+    assmnt_cervical varchar(50),
+    assmnt_thoracic varchar(50),
+    assmnt_lumbar varchar(50),
+    assmnt_sacrum varchar(50),
+    assmnt_pelvis varchar(50),
+    assmnt_shoulder varchar(50),
+    assmnt_elbow varchar(50),
+    assmnt_wrist varchar(50),
+    assmnt_knee varchar(50),
+    assmnt_foot varchar(50),
+    ExacerbationText varchar(2000),
+    NewConditionText varchar(2000),
+    OtherText varchar(2000),
+    BecomingMoreActive varchar(50),
     hot varchar(50),
     Cold varchar(50),
     accupuncture varchar(50),
@@ -146,5 +163,21 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_oral varchar(50),
     risk_aura varchar(50),
     risk_under45 varchar(50)
+)
+GO
+
+-- SOAPAssessment (also read and written by SOAPSubjective): the complaints of a visit, with today's
+-- ratings of each. full_text is the complaint as entered; image_area_id is the body area it was entered on.
+CREATE TABLE patient_complaints (
+    complaint_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int NOT NULL,
+    visit_id int NOT NULL,
+    image_area_id int,
+    complaint_area varchar(100),
+    full_text varchar(4000),
+    feeling_today varchar(50),
+    pain_level varchar(50),
+    assessment_today varchar(50)
 )
 GO

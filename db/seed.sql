@@ -24,3 +24,10 @@ VALUES (1, 1, 1, 'MRI of the lumbar spine: mild disc bulge at L4-L5, no nerve ro
 INSERT INTO phys_exam_red_yellow_flags (visit_id, patient_id, case_id, red_trauma, yellow_moods)
 VALUES (1, 1, 1, 'Y', 'Y')
 GO
+
+-- SOAPAssessment: two complaints for visit 1; visit 2 has none.
+INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_area, full_text, feeling_today, pain_level, assessment_today)
+VALUES (1, 1, 1, 1, 'Neck', 'Sharp pain on turning the head to the left.', 'Better', '4', 'Better')
+INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_area, full_text, feeling_today, pain_level, assessment_today)
+VALUES (1, 1, 1, 5, 'Low Back', 'Dull ache after sitting', 'Worse', '6', 'Worse')
+GO
