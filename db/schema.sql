@@ -41,6 +41,13 @@ CREATE TABLE providers (
 )
 GO
 
+-- The lists of the swComboBox controls: for each ZComboBoxId, the query giving value and text.
+CREATE TABLE combo_boxes (
+    combo_box_id int NOT NULL PRIMARY KEY,
+    query_text varchar(2000) NOT NULL
+)
+GO
+
 CREATE TABLE system_settings (
     setting_id int PRIMARY KEY
 )
@@ -78,10 +85,6 @@ CREATE TABLE soap (
     assmnt_wrist varchar(50),
     assmnt_knee varchar(50),
     assmnt_foot varchar(50),
-    ExacerbationText varchar(2000),
-    NewConditionText varchar(2000),
-    OtherText varchar(2000),
-    BecomingMoreActive varchar(50),
     hot varchar(50),
     Cold varchar(50),
     accupuncture varchar(50),
@@ -106,7 +109,72 @@ CREATE TABLE soap (
     Wobble varchar(50),
     interferential varchar(50),
     ObjectivePlan varchar(50),
-    Plan_Comments varchar(2000)
+    Plan_Comments varchar(2000),
+    -- SOAP and SOAPObjectiveOld
+    Manipulation varchar(50),
+    Tens varchar(50),
+    Headache varchar(50),
+    Jaw varchar(50),
+    Neck varchar(50),
+    Shoulder varchar(50),
+    Arm varchar(50),
+    Elbow varchar(50),
+    Wrist varchar(50),
+    Chest varchar(50),
+    Midback varchar(50),
+    LowBack varchar(50),
+    Hips varchar(50),
+    Buttocks varchar(50),
+    Leg varchar(50),
+    Knee varchar(50),
+    Ankle varchar(50),
+    Subjective_Comments varchar(2000),
+    TendernessPVM varchar(50),
+    TendernessPVMLeft varchar(50),
+    TendernessPVMRight varchar(50),
+    TendernessCervical varchar(50),
+    TendernessThoracic varchar(50),
+    TendernessLumbar varchar(50),
+    TendernessOther varchar(50),
+    TendernessOtherText varchar(100),
+    IMTPVM varchar(50),
+    IMTLeft varchar(50),
+    IMTRight varchar(50),
+    IMTCenter varchar(50),
+    IMTCervical varchar(50),
+    IMTThoracic varchar(50),
+    IMTLumbar varchar(50),
+    IMTOther varchar(50),
+    IMTOtherText varchar(100),
+    MFTPSuboccipitalis varchar(50),
+    MFTPSuboccipitalisLeft varchar(50),
+    MFTPSuboccipitalisRight varchar(50),
+    MFTPSuboccipitalisCenter varchar(50),
+    MFTPCervical varchar(50),
+    MFTPThoracic varchar(50),
+    MFTPOther varchar(50),
+    MFTPOtherText varchar(100),
+    SpasmPVM varchar(50),
+    SpasmPVMLeft varchar(50),
+    SpasmPVMRight varchar(50),
+    SpasmPVMCenter varchar(50),
+    SpasmCervical varchar(50),
+    SpasmThoracic varchar(50),
+    SpasmLumbar varchar(50),
+    SpasmOther varchar(50),
+    SpasmOtherText varchar(100),
+    SwellingIncreased varchar(50),
+    SwellingDecreased varchar(50),
+    SwellingSame varchar(50),
+    SwellingArea varchar(100),
+    NoChange varchar(50),
+    Exacerbation varchar(50),
+    ExacerbationText varchar(2000),
+    NewCondition varchar(50),
+    NewConditionText varchar(2000),
+    BecomingMoreActive varchar(50),
+    Other varchar(50),
+    OtherText varchar(2000)
 )
 GO
 

@@ -13,6 +13,8 @@ INSERT INTO visits (patient_id, case_id, visit_type_id, visit_date) VALUES (1, 1
 INSERT INTO providers (provider_id, first_name, last_name) VALUES (1, 'John', 'Smith')
 INSERT INTO providers (provider_id, first_name, last_name) VALUES (2, 'Mary', 'Jones')
 
+INSERT INTO combo_boxes (combo_box_id, query_text) VALUES (5, 'select provider_id, last_name + '', '' + first_name from providers order by last_name, first_name')
+
 INSERT INTO system_settings (setting_id) VALUES (1)
 
 INSERT INTO soap (visit_id, patient_id, case_id, hot, Massage, Ultrasound, Plan_Comments)
@@ -30,4 +32,10 @@ INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, co
 VALUES (1, 1, 1, 1, 'Neck', 'Sharp pain on turning the head to the left.', 'Better', '4', 'Better')
 INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_area, full_text, feeling_today, pain_level, assessment_today)
 VALUES (1, 1, 1, 5, 'Low Back', 'Dull ache after sitting', 'Worse', '6', 'Worse')
+
+-- SOAP and SOAPObjectiveOld: the visit's Subjective, Objective and Assessment values
+UPDATE soap SET Neck = 'Better', LowBack = 'Worse', Headache = 'Same', Subjective_Comments = 'Less neck stiffness since the last visit.',
+    TendernessPVM = 'Y', TendernessPVMLeft = 'Y', TendernessLumbar = 'Y', IMTCervical = 'Y', MFTPSuboccipitalis = 'Y',
+    SpasmLumbar = 'Y', SwellingDecreased = 'Y', SwellingArea = 'Right knee', Exacerbation = 'Y', ExacerbationText = 'Lifting boxes at work.'
+WHERE visit_id = 1
 GO

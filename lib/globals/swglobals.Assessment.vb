@@ -3,23 +3,9 @@ Imports System.Data.SqlClient
 Namespace Melralin.Solutions.globals
 
     ''' <summary>
-    ''' What the Assessment screen asks of the globals: the program's options and the current
-    ''' visit's complaints.
+    ''' What the Assessment screen asks of the globals: the current visit's complaints.
     ''' </summary>
     Partial Public Module swglobals
-
-#Region " Options"
-        ''' <summary>Every visit uses the complaint layouts, whether or not it has complaints.</summary>
-        Public gVersion2Only As Boolean
-        ''' <summary>The program runs inside the Quixote workflow.</summary>
-        Public gRunningQuixote As Boolean
-        ''' <summary>Under Quixote, each saved SOAP screen writes its part of the SOAP report.</summary>
-        Public gEnableSOAPAutoGenForQuixote As Boolean
-        ''' <summary>Notes boxes grow while they have the focus.</summary>
-        Public gExpandNotesText As Boolean
-        ''' <summary>Taken while a report part is written, one at a time.</summary>
-        Public gReportLock As New Object
-#End Region
 
 #Region " Complaints"
         ''' <summary>
