@@ -363,6 +363,71 @@ ALTER TABLE system_settings ADD expand_notes_text char(1), sublux_show_selected_
     start_sublux_on_soap char(1), enable_prior_subluxation char(1), enable_prior_fixation char(1), one_click_combo_dropped char(1)
 GO
 
+-- SOAPSubjective and PriorVisits: the Subjective and New Condition tabs' columns on soap (beside the
+-- body areas SOAP uses), pain levels of the areas that are worse, the patient's complaints per visit
+-- (written by the complaints builder, rated on the Subjective screen), the case types PriorVisits lists
+-- cases by, and the setting that forces the complaints layout.
+ALTER TABLE soap ADD Foot varchar(50), overall_pain varchar(10), overall_health varchar(10),
+    onset datetime, nc_last datetime, palliative varchar(500), provocative varchar(500),
+    quality_sharp varchar(50), quality_dull varchar(50), quality_stabbing varchar(50),
+    quality_other varchar(50), quality_other_loc varchar(500), sight varchar(500), radiating varchar(50),
+    radiating_where varchar(50), severity varchar(50), timing varchar(50), timing_other varchar(500),
+    notablesymp varchar(500)
+GO
+
+CREATE TABLE phys_exam_additional_details (
+    visit_id int NOT NULL,
+    table_name varchar(100) NOT NULL,
+    column_name varchar(100) NOT NULL,
+    label_shown varchar(100),
+    pain_level varchar(10),
+    PRIMARY KEY (visit_id, table_name, column_name)
+)
+GO
+
+CREATE TABLE image_areas (
+    image_area_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE patient_complaints (
+    complaint_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int,
+    visit_id int NOT NULL,
+    image_area_id int,
+    complaint_text varchar(4000),
+    feeling_today varchar(10),
+    pain_level varchar(10),
+    assessment_today varchar(50)
+)
+GO
+
+ALTER TABLE cases ADD case_type_id int, ext_case_type_id int, case_description varchar(100)
+GO
+
+CREATE TABLE case_type (
+    case_type_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE external_case_type (
+    ext_case_type_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE external_case_type_map (
+    external_case_type_id int NOT NULL,
+    case_type_id int NOT NULL
+)
+GO
+
+ALTER TABLE system_settings ADD version2_only char(1)
+GO
+
 -- CustomSOAP: the phrase buttons set up for each custom screen, the phrases chosen for a visit,
 -- and the visit-change log written when they change.
 CREATE TABLE custom_screens (
@@ -397,21 +462,5 @@ CREATE TABLE visit_changes (
     new_value varchar(5000),
     old_value varchar(5000),
     change_date datetime
-)
-GO
-
--- SOAPAssessment (also read and written by SOAPSubjective): the complaints of a visit, with today's
--- ratings of each. full_text is the complaint as entered; image_area_id is the body area it was entered on.
-CREATE TABLE patient_complaints (
-    complaint_id int IDENTITY(1,1) PRIMARY KEY,
-    patient_id int NOT NULL,
-    case_id int NOT NULL,
-    visit_id int NOT NULL,
-    image_area_id int,
-    complaint_area varchar(100),
-    full_text varchar(4000),
-    feeling_today varchar(50),
-    pain_level varchar(50),
-    assessment_today varchar(50)
 )
 GO
