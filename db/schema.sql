@@ -72,6 +72,19 @@ CREATE TABLE soap (
     visit_id int PRIMARY KEY,
     patient_id int,
     case_id int,
+    -- SOAPAssessment
+    assessment_status varchar(50),
+    assessment_change varchar(50),
+    assmnt_cervical varchar(50),
+    assmnt_thoracic varchar(50),
+    assmnt_lumbar varchar(50),
+    assmnt_sacrum varchar(50),
+    assmnt_pelvis varchar(50),
+    assmnt_shoulder varchar(50),
+    assmnt_elbow varchar(50),
+    assmnt_wrist varchar(50),
+    assmnt_knee varchar(50),
+    assmnt_foot varchar(50),
     hot varchar(50),
     Cold varchar(50),
     accupuncture varchar(50),
@@ -156,12 +169,12 @@ CREATE TABLE soap (
     SwellingArea varchar(100),
     NoChange varchar(50),
     Exacerbation varchar(50),
-    ExacerbationText varchar(255),
+    ExacerbationText varchar(2000),
     NewCondition varchar(50),
-    NewConditionText varchar(255),
+    NewConditionText varchar(2000),
     BecomingMoreActive varchar(50),
     Other varchar(50),
-    OtherText varchar(255)
+    OtherText varchar(2000)
 )
 GO
 

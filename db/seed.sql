@@ -116,3 +116,8 @@ VALUES (102, 6, 'Radiating pain', 'Pain radiates to the ^^Area^buttock^thigh^cal
 INSERT INTO phys_exam_custom (visit_id, screen_id, button_id, phrase, row_version, category)
 VALUES (1, 101, 1, 'Ms. Doe reports neck pain since the accident on 01/02/2026.', 1, 'History')
 GO
+
+-- SOAPAssessment: today's assessment of visit 1's two complaints; visit 2 has no complaints.
+UPDATE patient_complaints SET assessment_today = 'Better' WHERE visit_id = 1 AND image_area_id = 2
+UPDATE patient_complaints SET assessment_today = 'Worse' WHERE visit_id = 1 AND image_area_id = 4
+GO
