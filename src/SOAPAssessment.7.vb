@@ -50,7 +50,7 @@ Partial Public Class SOAPAssessment
 		SyncLock gReportLock
 			' The visit and patient ids are read from the globals when this thread runs, not
 			' when the save ran.
-			Report.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 3, -1)
+			Report.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, SOAPreportID.Assessment, SOAPreportID.Therapies, -1)
 		End SyncLock
 	End Sub
 

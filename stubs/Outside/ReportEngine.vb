@@ -4,6 +4,17 @@ Imports System.Diagnostics
 
 Namespace Melralin.Solutions.ReportEngine
 
+    ''' <summary>
+    ''' The parts of the SOAP note report.
+    ''' </summary>
+    Public Enum SOAPreportID
+        Subjective = 1
+        Objective = 2
+        Assessment = 3
+        Plan = 4
+        Therapies = 5
+    End Enum
+
     Public Class generateReport
 
         Public Sub SaveReportPart(ByVal nVisitId As Integer, ByVal nPatientId As Integer, ByVal nReportType As Integer, ByVal nReportPart As Integer, ByVal nChildId As Integer)
