@@ -169,7 +169,11 @@ CREATE TABLE visits_large_text (
     visit_id int PRIMARY KEY,
     patient_id int,
     case_id int,
-    mri_results text
+    mri_results text,
+    function_limits_comments varchar(3000),
+    function_prior_comments varchar(3000),
+    duties_duress_comments varchar(3000),
+    loss_enjoyment_comments varchar(3000)
 )
 GO
 
@@ -218,5 +222,97 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_oral varchar(50),
     risk_aura varchar(50),
     risk_under45 varchar(50)
+)
+GO
+
+-- FunctionLimits and FunctionPrior: the tree of functional levels, sub-levels and items, and the
+-- items ticked for a visit
+CREATE TABLE functional_levels (
+    functional_level_id int IDENTITY(1,1) PRIMARY KEY,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE functional_sub_levels (
+    functional_sub_level_id int IDENTITY(1,1) PRIMARY KEY,
+    functional_level_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE functional_items (
+    functional_item_id int IDENTITY(1,1) PRIMARY KEY,
+    functional_level_id int NOT NULL,
+    functional_sub_level_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE phys_exam_function_limits (
+    visit_id int NOT NULL,
+    functional_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    PRIMARY KEY (visit_id, functional_item_id)
+)
+GO
+
+CREATE TABLE phys_exam_function_prior (
+    visit_id int NOT NULL,
+    functional_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    PRIMARY KEY (visit_id, functional_item_id)
+)
+GO
+
+-- DutiesDuress and LossEnjoyment: levels of type 1 (duties under duress) and 2 (loss of
+-- enjoyment); a level's id is its duress_loss_item_id, which its items name as
+-- duress_loss_level_id. Item texts hold %1..%3 for the values the user fills in per visit.
+CREATE TABLE duress_loss_levels (
+    duress_loss_item_id int IDENTITY(1,1) PRIMARY KEY,
+    duress_loss_type_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE duress_loss_items (
+    duress_loss_item_id int IDENTITY(1,1) PRIMARY KEY,
+    duress_loss_level_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE phys_exam_duties_duress (
+    visit_id int NOT NULL,
+    duress_loss_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    variable1 varchar(100),
+    variable2 varchar(100),
+    variable3 varchar(100),
+    PRIMARY KEY (visit_id, duress_loss_item_id)
+)
+GO
+
+CREATE TABLE phys_exam_loss_enjoyment (
+    visit_id int NOT NULL,
+    duress_loss_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    variable1 varchar(100),
+    variable2 varchar(100),
+    variable3 varchar(100),
+    PRIMARY KEY (visit_id, duress_loss_item_id)
 )
 GO

@@ -1,6 +1,6 @@
 Imports C1.Win.C1FlexGrid
-Imports Melralin.Solutions.globals.swglobals
-Imports Melralin.Solutions.swDBHelper.dbHelper
+Imports Melralin.Solutions.globals
+Imports Melralin.Solutions.swDBHelper
 Imports Melralin.Solutions.swWindowControls.swTextBox
 Imports Melralin.Solutions.swWindowControls.swComboBox
 
