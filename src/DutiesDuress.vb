@@ -562,7 +562,7 @@ Partial Public Class DutiesDuress
         ' a change and get audited.
         If Prev_Audit = Plan_Audit Then Exit Sub
         For Each Audit As StructAudits In aPlanAudit
-            AuditInsert(ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, Audit.OriginalValue, Audit.CurrentValue, "phys_exam_function_limits", Audit.Column, "M")
+            AuditInsert(ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, Audit.OriginalValue, Audit.CurrentValue, "phys_exam_duties_duress", Audit.Column, "M")
         Next
     End Sub
 

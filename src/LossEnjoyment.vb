@@ -579,7 +579,7 @@ Public Class LossEnjoyment
         For Each l In aPlanAudit
             ' Every recorded add and remove is written, including one that was later undone in the
             ' same session.
-            AuditInsert(ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, l.OriginalValue, l.CurrentValue, "phys_exam_function_limits", l.Column, "M")
+            AuditInsert(ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, l.OriginalValue, l.CurrentValue, "phys_exam_loss_enjoyment", l.Column, "M")
         Next l
     End Sub
     Private Sub fgSelectedItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fgSelectedItems.Click

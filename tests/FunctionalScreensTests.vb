@@ -113,6 +113,7 @@ Public Class FunctionalScreensTests
         f.Close()
         Assert.Equal("1|10||;2|25|lower back|", Saved("select duress_loss_item_id, variable1, variable2, variable3 from phys_exam_duties_duress where visit_id = 1 order by 1"))
         Assert.Equal("Still works full shifts.", Scalar("select duties_duress_comments from visits_large_text where visit_id = 1"))
+        Assert.Equal("2 - Lifts %1 pounds at work with pain in the %2", Scalar("select new_value from audit_trail where table_name = 'phys_exam_duties_duress'"))
         f = OpenScreen("DutiesDuress")
         Assert.Equal({"Works 10 hours a day despite pain", "Lifts 25 pounds at work with pain in the lower back"}, Listed(f))
         f.Close()
