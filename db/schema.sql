@@ -349,3 +349,78 @@ GO
 ALTER TABLE system_settings ADD expand_notes_text char(1), sublux_show_selected_first char(1), use_joint_dysfunction char(1),
     start_sublux_on_soap char(1), enable_prior_subluxation char(1), enable_prior_fixation char(1), one_click_combo_dropped char(1)
 GO
+
+-- WorkRestrictions / PatientWorkRestrictionEdit: a patient's work restrictions per case, the
+-- diagnoses each one prints, and the visit's diagnoses they are picked from
+CREATE TABLE patient_work_restriction (
+    restriction_id int PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int NOT NULL,
+    provider_id int,
+    treatment_dt datetime,
+    report_dt datetime,
+    action_office_visit varchar(1),
+    action_manipulation varchar(1),
+    action_physical_therapy varchar(1),
+    action_xray varchar(1),
+    action_exam varchar(1),
+    action_other varchar(255),
+    comment varchar(500),
+    restriction_level varchar(1),
+    lifting varchar(50),
+    standing varchar(50),
+    sitting varchar(50),
+    driving varchar(50),
+    restriction_1_dt datetime,
+    restriction_2_dt datetime,
+    restriction_3_dt datetime,
+    restriction_end_dt datetime,
+    motion_carrying varchar(1),
+    motion_kneeling varchar(1),
+    motion_pulling varchar(1),
+    motion_pushing varchar(1),
+    motion_stooping varchar(1),
+    motion_twisting varchar(1),
+    motion_overhead_reaching varchar(1),
+    motion_climbing varchar(1),
+    motion_squatting varchar(1),
+    motion_bending varchar(1),
+    hand_left varchar(1),
+    hand_right varchar(1),
+    hand_rotation varchar(1),
+    hand_push varchar(1),
+    hand_manipulation varchar(1),
+    hand_keyboard varchar(1),
+    hand_grasp varchar(1),
+    restriction_other varchar(500)
+)
+GO
+
+CREATE TABLE patient_work_restriction_diagnosis (
+    patient_work_restriction_diagnosis_id int PRIMARY KEY,
+    restriction_id int NOT NULL,
+    diagnostic_id int NOT NULL,
+    include_in_report varchar(1)
+)
+GO
+
+CREATE TABLE diagnostic_codes (
+    diagnostic_id int PRIMARY KEY,
+    code varchar(20),
+    description varchar(255),
+    category varchar(50),
+    snomed_ct_id varchar(20)
+)
+GO
+
+CREATE TABLE phys_exam_diagnosis (
+    phys_exam_diagnosis_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    diagnostic_id int NOT NULL,
+    sequence_no int,
+    snomed_ct_id varchar(20),
+    onset_dt datetime,
+    changed_dt datetime,
+    prior_snomed_ct_id varchar(20)
+)
+GO

@@ -63,3 +63,24 @@ WHERE visit_id = 1
 
 UPDATE system_settings SET expand_notes_text = 'Y'
 GO
+
+-- WorkRestrictions / PatientWorkRestrictionEdit: some diagnostic codes, visit 1's diagnoses, and one
+-- restriction for patient 1, case 1 printing the first of them
+INSERT INTO diagnostic_codes (diagnostic_id, code, description, category, snomed_ct_id) VALUES
+    (1, 'M54.2', 'Cervicalgia', 'Cervical', '81680005'), (2, 'M54.50', 'Low back pain, unspecified', 'Lumbar', '279039007'),
+    (3, 'S13.4XXA', 'Sprain of ligaments of cervical spine, initial encounter', 'Cervical', NULL),
+    (4, 'M99.01', 'Segmental and somatic dysfunction of cervical region', 'Cervical', NULL),
+    (5, 'M99.03', 'Segmental and somatic dysfunction of lumbar region', 'Lumbar', NULL)
+
+INSERT INTO phys_exam_diagnosis (visit_id, diagnostic_id, sequence_no, snomed_ct_id, onset_dt) VALUES
+    (1, 3, 1, NULL, '2026-01-02'), (1, 1, 2, '81680005', '2026-01-02'), (1, 4, 3, NULL, NULL)
+
+INSERT INTO patient_work_restriction (restriction_id, patient_id, case_id, provider_id, treatment_dt, report_dt, action_office_visit,
+    action_manipulation, restriction_level, lifting, standing, sitting, driving, restriction_end_dt, motion_kneeling, motion_bending,
+    hand_keyboard, restriction_other, comment)
+VALUES (1, 1, 1, 2, '2026-01-05', '2026-01-05', 'Y', 'Y', '3', '11-20 lbs.', '3-4 hours', '5-6 hours', '1-2 Hours', '2026-02-05', 'Y', 'Y',
+    'Y', 'No work above shoulder height.', 'Reassess at the next visit.')
+
+INSERT INTO patient_work_restriction_diagnosis (patient_work_restriction_diagnosis_id, restriction_id, diagnostic_id, include_in_report) VALUES
+    (1, 1, 3, 'Y'), (2, 1, 1, '')
+GO

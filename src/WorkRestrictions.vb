@@ -1,7 +1,7 @@
 Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
-Imports SchedulerShared
-Imports SchedulerGlobals.globals
+Imports Melralin.SchedulerShared
+Imports Melralin.SchedulerGlobals.globals
 
 Public Class WorkRestrictions
     Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard

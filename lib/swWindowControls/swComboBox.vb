@@ -11,6 +11,7 @@ Namespace Melralin.Solutions.swWindowControls
         Implements IDataControl
 
         Private oItems As DataTable
+        Private bLoading As Boolean
 
         Public Property ZColumnName As String Implements IDataControl.ZColumnName
         Public Property ZTableName As String Implements IDataControl.ZTableName
@@ -51,13 +52,23 @@ Namespace Melralin.Solutions.swWindowControls
             oItems.Rows.Add(oValue, sText)
         End Sub
 
+        ''' <summary>
+        ''' Loads the list with nothing selected. Binding the list selects its first row for a moment;
+        ''' that is no choice, so it raises no SelectedIndexChanged.
+        ''' </summary>
         Private Sub SetItems(ByVal oTable As DataTable)
+            bLoading = True
             oItems = oTable
             Me.DataSource = Nothing
             Me.DisplayMember = "text"
             Me.ValueMember = "value"
             Me.DataSource = oItems
             Me.SelectedIndex = -1
+            bLoading = False
+        End Sub
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            If Not bLoading Then MyBase.OnSelectedIndexChanged(e)
         End Sub
 
         Public Sub SetDatabaseValue(ByVal oValue As Object) Implements IDataControl.SetDatabaseValue

@@ -64,9 +64,14 @@ Namespace Melralin.Solutions.swfrmBase
             ErrorMessages.Add(sMessage)
         End Sub
 
+        ''' <summary>
+        ''' The screen's row is read and shown before its own Load handlers run (they may read and change
+        ''' it); LoadComplete follows them.
+        ''' </summary>
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            ReadScreen()
             MyBase.OnLoad(e)
-            LoadScreen()
+            CompleteLoad()
         End Sub
 
         Private ReadOnly Property HasTable As Boolean
@@ -76,9 +81,9 @@ Namespace Melralin.Solutions.swfrmBase
         End Property
 
         ''' <summary>
-        ''' Reads the screen's row and shows it, then calls LoadComplete.
+        ''' Reads the screen's row and shows it.
         ''' </summary>
-        Public Sub LoadScreen()
+        Private Sub ReadScreen()
             bNew = True
             If HasTable Then
                 Dim oTable As DataTable = myDataset.Tables(ZTableName)
@@ -96,6 +101,9 @@ Namespace Melralin.Solutions.swfrmBase
                 End If
                 ShowRow(oTable.Rows(0))
             End If
+        End Sub
+
+        Private Sub CompleteLoad()
             If ColorCheckedControls Then ColorControls(Me)
             LoadComplete(bNew)
         End Sub

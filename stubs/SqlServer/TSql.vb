@@ -84,9 +84,12 @@ Friend Module TSql
                 r.Add(New Tok("p", sql.Substring(i, j - i).ToLowerInvariant()))
                 i = j
             ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso Char.IsDigit(nx)) Then
-                Dim j = i
-                While j < n AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "."c OrElse
-                        ((sql(j) = "+"c OrElse sql(j) = "-"c) AndAlso (sql(j - 1) = "e"c OrElse sql(j - 1) = "E"c) AndAlso Not sql.Substring(i, 2).Equals("0x", StringComparison.OrdinalIgnoreCase)))
+                ' As SQL Server reads numbers: a word straight after one (1AND) is a token of its own.
+                Dim hex = i + 1 < n AndAlso sql.Substring(i, 2).Equals("0x", StringComparison.OrdinalIgnoreCase)
+                Dim j = If(hex, i + 2, i)
+                While j < n AndAlso (Char.IsDigit(sql(j)) OrElse If(hex, Uri.IsHexDigit(sql(j)), sql(j) = "."c OrElse
+                        ((sql(j) = "e"c OrElse sql(j) = "E"c) AndAlso j + 1 < n AndAlso (Char.IsDigit(sql(j + 1)) OrElse sql(j + 1) = "+"c OrElse sql(j + 1) = "-"c)) OrElse
+                        ((sql(j) = "+"c OrElse sql(j) = "-"c) AndAlso (sql(j - 1) = "e"c OrElse sql(j - 1) = "E"c))))
                     j += 1
                 End While
                 r.Add(New Tok("n", sql.Substring(i, j - i)))
