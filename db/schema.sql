@@ -72,6 +72,19 @@ CREATE TABLE soap (
     visit_id int PRIMARY KEY,
     patient_id int,
     case_id int,
+    -- SOAPAssessment
+    assessment_status varchar(50),
+    assessment_change varchar(50),
+    assmnt_cervical varchar(50),
+    assmnt_thoracic varchar(50),
+    assmnt_lumbar varchar(50),
+    assmnt_sacrum varchar(50),
+    assmnt_pelvis varchar(50),
+    assmnt_shoulder varchar(50),
+    assmnt_elbow varchar(50),
+    assmnt_wrist varchar(50),
+    assmnt_knee varchar(50),
+    assmnt_foot varchar(50),
     hot varchar(50),
     Cold varchar(50),
     accupuncture varchar(50),
@@ -156,12 +169,12 @@ CREATE TABLE soap (
     SwellingArea varchar(100),
     NoChange varchar(50),
     Exacerbation varchar(50),
-    ExacerbationText varchar(255),
+    ExacerbationText varchar(2000),
     NewCondition varchar(50),
-    NewConditionText varchar(255),
+    NewConditionText varchar(2000),
     BecomingMoreActive varchar(50),
     Other varchar(50),
-    OtherText varchar(255)
+    OtherText varchar(2000)
 )
 GO
 
@@ -422,5 +435,107 @@ CREATE TABLE phys_exam_diagnosis (
     onset_dt datetime,
     changed_dt datetime,
     prior_snomed_ct_id varchar(20)
+)
+GO
+
+-- SOAPSubjective and PriorVisits: the Subjective and New Condition tabs' columns on soap (beside the
+-- body areas SOAP uses), pain levels of the areas that are worse, the patient's complaints per visit
+-- (written by the complaints builder, rated on the Subjective screen), the case types PriorVisits lists
+-- cases by, and the setting that forces the complaints layout.
+ALTER TABLE soap ADD Foot varchar(50), overall_pain varchar(10), overall_health varchar(10),
+    onset datetime, nc_last datetime, palliative varchar(500), provocative varchar(500),
+    quality_sharp varchar(50), quality_dull varchar(50), quality_stabbing varchar(50),
+    quality_other varchar(50), quality_other_loc varchar(500), sight varchar(500), radiating varchar(50),
+    radiating_where varchar(50), severity varchar(50), timing varchar(50), timing_other varchar(500),
+    notablesymp varchar(500)
+GO
+
+CREATE TABLE phys_exam_additional_details (
+    visit_id int NOT NULL,
+    table_name varchar(100) NOT NULL,
+    column_name varchar(100) NOT NULL,
+    label_shown varchar(100),
+    pain_level varchar(10),
+    PRIMARY KEY (visit_id, table_name, column_name)
+)
+GO
+
+CREATE TABLE image_areas (
+    image_area_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE patient_complaints (
+    complaint_id int IDENTITY(1,1) PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int,
+    visit_id int NOT NULL,
+    image_area_id int,
+    complaint_text varchar(4000),
+    feeling_today varchar(10),
+    pain_level varchar(10),
+    assessment_today varchar(50)
+)
+GO
+
+ALTER TABLE cases ADD case_type_id int, ext_case_type_id int, case_description varchar(100)
+GO
+
+CREATE TABLE case_type (
+    case_type_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE external_case_type (
+    ext_case_type_id int PRIMARY KEY,
+    description varchar(100)
+)
+GO
+
+CREATE TABLE external_case_type_map (
+    external_case_type_id int NOT NULL,
+    case_type_id int NOT NULL
+)
+GO
+
+ALTER TABLE system_settings ADD version2_only char(1)
+GO
+
+-- CustomSOAP: the phrase buttons set up for each custom screen, the phrases chosen for a visit,
+-- and the visit-change log written when they change.
+CREATE TABLE custom_screens (
+    screen_id int NOT NULL,
+    button_id int NOT NULL,
+    button_text varchar(100),
+    button_phrase varchar(5000),
+    button_color int,
+    category varchar(50),
+    button_color_name varchar(50),
+    allow_phrase_edit char(1),
+    PRIMARY KEY (screen_id, button_id)
+)
+GO
+
+CREATE TABLE phys_exam_custom (
+    visit_id int NOT NULL,
+    screen_id int NOT NULL,
+    button_id int NOT NULL,
+    phrase varchar(5000),
+    row_version int,
+    category varchar(50),
+    PRIMARY KEY (visit_id, screen_id, button_id)
+)
+GO
+
+CREATE TABLE visit_changes (
+    change_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int,
+    table_name varchar(100),
+    key_value varchar(100),
+    new_value varchar(5000),
+    old_value varchar(5000),
+    change_date datetime
 )
 GO
