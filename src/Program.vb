@@ -20,7 +20,11 @@ Public Module Program
         LoadObjectiveSettings()
         LoadSubjectiveSettings()
         SetCurrentVisit(CInt(args(1)), CInt(args(2)), CInt(args(3)))
-        Application.Run(CreateScreen(args(0), If(args.Length > 4, CInt(args(4)), 0)))
+        ' The screen fills the window, as it does in the program's workspace.
+        Dim frmScreen As Form = CreateScreen(args(0), If(args.Length > 4, CInt(args(4)), 0))
+        frmScreen.StartPosition = FormStartPosition.Manual
+        AddHandler frmScreen.Load, Sub() frmScreen.Bounds = Screen.PrimaryScreen.WorkingArea
+        Application.Run(frmScreen)
     End Sub
 
     Public Sub OpenConnections(ByVal sConnectionString As String)

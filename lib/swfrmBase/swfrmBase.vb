@@ -26,6 +26,13 @@ Namespace Melralin.Solutions.swfrmBase
 
         Private ErrorMessages As New List(Of String)
 
+        ''' <summary>
+        ''' The screens are laid out for the program's 11.25 pt font; they scale from it.
+        ''' </summary>
+        Public Sub New()
+            Me.Font = New Font("Microsoft Sans Serif", 11.25F)
+        End Sub
+
 #Region " Overridables"
         Public Overridable Function LoadComplete(ByVal bnew As Boolean) As Boolean
             Return True
