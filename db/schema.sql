@@ -72,6 +72,19 @@ CREATE TABLE soap (
     visit_id int PRIMARY KEY,
     patient_id int,
     case_id int,
+    -- SOAPAssessment
+    assessment_status varchar(50),
+    assessment_change varchar(50),
+    assmnt_cervical varchar(50),
+    assmnt_thoracic varchar(50),
+    assmnt_lumbar varchar(50),
+    assmnt_sacrum varchar(50),
+    assmnt_pelvis varchar(50),
+    assmnt_shoulder varchar(50),
+    assmnt_elbow varchar(50),
+    assmnt_wrist varchar(50),
+    assmnt_knee varchar(50),
+    assmnt_foot varchar(50),
     hot varchar(50),
     Cold varchar(50),
     accupuncture varchar(50),
@@ -156,12 +169,12 @@ CREATE TABLE soap (
     SwellingArea varchar(100),
     NoChange varchar(50),
     Exacerbation varchar(50),
-    ExacerbationText varchar(255),
+    ExacerbationText varchar(2000),
     NewCondition varchar(50),
-    NewConditionText varchar(255),
+    NewConditionText varchar(2000),
     BecomingMoreActive varchar(50),
     Other varchar(50),
-    OtherText varchar(255)
+    OtherText varchar(2000)
 )
 GO
 
@@ -169,7 +182,11 @@ CREATE TABLE visits_large_text (
     visit_id int PRIMARY KEY,
     patient_id int,
     case_id int,
-    mri_results text
+    mri_results text,
+    function_limits_comments varchar(3000),
+    function_prior_comments varchar(3000),
+    duties_duress_comments varchar(3000),
+    loss_enjoyment_comments varchar(3000)
 )
 GO
 
@@ -350,6 +367,81 @@ ALTER TABLE system_settings ADD expand_notes_text char(1), sublux_show_selected_
     start_sublux_on_soap char(1), enable_prior_subluxation char(1), enable_prior_fixation char(1), one_click_combo_dropped char(1)
 GO
 
+-- WorkRestrictions / PatientWorkRestrictionEdit: a patient's work restrictions per case, the
+-- diagnoses each one prints, and the visit's diagnoses they are picked from
+CREATE TABLE patient_work_restriction (
+    restriction_id int PRIMARY KEY,
+    patient_id int NOT NULL,
+    case_id int NOT NULL,
+    provider_id int,
+    treatment_dt datetime,
+    report_dt datetime,
+    action_office_visit varchar(1),
+    action_manipulation varchar(1),
+    action_physical_therapy varchar(1),
+    action_xray varchar(1),
+    action_exam varchar(1),
+    action_other varchar(255),
+    comment varchar(500),
+    restriction_level varchar(1),
+    lifting varchar(50),
+    standing varchar(50),
+    sitting varchar(50),
+    driving varchar(50),
+    restriction_1_dt datetime,
+    restriction_2_dt datetime,
+    restriction_3_dt datetime,
+    restriction_end_dt datetime,
+    motion_carrying varchar(1),
+    motion_kneeling varchar(1),
+    motion_pulling varchar(1),
+    motion_pushing varchar(1),
+    motion_stooping varchar(1),
+    motion_twisting varchar(1),
+    motion_overhead_reaching varchar(1),
+    motion_climbing varchar(1),
+    motion_squatting varchar(1),
+    motion_bending varchar(1),
+    hand_left varchar(1),
+    hand_right varchar(1),
+    hand_rotation varchar(1),
+    hand_push varchar(1),
+    hand_manipulation varchar(1),
+    hand_keyboard varchar(1),
+    hand_grasp varchar(1),
+    restriction_other varchar(500)
+)
+GO
+
+CREATE TABLE patient_work_restriction_diagnosis (
+    patient_work_restriction_diagnosis_id int PRIMARY KEY,
+    restriction_id int NOT NULL,
+    diagnostic_id int NOT NULL,
+    include_in_report varchar(1)
+)
+GO
+
+CREATE TABLE diagnostic_codes (
+    diagnostic_id int PRIMARY KEY,
+    code varchar(20),
+    description varchar(255),
+    category varchar(50),
+    snomed_ct_id varchar(20)
+)
+GO
+
+CREATE TABLE phys_exam_diagnosis (
+    phys_exam_diagnosis_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    diagnostic_id int NOT NULL,
+    sequence_no int,
+    snomed_ct_id varchar(20),
+    onset_dt datetime,
+    changed_dt datetime,
+    prior_snomed_ct_id varchar(20)
+)
+GO
+
 -- SOAPSubjective and PriorVisits: the Subjective and New Condition tabs' columns on soap (beside the
 -- body areas SOAP uses), pain levels of the areas that are worse, the patient's complaints per visit
 -- (written by the complaints builder, rated on the Subjective screen), the case types PriorVisits lists
@@ -449,6 +541,98 @@ CREATE TABLE visit_changes (
     new_value varchar(5000),
     old_value varchar(5000),
     change_date datetime
+)
+GO
+
+-- FunctionLimits and FunctionPrior: the tree of functional levels, sub-levels and items, and the
+-- items ticked for a visit
+CREATE TABLE functional_levels (
+    functional_level_id int IDENTITY(1,1) PRIMARY KEY,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE functional_sub_levels (
+    functional_sub_level_id int IDENTITY(1,1) PRIMARY KEY,
+    functional_level_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE functional_items (
+    functional_item_id int IDENTITY(1,1) PRIMARY KEY,
+    functional_level_id int NOT NULL,
+    functional_sub_level_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE phys_exam_function_limits (
+    visit_id int NOT NULL,
+    functional_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    PRIMARY KEY (visit_id, functional_item_id)
+)
+GO
+
+CREATE TABLE phys_exam_function_prior (
+    visit_id int NOT NULL,
+    functional_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    PRIMARY KEY (visit_id, functional_item_id)
+)
+GO
+
+-- DutiesDuress and LossEnjoyment: levels of type 1 (duties under duress) and 2 (loss of
+-- enjoyment); a level's id is its duress_loss_item_id, which its items name as
+-- duress_loss_level_id. Item texts hold %1..%3 for the values the user fills in per visit.
+CREATE TABLE duress_loss_levels (
+    duress_loss_item_id int IDENTITY(1,1) PRIMARY KEY,
+    duress_loss_type_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE duress_loss_items (
+    duress_loss_item_id int IDENTITY(1,1) PRIMARY KEY,
+    duress_loss_level_id int NOT NULL,
+    description varchar(200),
+    sequence_no int,
+    status varchar(20)
+)
+GO
+
+CREATE TABLE phys_exam_duties_duress (
+    visit_id int NOT NULL,
+    duress_loss_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    variable1 varchar(100),
+    variable2 varchar(100),
+    variable3 varchar(100),
+    PRIMARY KEY (visit_id, duress_loss_item_id)
+)
+GO
+
+CREATE TABLE phys_exam_loss_enjoyment (
+    visit_id int NOT NULL,
+    duress_loss_item_id int NOT NULL,
+    row_version int,
+    create_dt datetime,
+    variable1 varchar(100),
+    variable2 varchar(100),
+    variable3 varchar(100),
+    PRIMARY KEY (visit_id, duress_loss_item_id)
 )
 GO
 
