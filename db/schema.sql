@@ -220,3 +220,127 @@ CREATE TABLE phys_exam_red_yellow_flags (
     risk_under45 varchar(50)
 )
 GO
+
+-- SOAPTreatment: the visit's treatment row (notes, providers, pictures' ink, log times), the treatments
+-- given per area, the exercise log, and their lookups (treatment areas, treatments, exercises, listings).
+CREATE TABLE phys_exam_daily_treatments (
+    visit_id int PRIMARY KEY,
+    patient_id int,
+    case_id int,
+    notes varchar(5000),
+    notes_image text,
+    notes_image2 text,
+    treating_provider_id int,
+    treating_provider2_id int,
+    treating_provider2_sign_date datetime,
+    tolerated varchar(50),
+    log_duration varchar(10),
+    log_start_time varchar(10),
+    log_end_time varchar(10),
+    log_notes varchar(2000),
+    doctor_notes varchar(5000)
+)
+GO
+
+CREATE TABLE phys_exam_daily_treatments_detail (
+    daily_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    area varchar(100),
+    area_location varchar(50),
+    treatment_details varchar(1000),
+    treatment_id int,
+    row_version int
+)
+GO
+
+CREATE TABLE phys_exam_daily_treatments_log (
+    daily_id int IDENTITY(1,1) PRIMARY KEY,
+    visit_id int NOT NULL,
+    treatment_area_id int,
+    exercise_id int,
+    area_location varchar(20),
+    set1_reps varchar(10),
+    set1_no varchar(10),
+    set2_reps varchar(10),
+    set2_no varchar(10),
+    set3_reps varchar(10),
+    set3_no varchar(10),
+    comments varchar(1000),
+    row_version int,
+    create_dt datetime
+)
+GO
+
+-- treatment_area_cat_id: 1 spine, 2 extremities, 3 other; major_group names the row's colour style.
+CREATE TABLE treatment_area (
+    treatment_area_id int PRIMARY KEY,
+    area varchar(50),
+    major_group varchar(50),
+    treatment_area_cat_id int,
+    status varchar(10),
+    seq_no int,
+    seq_no_activity int
+)
+GO
+
+-- treatment_cat_id: 1 adjustments, 2 adjunctive therapy, 3 rehab. treatment_detail is the details
+-- template (##number## and ^^label^choice^…^^ tags are filled in); auto_treatment_detail 'Y' fills it on choosing.
+CREATE TABLE treatments (
+    treatment_id int PRIMARY KEY,
+    description varchar(100),
+    treatment_detail varchar(1000),
+    auto_treatment_detail char(1),
+    treatment_cat_id int,
+    status varchar(10),
+    sequence_no int
+)
+GO
+
+CREATE TABLE exercises (
+    exercise_id int PRIMARY KEY,
+    description varchar(100),
+    status varchar(10)
+)
+GO
+
+CREATE TABLE exercises_area_mapping (
+    treatment_area_id int NOT NULL,
+    exercise_id int NOT NULL,
+    sequence_no int,
+    PRIMARY KEY (treatment_area_id, exercise_id)
+)
+GO
+
+CREATE TABLE subluxation_areas (
+    subluxation_area_id int PRIMARY KEY,
+    area varchar(50)
+)
+GO
+
+CREATE TABLE subluxation_listings (
+    subluxation_listing_id int PRIMARY KEY,
+    listing varchar(50)
+)
+GO
+
+CREATE TABLE subluxation_area_listings (
+    subluxation_area_id int NOT NULL,
+    subluxation_listing_id int NOT NULL,
+    seq_no int,
+    PRIMARY KEY (subluxation_area_id, subluxation_listing_id)
+)
+GO
+
+CREATE TABLE phys_exam_subluxation (
+    visit_id int NOT NULL,
+    subluxation_area_id int NOT NULL,
+    description varchar(100),
+    prior_subluxation char(1),
+    PRIMARY KEY (visit_id, subluxation_area_id)
+)
+GO
+
+ALTER TABLE system_settings ADD adjustment_treatment_id int, adjunctive_treatment_id int, rehab_treatment_id int,
+    enable_treatment_delete_all char(1), treatment_area_no_spill char(1), show_listings_only char(1),
+    only_highlight_sublux char(1), treatment_row_move char(1)
+GO

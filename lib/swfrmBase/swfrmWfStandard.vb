@@ -27,6 +27,28 @@ Namespace Melralin.Solutions.swfrmWfStandard
             MyBase.OnLoad(e)
         End Sub
 
+        ''' <summary>The screen's first and second ink pictures in tab order, whose overlays the ink toolbars bind to.</summary>
+        Public ReadOnly Property swInkPicture As inkcontrols.swInkPicture
+            Get
+                Return InkPictures(Me).ElementAtOrDefault(0)
+            End Get
+        End Property
+
+        Public ReadOnly Property swInkPicture2 As inkcontrols.swInkPicture
+            Get
+                Return InkPictures(Me).ElementAtOrDefault(1)
+            End Get
+        End Property
+
+        Private Shared Function InkPictures(ByVal oParent As Control) As List(Of inkcontrols.swInkPicture)
+            Dim aList As New List(Of inkcontrols.swInkPicture)
+            For Each oChild As Control In oParent.Controls
+                If TypeOf oChild Is inkcontrols.swInkPicture Then aList.Add(DirectCast(oChild, inkcontrols.swInkPicture))
+                aList.AddRange(InkPictures(oChild))
+            Next
+            Return aList.OrderBy(Function(p) p.TabIndex).ToList()
+        End Function
+
         Private Sub swButtonErase_Click(ByVal sender As Object, ByVal e As EventArgs) Handles swButtonErase.Click
             Me.EraseScreen()
         End Sub
