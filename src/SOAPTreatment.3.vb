@@ -7,9 +7,6 @@ Partial Public Class SOAPTreatment
 
     Inherits Melralin.Solutions.swfrmWfStandard.swfrmWfStandard
 
-    Dim LList As String
-    Dim TList As String
-    Dim SList As String
 
     Private Sub LoadTreatmentAreas()
 

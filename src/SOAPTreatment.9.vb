@@ -43,7 +43,7 @@ Partial Public Class SOAPTreatment
             row(4) = oLogParams.set1Num
             row(5) = oLogParams.set2Rep
             row(6) = oLogParams.set2Num
-            row(7) = oLogParams.set3Num
+            row(7) = oLogParams.set3Rep
             row(8) = oLogParams.set3Num
             row(9) = oLogParams.logDetails
             row(10) = oLogParams.set11
