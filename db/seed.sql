@@ -34,6 +34,165 @@ UPDATE soap SET Neck = 'Better', LowBack = 'Worse', Headache = 'Same', Subjectiv
 WHERE visit_id = 1
 GO
 
+-- SOAPObjective: the spine's areas and their listings, visit 1's findings, subluxations
+-- (C5 now, L5 a prior one) and fixation, and notes boxes that grow on focus
+INSERT INTO subluxation_areas (subluxation_area_id, area, default_desc, status, seq_no) VALUES
+    (1, 'Occiput', 'Upper cervical', 'Active', 1), (2, 'C1', 'Upper cervical', 'Active', 2), (3, 'C2', 'Upper cervical', 'Active', 3),
+    (4, 'C3', NULL, 'Active', 4), (5, 'C4', NULL, 'Active', 5), (6, 'C5', NULL, 'Active', 6), (7, 'C6', NULL, 'Active', 7), (8, 'C7', NULL, 'Active', 8),
+    (9, 'T1', NULL, 'Active', 9), (10, 'T2', NULL, 'Active', 10), (11, 'T3', NULL, 'Active', 11), (12, 'T4', NULL, 'Active', 12),
+    (13, 'T5', NULL, 'Active', 13), (14, 'T6', NULL, 'Active', 14), (15, 'T7', NULL, 'Active', 15), (16, 'T8', NULL, 'Active', 16),
+    (17, 'T9', NULL, 'Active', 17), (18, 'T10', NULL, 'Active', 18), (19, 'T11', NULL, 'Active', 19), (20, 'T12', NULL, 'Active', 20),
+    (21, 'L1', NULL, 'Active', 21), (22, 'L2', NULL, 'Active', 22), (23, 'L3', NULL, 'Active', 23), (24, 'L4', NULL, 'Active', 24),
+    (25, 'L5', NULL, 'Active', 25), (26, 'Sacrum', NULL, 'Active', 26), (27, 'Left Ilium', 'Sacroiliac', 'Active', 27),
+    (28, 'Right Ilium', 'Sacroiliac', 'Active', 28), (29, 'Coccyx', NULL, 'Inactive', 29)
+
+INSERT INTO subluxation_listings (subluxation_listing_id, listing) VALUES
+    (1, 'PR'), (2, 'PL'), (3, 'PRS'), (4, 'PLS'), (5, 'PRI'), (6, 'PLI'), (7, 'AS'), (8, 'PI'), (9, 'EX'), (10, 'IN')
+
+INSERT INTO subluxation_area_listings (subluxation_area_id, subluxation_listing_id, seq_no)
+SELECT a.subluxation_area_id, b.subluxation_listing_id, b.subluxation_listing_id FROM subluxation_areas a, subluxation_listings b
+WHERE (a.subluxation_area_id BETWEEN 2 AND 26 AND b.subluxation_listing_id <= 6) OR (a.subluxation_area_id IN (1, 27, 28) AND b.subluxation_listing_id >= 7)
+
+INSERT INTO phys_exam_subluxation (visit_id, subluxation_area_id, description, row_version) VALUES (1, 6, 'PRS', 1)
+INSERT INTO phys_exam_subluxation (visit_id, subluxation_area_id, description, row_version, prior_subluxation) VALUES (1, 25, 'PL', 1, 'Y')
+INSERT INTO phys_exam_fixation (visit_id, fixation_area_id, description, row_version) VALUES (1, 12, 'PR', 1)
+
+UPDATE soap SET tencerc1 = 'Right', tencerc1_det = 'Grade 2', Tencerspin_5 = 'Y', mftcerlev = 'Both', mftcerlev_det = 'Moderate',
+    swellcerar = 'Mild swelling over the right upper trapezius.'
+WHERE visit_id = 1
+
+UPDATE system_settings SET expand_notes_text = 'Y'
+
+-- SOAPSubjective and PriorVisits: visit 1's Subjective values and two complaints (one with the
+-- builder's text, one without), the body areas the complaints builder offers, case types, and a
+-- second case with an earlier visit and complaint to copy from.
+UPDATE soap SET overall_pain = '6', overall_health = '5' WHERE visit_id = 1
+
+INSERT INTO image_areas (image_area_id, description) VALUES (1, 'Head')
+INSERT INTO image_areas (image_area_id, description) VALUES (2, 'Neck')
+INSERT INTO image_areas (image_area_id, description) VALUES (3, 'Upper Back')
+INSERT INTO image_areas (image_area_id, description) VALUES (4, 'Low Back')
+INSERT INTO image_areas (image_area_id, description) VALUES (5, 'Left Shoulder')
+INSERT INTO image_areas (image_area_id, description) VALUES (6, 'Right Shoulder')
+INSERT INTO image_areas (image_area_id, description) VALUES (7, 'Left Knee')
+INSERT INTO image_areas (image_area_id, description) VALUES (8, 'Right Knee')
+
+INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_text, feeling_today, pain_level)
+VALUES (1, 1, 1, 2, 'Constant aching neck pain since the accident, worse when turning the head to the left.', 'Better', '6')
+INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_text, feeling_today, pain_level)
+VALUES (1, 1, 1, 4, NULL, 'Same', '4')
+
+INSERT INTO case_type (case_type_id, description) VALUES (1, 'Auto')
+INSERT INTO case_type (case_type_id, description) VALUES (2, 'Workers Comp')
+UPDATE cases SET case_type_id = 1, case_description = 'Rear-end collision' WHERE description = 'Auto accident'
+
+INSERT INTO cases (patient_id, description, accident_date, case_type_id, case_description)
+VALUES (1, 'Work injury', '2025-06-10', 2, 'Lifting at work')
+INSERT INTO visits (patient_id, case_id, visit_type_id, visit_date)
+SELECT 1, case_id, 1, '2025-06-12 14:00:00' FROM cases WHERE case_description = 'Lifting at work'
+INSERT INTO patient_complaints (patient_id, case_id, visit_id, image_area_id, complaint_text)
+SELECT 1, case_id, visit_id, 3, 'Sharp pain between the shoulder blades after lifting boxes.' FROM visits WHERE visit_date = '2025-06-12 14:00:00'
+
+UPDATE system_settings SET version2_only = 'N'
+GO
+
+-- CustomSOAP: two custom screens (101 cervical, 102 lumbar) and a phrase saved for visit 1 on 101.
+-- A button_color_name starting with FF means the colour is the ARGB integer in button_color.
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (101, 1, 'Neck pain', '<TitleLastName> reports neck pain since the accident on <AccidentDate>.', 0, 'History', 'LightBlue', 'N')
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (101, 2, 'Pain scale', '<He/She> rates <his/her> pain at ##Pain level## out of 10.', -6987, 'Pain', 'FFFFE4B5', 'N')
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (101, 3, 'Tenderness', '<FirstName> has tenderness of the ^^Area^neck^upper back^lower back^shoulders^^.', 0, 'Palpation', 'LightGreen', 'Y')
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (101, 4, 'Flexion', 'Cervical flexion is ##Degrees## degrees.', 0, 'Range of motion', 'Khaki', 'N')
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (101, 5, 'Notes', 'Patient states: ', 0, 'Notes', 'Plum', 'Y')
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (102, 1, 'Low back pain', '<TitleLastName> reports low back pain.', 0, 'History', 'LightBlue', 'N')
+INSERT INTO custom_screens (screen_id, button_id, button_text, button_phrase, button_color, category, button_color_name, allow_phrase_edit)
+VALUES (102, 6, 'Radiating pain', 'Pain radiates to the ^^Area^buttock^thigh^calf^foot^^ after ##Minutes## minutes of sitting.', 0, 'Radicular', 'LightGreen', 'N')
+
+INSERT INTO phys_exam_custom (visit_id, screen_id, button_id, phrase, row_version, category)
+VALUES (1, 101, 1, 'Ms. Doe reports neck pain since the accident on 01/02/2026.', 1, 'History')
+GO
+
+-- SOAPAssessment: today's assessment of visit 1's two complaints; visit 2 has no complaints.
+UPDATE patient_complaints SET assessment_today = 'Better' WHERE visit_id = 1 AND image_area_id = 2
+UPDATE patient_complaints SET assessment_today = 'Worse' WHERE visit_id = 1 AND image_area_id = 4
+
+-- FunctionLimits and FunctionPrior: three levels with their sub-levels and items (one item no longer active);
+-- visit 1 has one functional limit and one prior level ticked
+INSERT INTO functional_levels (description, sequence_no, status) VALUES ('Mobility', 1, 'Active')
+INSERT INTO functional_levels (description, sequence_no, status) VALUES ('Self-care', 2, 'Active')
+INSERT INTO functional_levels (description, sequence_no, status) VALUES ('Lifting and carrying', 3, 'Active')
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (1, 'Walking', 1, 'Active')
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (1, 'Standing', 2, NULL)
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (1, 'Sitting', 3, 'Active')
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (2, 'Dressing', 1, 'Active')
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (2, 'Bathing', 2, NULL)
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (3, 'Lifting', 1, 'Active')
+INSERT INTO functional_sub_levels (functional_level_id, description, sequence_no, status) VALUES (3, 'Carrying', 2, NULL)
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 1, 'Walks less than one block', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 1, 'Needs a cane to walk', 2, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 1, 'Cannot climb stairs', 3, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 2, 'Stands less than 15 minutes', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 2, 'Stands less than one hour', 2, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 3, 'Sits less than 30 minutes', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 3, 'Sits less than two hours', 2, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (2, 4, 'Needs help with socks and shoes', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (2, 4, 'Cannot raise the arms to dress', 2, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (2, 5, 'Needs help in and out of the tub', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (3, 6, 'Cannot lift more than 10 pounds', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (3, 6, 'Cannot lift from the floor', 2, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (3, 7, 'Cannot carry groceries', 1, 'Active')
+INSERT INTO functional_items (functional_level_id, functional_sub_level_id, description, sequence_no, status) VALUES (1, 1, 'Walks only indoors', 4, 'Inactive')
+INSERT INTO phys_exam_function_limits (visit_id, functional_item_id, row_version, create_dt) VALUES (1, 4, 1, '2026-01-05 09:10:00')
+INSERT INTO phys_exam_function_prior (visit_id, functional_item_id, row_version, create_dt) VALUES (1, 1, 1, '2026-01-05 09:10:00')
+GO
+
+-- DutiesDuress and LossEnjoyment: levels of each type with their items, some with %1..%3 to fill in;
+-- visit 1 has one duty under duress and one loss of enjoyment with their values
+INSERT INTO duress_loss_levels (duress_loss_type_id, description, sequence_no, status) VALUES (1, 'Work', 1, 'Active')
+INSERT INTO duress_loss_levels (duress_loss_type_id, description, sequence_no, status) VALUES (1, 'Household', 2, 'Active')
+INSERT INTO duress_loss_levels (duress_loss_type_id, description, sequence_no, status) VALUES (2, 'Recreation', 1, 'Active')
+INSERT INTO duress_loss_levels (duress_loss_type_id, description, sequence_no, status) VALUES (2, 'Social', 2, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (1, 'Works %1 hours a day despite pain', 1, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (1, 'Lifts %1 pounds at work with pain in the %2', 2, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (1, 'Sits at a computer with pain', 3, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (2, 'Cares for %1 children despite pain', 1, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (2, 'Does the laundry with pain', 2, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (2, 'Mows the lawn every %1 days, resting after %2 minutes', 3, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (3, 'Can no longer play %1', 1, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (3, 'Stopped %1 after %2 minutes because of %3', 2, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (3, 'Cannot go dancing', 3, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (4, 'Missed %1 family events', 1, 'Active')
+INSERT INTO duress_loss_items (duress_loss_level_id, description, sequence_no, status) VALUES (4, 'Cannot hold a grandchild', 2, 'Active')
+INSERT INTO phys_exam_duties_duress (visit_id, duress_loss_item_id, row_version, create_dt, variable1, variable2, variable3) VALUES (1, 1, 1, '2026-01-05 09:10:00', '10', NULL, NULL)
+INSERT INTO phys_exam_loss_enjoyment (visit_id, duress_loss_item_id, row_version, create_dt, variable1, variable2, variable3) VALUES (1, 7, 1, '2026-01-05 09:10:00', 'golf', NULL, NULL)
+GO
+
+-- WorkRestrictions / PatientWorkRestrictionEdit: some diagnostic codes, visit 1's diagnoses, and one
+-- restriction for patient 1, case 1 printing the first of them
+INSERT INTO diagnostic_codes (diagnostic_id, code, description, category, snomed_ct_id) VALUES
+    (1, 'M54.2', 'Cervicalgia', 'Cervical', '81680005'), (2, 'M54.50', 'Low back pain, unspecified', 'Lumbar', '279039007'),
+    (3, 'S13.4XXA', 'Sprain of ligaments of cervical spine, initial encounter', 'Cervical', NULL),
+    (4, 'M99.01', 'Segmental and somatic dysfunction of cervical region', 'Cervical', NULL),
+    (5, 'M99.03', 'Segmental and somatic dysfunction of lumbar region', 'Lumbar', NULL)
+
+INSERT INTO phys_exam_diagnosis (visit_id, diagnostic_id, sequence_no, snomed_ct_id, onset_dt) VALUES
+    (1, 3, 1, NULL, '2026-01-02'), (1, 1, 2, '81680005', '2026-01-02'), (1, 4, 3, NULL, NULL)
+
+INSERT INTO patient_work_restriction (restriction_id, patient_id, case_id, provider_id, treatment_dt, report_dt, action_office_visit,
+    action_manipulation, restriction_level, lifting, standing, sitting, driving, restriction_end_dt, motion_kneeling, motion_bending,
+    hand_keyboard, restriction_other, comment)
+VALUES (1, 1, 1, 2, '2026-01-05', '2026-01-05', 'Y', 'Y', '3', '11-20 lbs.', '3-4 hours', '5-6 hours', '1-2 Hours', '2026-02-05', 'Y', 'Y',
+    'Y', 'No work above shoulder height.', 'Reassess at the next visit.')
+
+INSERT INTO patient_work_restriction_diagnosis (patient_work_restriction_diagnosis_id, restriction_id, diagnostic_id, include_in_report) VALUES
+    (1, 1, 3, 'Y'), (2, 1, 1, '')
+GO
+
 -- SOAPTreatment: treatment areas, treatments with detail templates, exercises by area, the settings,
 -- and visit 1's treatment row, two treatments given and one exercise logged.
 INSERT INTO treatment_area (treatment_area_id, area, major_group, treatment_area_cat_id, status, seq_no, seq_no_activity) VALUES
