@@ -728,5 +728,8 @@ GO
 
 ALTER TABLE system_settings ADD adjustment_treatment_id int, adjunctive_treatment_id int, rehab_treatment_id int,
     enable_treatment_delete_all char(1), treatment_area_no_spill char(1), show_listings_only char(1),
-    only_highlight_sublux char(1), treatment_row_move char(1)
+    only_highlight_sublux char(1), treatment_row_move char(1), treatment_sort_order varchar(10), todays_treatments_on_top char(1),
+    dual_treatment_areas char(1), dual_treat_spine_break_at int, dual_treat_extrem_break_at int, dual_treat_other_break_at int,
+    treatment_area_expanded char(1), enable_listings_on_treatment char(1), auto_highlight_sublux char(1), default_treatment_image_lat char(1),
+    hide_treatment_image_ap char(1), hide_treatment_image_lat char(1), default_pen_color varchar(30), default_highlighter varchar(30), default_pen_width int
 GO

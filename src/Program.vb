@@ -19,6 +19,7 @@ Public Module Program
         OpenConnections(ConfigurationManager.ConnectionStrings("chirowrite").ConnectionString)
         LoadObjectiveSettings()
         LoadSubjectiveSettings()
+        LoadTreatmentSettings()
         SetCurrentVisit(CInt(args(1)), CInt(args(2)), CInt(args(3)))
         ' The screen fills the window, as it does in the program's workspace.
         Dim frmScreen As Form = CreateScreen(args(0), If(args.Length > 4, CInt(args(4)), 0))

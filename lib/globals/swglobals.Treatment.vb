@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Namespace Melralin.Solutions.globals
 
     ''' <summary>
@@ -36,6 +38,36 @@ Namespace Melralin.Solutions.globals
         Public gShowTodaysTeatmentsOnTop As Boolean
         ''' <summary>"Type" (treatment category, then area), "Key" (as entered) or else by area.</summary>
         Public gTreatmentSortOrder As String = ""
+
+        ''' <summary>
+        ''' Reads the treatment screen's settings from system_settings ('Y' turns one on; an empty colour,
+        ''' a zero width or break id keeps the default).
+        ''' </summary>
+        Public Sub LoadTreatmentSettings()
+            Dim cmd As New SqlCommand("select treatment_sort_order, todays_treatments_on_top, dual_treatment_areas, dual_treat_spine_break_at, " &
+                                      "dual_treat_extrem_break_at, dual_treat_other_break_at, treatment_area_expanded, enable_listings_on_treatment, " &
+                                      "auto_highlight_sublux, default_treatment_image_lat, hide_treatment_image_ap, hide_treatment_image_lat, " &
+                                      "default_pen_color, default_highlighter, default_pen_width from system_settings", gDBConnection2)
+            Using dr As SqlDataReader = cmd.ExecuteReader()
+                If dr.Read() Then
+                    gTreatmentSortOrder = sNullToEmpty(dr("treatment_sort_order"))
+                    gShowTodaysTeatmentsOnTop = sNullToEmpty(dr("todays_treatments_on_top")) = "Y"
+                    gDualTreatmentAreas = sNullToEmpty(dr("dual_treatment_areas")) = "Y"
+                    gDualTreatSpineBreakAt = intNullToEmpty(dr("dual_treat_spine_break_at"))
+                    gDualTreatExtremBreakAt = intNullToEmpty(dr("dual_treat_extrem_break_at"))
+                    gDualTreatOtherBreakAt = intNullToEmpty(dr("dual_treat_other_break_at"))
+                    gTreatmentAreaExpanded = sNullToEmpty(dr("treatment_area_expanded")) = "Y"
+                    gEnableListingsOnTreatment = sNullToEmpty(dr("enable_listings_on_treatment")) = "Y"
+                    gAutoHighlightSubluxOnTreatment = sNullToEmpty(dr("auto_highlight_sublux")) = "Y"
+                    gDefaultTreatmentImageLat = sNullToEmpty(dr("default_treatment_image_lat")) = "Y"
+                    gHideTreatmentImageAP = sNullToEmpty(dr("hide_treatment_image_ap")) = "Y"
+                    gHideTreatmentImageLat = sNullToEmpty(dr("hide_treatment_image_lat")) = "Y"
+                    gDefaultPenColor = sNullToEmpty(dr("default_pen_color"))
+                    gDefaultHighlighter = sNullToEmpty(dr("default_highlighter"))
+                    gDefaultPenWidth = intNullToEmpty(dr("default_pen_width"))
+                End If
+            End Using
+        End Sub
 #End Region
 
 #Region " Copy lists"
