@@ -52,6 +52,11 @@ Public Class SOAPPlan2Tests
         Return String.Join(",", fg.Rows.Cast(Of Row)().Select(Function(r) CStr(fg(r.Index, 1))))
     End Function
 
+    ' The goal rows' visible cells, a line per row.
+    Private Shared Function GoalsText(ByVal fg As C1FlexGrid) As String
+        Return String.Join(vbLf, fg.Rows.Cast(Of Row)().Select(Function(r) String.Join("|", Enumerable.Range(1, 8).Select(Function(c) swglobals.sNullToEmpty(fg(r.Index, c))))))
+    End Function
+
     ' Clicks a goal cell (the screen opens its list) and takes sText from the list.
     Private Shared Sub Choose(ByVal fg As C1FlexGrid, ByVal nRow As Integer, ByVal sCol As String, ByVal sText As String)
         fg.Select(nRow, Enumerable.Range(0, fg.Cols.Count).First(Function(c) fg.Cols(c).Name = sCol))
@@ -85,11 +90,11 @@ Public Class SOAPPlan2Tests
         Assert.Equal("***Acute Low Back", lv.Items(0).SubItems(4).Text)
         Assert.Equal(CInt(Scalar("select count(*) from treatments where status = 'Active'")) + CInt(Scalar("select count(*) from plans where status = 'Active'")), lv.Items.Count)
         Find(Of swRadioButton)(f, "rbAdjunctive").Checked = True
-        Assert.Equal({"Ultrasound", "Moist Heat"}, lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(4).Text).ToArray())
+        Assert.Equal({"Electrical stimulation", "Ultrasound"}, lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(4).Text).ToArray())
 
         Dim fg = Find(Of C1FlexGrid)(f, "fgSelectedTreatments")
         Assert.Equal(CStr(Scalar("select count(*) from phys_exam_treatments where visit_id = 1")), fg.Rows.Count.ToString())
-        Assert.StartsWith("{\rtf1 \b Spinal Manipulation \b0 \par      3x per week \par     duration of 4 weeks", CStr(fg(0, 0)))
+        Assert.StartsWith("{\rtf1 \b Diversified adjustment \b0 \par      3x per week \par     duration of 4 weeks", CStr(fg(0, 0)))
 
         Dim pbAdd = Find(Of swButton)(f, "pbAdd")
         Find(Of swRadioButton)(f, "rbProceed").Checked = True
@@ -114,7 +119,7 @@ Public Class SOAPPlan2Tests
             Find(Of swTextBox)(f, "txtPurpose").Text = "To reduce swelling"
             Find(Of swButton)(f, "pbAdd").PerformClick()
 
-            SelectTreatment(f, "Moist Heat")
+            SelectTreatment(f, "Electrical stimulation")
             Assert.Equal("To relax the muscles", Find(Of swTextBox)(f, "txtPurpose").Text)
             Find(Of swRadioButton)(f, "rbCount2").Checked = True
             Find(Of inkcontrols.swInkEditNumbers)(f, "txtCountOther").Text = "4"
@@ -126,11 +131,11 @@ Public Class SOAPPlan2Tests
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
             f.Close()
             Assert.Equal("3|week|15|4|week|2|To reduce swelling", RowText("select freq_count, freq, freq_time, freq_duration, freq_duration_span, " &
-                "diagnostic_id, purpose from phys_exam_treatments where visit_id = 2 and treatment_id = 3"))
+                "diagnostic_id, purpose from phys_exam_treatments where visit_id = 2 and treatment_id = 4"))
             Assert.Equal(1, CInt(Scalar("select count(*) from phys_exam_treatments where visit_id = 2")))
             Dim sAudits As String = "from audit_trail where visit_id = 2 and table_name = 'visits' and screen_id = 73"
-            Assert.Equal(1, CInt(Scalar("select count(*) " & sAudits & " and column_name = 'Add Plan Item' and new_value like 'Ultrasound%3x per week for 15 minutes%duration of 4 weeks%To reduce swelling%847.2 - Sprain of lumbar region%'")))
-            Assert.Equal(1, CInt(Scalar("select count(*) " & sAudits & " and column_name = 'Remove Plan Item' and original_value like 'Moist Heat%2-4x%'")))
+            Assert.Equal(1, CInt(Scalar("select count(*) " & sAudits & " and column_name = 'Add Plan Item' and new_value like 'Ultrasound%3x per week for 15 minutes%duration of 4 weeks%To reduce swelling%M54.50 - Low back pain, unspecified%'")))
+            Assert.Equal(1, CInt(Scalar("select count(*) " & sAudits & " and column_name = 'Remove Plan Item' and original_value like 'Electrical stimulation%2-4x%'")))
         Finally
             Program.SetCurrentVisit(1, 1, 1)
         End Try
@@ -148,7 +153,7 @@ Public Class SOAPPlan2Tests
             SelectTreatment(f, "***Acute Low Back")
             Find(Of swRadioButton)(f, "rbCount2").Checked = True
             Find(Of swButton)(f, "pbAdd").PerformClick()
-            Assert.Equal("4,1,6", TreatmentIds(fg))
+            Assert.Equal("1,3,6", TreatmentIds(fg))
             Assert.Equal({"2", "2", "2"}, fg.Rows.Cast(Of Row)().Select(Function(r) CStr(fg(r.Index, 2))).ToArray())
             Assert.Equal("20", fg(2, 4))
             Assert.Equal("Reduce pain and restore lumbar motion.", Find(Of swTextBox)(f, "txtPlanGoals").Text)
@@ -198,30 +203,37 @@ Public Class SOAPPlan2Tests
         Choose(fg, nRow, "colStatus", "Met")
         Assert.Equal(gCurrentVisitDate, fg(nRow, "colStatusDt"))
 
+        Dim aLimits = New SqlCommand("select b.description from phys_exam_function_limits a, functional_items b where a.visit_id = 1 " &
+            "and a.functional_item_id = b.functional_item_id order by b.sequence_no", gDBConnection3).ExecuteReader()
+        Dim aExpected As New List(Of Object)
+        While aLimits.Read()
+            aExpected.AddRange({"Goal", aLimits(0)})
+        End While
+        aLimits.Close()
         Find(Of swButton)(f, "pbAddFunctionalLimits").PerformClick()
-        Assert.Equal(New Object() {"Goal", "Sitting more than 30 minutes", "Goal", "Lifting more than 20 pounds"},
-                     New Object() {fg(nRow + 1, "colTerm"), fg(nRow + 1, "colDescription"), fg(nRow + 2, "colTerm"), fg(nRow + 2, "colDescription")})
+        Assert.Equal(aExpected, Enumerable.Range(nRow + 1, fg.Rows.Count - nRow - 1).SelectMany(Function(r) {fg(r, "colTerm"), fg(r, "colDescription")}))
         Find(Of swCheckBox)(f, "cbWrapText").Checked = True
-        Assert.True(fg.Rows(nRow + 1).Height > fg.Rows.DefaultSize)
-        fg.Row = nRow + 2
+        Assert.True(fg.Rows(1).Height > fg.Rows.DefaultSize)
+        Dim nCount As Integer = fg.Rows.Count
+        fg.Row = nCount - 1
         Find(Of swButton)(f, "pbRemoveGoal").PerformClick()
-        Assert.Equal(nRow + 2, fg.Rows.Count)
+        Assert.Equal(nCount - 1, fg.Rows.Count)
+        Dim sGoals As String = GoalsText(fg)
 
         Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
         f.Close()
         f = OpenScreen("SOAPPlan2")
         fg = Find(Of C1FlexGrid)(f, "fgGoals")
-        Assert.Equal(nRow + 2, fg.Rows.Count)
-        Assert.Equal(New Object() {"Short", "Decrease", "Neck", "Met", "Goal", "Sitting more than 30 minutes"},
-                     New Object() {fg(nRow, "colTerm"), fg(nRow, "colAction"), fg(nRow, "colBodyPart"), fg(nRow, "colStatus"), fg(nRow + 1, "colTerm"), fg(nRow + 1, "colDescription")})
-        Assert.Equal(gCurrentVisitDate, fg(nRow, "colStatusDt"))
+        Assert.Equal(sGoals, GoalsText(fg))
+        Assert.Equal(New Object() {"Short", "Decrease", "Neck", "Met", gCurrentVisitDate},
+                     New Object() {fg(nRow, "colTerm"), fg(nRow, "colAction"), fg(nRow, "colBodyPart"), fg(nRow, "colStatus"), fg(nRow, "colStatusDt")})
         f.Close()
         Assert.Equal(DBNull.Value, Scalar("select body_part_id from phys_exam_plan_goals where visit_id = 1 and body_part = 'Neck'"))
     End Sub
 
     <Fact>
     Public Sub PlanRows_MoveWithTheKeysWhenAllowed_AndCopyAndPasteThroughTheRightClickMenu()
-        Scalar("update system_settings set treatment_row_move = 'Y'")
+        ' The seed allows row moves (system_settings.treatment_row_move).
         Try
             Dim f = DirectCast(OpenScreen("SOAPPlan2"), SOAPPlan2)
             Dim fg = Find(Of C1FlexGrid)(f, "fgSelectedTreatments")
@@ -245,7 +257,6 @@ Public Class SOAPPlan2Tests
             WaitFor(Function() TreatmentIds(fg) = sIds)
             f.Close()
         Finally
-            Scalar("update system_settings set treatment_row_move = NULL")
             Program.SetCurrentVisit(1, 1, 1)
         End Try
     End Sub

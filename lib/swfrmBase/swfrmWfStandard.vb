@@ -19,13 +19,39 @@ Namespace Melralin.Solutions.swfrmWfStandard
         End Sub
 
         ''' <summary>
-        ''' The screen's own layout fills the client area its designer gave it; the standard panel
-        ''' goes beside it.
+        ''' The screen's own layout fills the client area its designer gave it (or reaches past it);
+        ''' the standard panel goes beside it.
         ''' </summary>
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-            Me.ClientSize = New Size(Me.ClientSize.Width + pnlStandard.Width, Me.ClientSize.Height)
+            Dim nWidth As Integer = Me.ClientSize.Width - pnlStandard.Width
+            For Each oControl As Control In Me.Controls
+                If oControl IsNot pnlStandard AndAlso oControl.Dock = DockStyle.None Then nWidth = Math.Max(nWidth, oControl.Right)
+            Next
+            Me.ClientSize = New Size(Math.Max(Me.ClientSize.Width, nWidth) + pnlStandard.Width, Me.ClientSize.Height)
             MyBase.OnLoad(e)
         End Sub
+
+        ''' <summary>The screen's first and second ink pictures in tab order, whose overlays the ink toolbars bind to.</summary>
+        Public ReadOnly Property swInkPicture As inkcontrols.swInkPicture
+            Get
+                Return InkPictures(Me).ElementAtOrDefault(0)
+            End Get
+        End Property
+
+        Public ReadOnly Property swInkPicture2 As inkcontrols.swInkPicture
+            Get
+                Return InkPictures(Me).ElementAtOrDefault(1)
+            End Get
+        End Property
+
+        Private Shared Function InkPictures(ByVal oParent As Control) As List(Of inkcontrols.swInkPicture)
+            Dim aList As New List(Of inkcontrols.swInkPicture)
+            For Each oChild As Control In oParent.Controls
+                If TypeOf oChild Is inkcontrols.swInkPicture Then aList.Add(DirectCast(oChild, inkcontrols.swInkPicture))
+                aList.AddRange(InkPictures(oChild))
+            Next
+            Return aList.OrderBy(Function(p) p.TabIndex).ToList()
+        End Function
 
         ''' <summary>
         ''' Puts a plain text box in place of each pen number box X that has one beside it named XTxt:
