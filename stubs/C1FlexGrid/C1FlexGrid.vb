@@ -565,6 +565,22 @@ Namespace C1.Win.C1FlexGrid
             Invalidate()
         End Sub
 
+        ' Sets the height of each row below the fixed ones to its tallest text at its column's width,
+        ' wrapped where the cell's style wraps; never below the default height.
+        Public Sub AutoSizeRows()
+            CalcLayout()
+            For r As Integer = _rows.Fixed To _rows.Count - 1
+                Dim h As Integer = _rows.DefaultSize
+                For c As Integer = 0 To _cols.Count - 1
+                    Dim t As String = GetDataDisplay(r, c)
+                    If t = "" OrElse _colW(c) = 0 Then Continue For
+                    Dim st As CellStyle = ResolveStyle(r, c)
+                    h = Math.Max(h, TextRenderer.MeasureText(t, st.Font, New Size(Math.Max(1, _colW(c) - 4), 0), TextFlags(st)).Height + 4)
+                Next
+                _rows(r).Height = h
+            Next
+        End Sub
+
         ' Sets the width of a column to its widest text, no wider than the grid.
         Public Sub AutoSizeCol(ByVal col As Integer)
             Dim w As Integer = 0
