@@ -47,8 +47,8 @@ Namespace Melralin.Solutions.globals
             Dim RowHeight As Integer
         End Structure
 
-        ''' <summary>The plan rows last copied (PlanCopy), for pasting into another visit's plan.</summary>
-        Public gPlanCopyList As New ArrayList
+        ''' <summary>The plan rows last copied, for pasting into another visit's plan.</summary>
+        Public gPlanCopyList As New List(Of PlanCopy)
 #End Region
 
         ''' <summary>
