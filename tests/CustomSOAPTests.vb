@@ -25,15 +25,6 @@ Public Class CustomSOAPTests
         Next
     End Sub
 
-    ''' <summary>A mouse click on the middle of a row's first cell, as the grid gets it from the window.</summary>
-    Private Shared Sub ClickRow(ByVal fg As C1.Win.C1FlexGrid.C1FlexGrid, ByVal nRow As Integer)
-        Dim rc As Rectangle = fg.GetType().GetMethod("CellRect", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fg, New Object() {nRow, 0})
-        Dim e As New MouseEventArgs(MouseButtons.Left, 1, rc.X + rc.Width \ 2, rc.Y + rc.Height \ 2, 0)
-        For Each sMethod In New String() {"OnMouseDown", "OnMouseUp", "OnClick"}
-            GetType(Control).GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fg, New Object() {e})
-        Next
-    End Sub
-
     Private Shared Function Member(ByVal f As Form, ByVal sName As String) As Object
         Return f.GetType().GetProperty(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
@@ -190,9 +181,9 @@ Public Class CustomSOAPTests
                 Assert.Equal("Area", Find(Of swTextBox)(dlg, "txtTag").Text)
                 Press(dlg, "btnFinished")                                                ' nothing picked: asks, No
                 Assert.True(bAsked)
-                ClickRow(fg, 0) : ClickRow(fg, 2)
+                ClickCell(fg, 0, 0) : ClickCell(fg, 2, 0)
                 Press(dlg, "btnStartOver")
-                ClickRow(fg, 0) : ClickRow(fg, 1) : ClickRow(fg, 3)
+                ClickCell(fg, 0, 0) : ClickCell(fg, 1, 0) : ClickCell(fg, 3, 0)
                 Press(dlg, "btnFinished")
             End Sub,
             Sub(mb)

@@ -71,6 +71,16 @@ Public Module ScreenHelpers
         Return DirectCast(f.Controls.Find(sName, True).Single(), T)
     End Function
 
+    ''' <summary>A mouse click on the middle of a grid cell, as the grid gets it from the window.</summary>
+    Public Sub ClickCell(ByVal fg As C1.Win.C1FlexGrid.C1FlexGrid, ByVal nRow As Integer, ByVal nCol As Integer)
+        fg.ShowCell(nRow, nCol)
+        Dim rc As Rectangle = fg.GetType().GetMethod("CellRect", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fg, New Object() {nRow, nCol})
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, rc.X + rc.Width \ 2, rc.Y + rc.Height \ 2, 0)
+        For Each sMethod In New String() {"OnMouseMove", "OnMouseDown", "OnMouseUp", "OnClick"}
+            GetType(Control).GetMethod(sMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fg, New Object() {e})
+        Next
+    End Sub
+
     Public Function Scalar(ByVal sSQL As String) As Object
         Return New SqlCommand(sSQL, gDBConnection3).ExecuteScalar()
     End Function

@@ -19,17 +19,6 @@ Public Class SOAPObjectiveTests
         Return fg.Rows(RowOf(fg, sArea)).Style.Name
     End Function
 
-    ''' <summary>A mouse click on the middle of a cell, as the grid gets it from the window.</summary>
-    Private Shared Sub ClickCell(ByVal fg As C1FlexGrid, ByVal sArea As String, ByVal nCol As Integer)
-        Dim nRow As Integer = RowOf(fg, sArea)
-        fg.ShowCell(nRow, nCol)
-        Dim rc As Rectangle = fg.GetType().GetMethod("CellRect", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fg, New Object() {nRow, nCol})
-        Dim e As New MouseEventArgs(MouseButtons.Left, 1, rc.X + rc.Width \ 2, rc.Y + rc.Height \ 2, 0)
-        For Each sMethod In New String() {"OnMouseDown", "OnMouseUp", "OnClick"}
-            GetType(Control).GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fg, New Object() {e})
-        Next
-    End Sub
-
     <Fact>
     Public Sub Objective_ShowsTheSoapRowOnItsTabs_AndSavesAChange()
         Dim f = OpenScreen("SOAPObjective")
@@ -50,12 +39,12 @@ Public Class SOAPObjectiveTests
         Assert.Equal(Scalar("select count(*) from subluxation_areas where status = 'Active'"), fg.Rows.Count - 1)
         Assert.Equal("Selected", StyleOf(fg, "C5"))                                  ' seeded PRS
         Assert.Equal("Prior", StyleOf(fg, "L5"))                                     ' seeded PL, prior
-        ClickCell(fg, "C2", 1)
+        ClickCell(fg, RowOf(fg, "C2"), 1)
         Assert.Equal("Selected", StyleOf(fg, "C2"))
         fg.StartEditing(RowOf(fg, "C2"), 2)
         Assert.Equal("|PR|PL|PRS|PLS|PRI|PLI|", fg.ComboList)
         fg.Editor.Text = "PLS"
-        ClickCell(fg, "C5", 1)                                                       ' ends the edit, unmarks C5
+        ClickCell(fg, RowOf(fg, "C5"), 1)                                                       ' ends the edit, unmarks C5
         Assert.Equal("Normal", StyleOf(fg, "C5"))
         Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
         f.Close()
@@ -75,8 +64,8 @@ Public Class SOAPObjectiveTests
         Dim f = OpenScreen("SOAPObjective")
         Dim fg = Find(Of C1FlexGrid)(f, "fgFixation")
         Assert.Equal("Selected", StyleOf(fg, "T4"))                                  ' seeded PR
-        ClickCell(fg, "T4", 1)
-        ClickCell(fg, "Sacrum", 1)
+        ClickCell(fg, RowOf(fg, "T4"), 1)
+        ClickCell(fg, RowOf(fg, "Sacrum"), 1)
         Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
         f.Close()
         Assert.Equal(26, Scalar("select fixation_area_id from phys_exam_fixation where visit_id = 1"))

@@ -237,22 +237,6 @@ Public Class SOAPTreatmentTests
         c.GetType().GetMethod(sMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
-    ''' <summary>Clicks a grid cell with the mouse: finds a point over it, then presses, releases and clicks there.</summary>
-    Private Shared Sub ClickCell(ByVal fg As C1FlexGrid, ByVal nRow As Integer, ByVal nCol As Integer)
-        For y As Integer = 1 To fg.Height - 1 Step 4
-            For x As Integer = 1 To fg.Width - 1 Step 4
-                Raise(fg, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
-                If fg.MouseRow = nRow AndAlso fg.MouseCol = nCol Then
-                    Raise(fg, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
-                    Raise(fg, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
-                    Raise(fg, "OnClick", EventArgs.Empty)
-                    Exit Sub
-                End If
-            Next
-        Next
-        Throw New InvalidOperationException("cell not shown")
-    End Sub
-
     ''' <summary>Clicks a log cell (which opens its combo), picks the text and closes the list.</summary>
     Private Shared Sub PickInCombo(ByVal fg As C1FlexGrid, ByVal nRow As Integer, ByVal nCol As Integer, ByVal sText As String)
         fg.Select(nRow, nCol)
