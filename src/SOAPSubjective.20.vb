@@ -522,7 +522,7 @@ Partial Public Class SOAPSubjective
                 txtDiagnosis2_LostFocus(txtDiagnosis2, System.EventArgs.Empty)
             End If
             ' Moving focus to a label makes the text boxes actually lose focus after the click.
-            Me.ActiveControl = SwLabel7
+            Me.ActiveControl = If(NewSubjective, SwLabel7, SwLabel17)
         End If
     End Sub
 

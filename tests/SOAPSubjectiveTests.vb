@@ -163,19 +163,23 @@ Public Class SOAPSubjectiveTests
     Public Sub WithTheSetting_TheCommentBoxGrowsOnFocus_AndShrinksOnAClickOutside()
         gExpandNotesText = True
         Try
-            Dim f = OpenScreen("SOAPSubjective")
-            Dim txt = Find(Of swTextBox)(f, "txtDiagnosis2")
-            Dim nHeight As Integer = txt.Height
-            f.Activate()
-            txt.Focus()
-            Application.DoEvents()
-            Assert.Equal(nHeight + 400, txt.Height)
-            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                Invoke(f, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-            Assert.Equal(nHeight, txt.Height)
-            f.Close()
+            For Each nVisit In {1, 2}                                                   ' panels, then the older tabs
+                Program.SetCurrentVisit(1, 1, nVisit)
+                Dim f = OpenScreen("SOAPSubjective")
+                Dim txt = Find(Of swTextBox)(f, If(nVisit = 1, "txtDiagnosis2", "txtDiagnosis"))
+                Dim nHeight As Integer = txt.Height
+                f.Activate()
+                txt.Focus()
+                Application.DoEvents()
+                Assert.Equal(nHeight + 400, txt.Height)
+                GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                    Invoke(f, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                Assert.Equal(nHeight, txt.Height)
+                f.Close()
+            Next
         Finally
             gExpandNotesText = False
+            Program.SetCurrentVisit(1, 1, 1)
         End Try
     End Sub
 
