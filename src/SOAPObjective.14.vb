@@ -26,9 +26,9 @@ Partial Public Class SOAPObjective
 
     Private Sub SwTextBox6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SwTextBox6.LostFocus
         If gExpandNotesText Then
-            If SwTextBox6.Height > 300 Then
-                SwTextBox6.Location += New Point(0, 300)
-                SwTextBox6.Height -= 300
+            If SwTextBox6.Height > 200 Then
+                SwTextBox6.Location += New Point(0, 200)
+                SwTextBox6.Height -= 200
             End If
         End If
     End Sub
@@ -75,7 +75,7 @@ Partial Public Class SOAPObjective
     ''' Every tab page and these three labels share one click handler. A click inside a note box
     ''' goes to the box itself and never reaches this handler.
     ''' </summary>
-    Private Sub TabPage1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabPage1.MouseClick, TabPage2.MouseClick, TabPage3.MouseClick, TabPage4.MouseClick, TabPage5.MouseClick, TabPage6.MouseClick, TabPage7.MouseClick, TabPage8.MouseClick, TabPage9.MouseClick, TabPage10.MouseClick, TabPage11.MouseClick, TabPage12.MouseClick, TabPage13.MouseClick, TabPage14.MouseClick, TabPage15.MouseClick, SwLabel2.MouseClick, SwLabel10.MouseClick, SwLabel27.MouseClick
+    Private Sub TabPage1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabPage1.MouseClick, TabPage2.MouseClick, TabPage3.MouseClick, TabPage4.MouseClick, TabPage5.MouseClick, TabPage6.MouseClick, TabPage7.MouseClick, TabPage8.MouseClick, TabPage9.MouseClick, TabPage10.MouseClick, TabPage11.MouseClick, TabPage12.MouseClick, TabPage13.MouseClick, TabPage14.MouseClick, TabPage15.MouseClick, TabPage16.MouseClick, SwLabel2.MouseClick, SwLabel10.MouseClick, SwLabel27.MouseClick
         OutsideClick(sender, e)
     End Sub
 

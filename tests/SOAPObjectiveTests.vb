@@ -114,6 +114,14 @@ Public Class SOAPObjectiveTests
             Assert.Equal(nHeight + 300, txt.Height)
             Find(Of swCycleButton)(f, "cbtnCervReg").Focus()
             Assert.Equal(nHeight, txt.Height)
+            For Each box In {Find(Of swTextBox)(f, "SwTextBox6"), Find(Of swTextBox)(f, "txtFixationNotes")}     ' Knee, Fixation
+                Find(Of TabControl)(f, "TabControl1").SelectedTab = box.Parent
+                nHeight = box.Height
+                box.Focus()
+                Assert.True(box.Height > nHeight)
+                GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box.Parent, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                Assert.Equal(nHeight, box.Height)
+            Next
             f.Close()
         Finally
             gExpandNotesText = False
