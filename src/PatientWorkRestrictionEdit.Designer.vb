@@ -447,7 +447,6 @@ Partial Class PatientWorkRestrictionEdit
         '
         Me.tpRestrictions1.Controls.Add(Me.dtpRestriction_1_dt)
         Me.tpRestrictions1.Controls.Add(Me.dtpRestriction_3_dt)
-        Me.tpRestrictions1.Controls.Add(Me.SwRadioButton32)
         Me.tpRestrictions1.Controls.Add(Me.dtpRestriction_2_dt)
         Me.tpRestrictions1.Controls.Add(Me.SwLabel8)
         Me.tpRestrictions1.Controls.Add(Me.SwLabel7)
@@ -499,7 +498,7 @@ Partial Class PatientWorkRestrictionEdit
         'SwRadioButton32
         '
         Me.SwRadioButton32.BackColor = System.Drawing.Color.Transparent
-        Me.SwRadioButton32.Location = New System.Drawing.Point(122, 126)
+        Me.SwRadioButton32.Location = New System.Drawing.Point(109, 3)
         Me.SwRadioButton32.Name = "SwRadioButton32"
         Me.SwRadioButton32.Size = New System.Drawing.Size(93, 24)
         Me.SwRadioButton32.TabIndex = 1
@@ -903,6 +902,7 @@ Partial Class PatientWorkRestrictionEdit
         Me.SwPanel14.Controls.Add(Me.SwRadioButton4)
         Me.SwPanel14.Controls.Add(Me.SwRadioButton3)
         Me.SwPanel14.Controls.Add(Me.SwRadioButton2)
+        Me.SwPanel14.Controls.Add(Me.SwRadioButton32)
         Me.SwPanel14.Controls.Add(Me.SwRadioButton1)
         Me.SwPanel14.Location = New System.Drawing.Point(13, 123)
         Me.SwPanel14.Name = "SwPanel14"

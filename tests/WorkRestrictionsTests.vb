@@ -73,11 +73,13 @@ Public Class WorkRestrictionsTests
         Dim fgDiagnosis = Find(Of C1FlexGrid)(e, "fgDiagnosis")
         Assert.Equal({True, False, False}, Enumerable.Range(1, 3).Select(Function(i) CBool(fgDiagnosis(i, "select"))))
         Find(Of swCheckBox)(e, "SwCheckBox12").Checked = True                  ' x-ray
+        Find(Of swRadioButton)(e, "SwRadioButton32").Checked = True            ' lifting 1-10 lbs., then 51-70 lbs.
+        Find(Of swRadioButton)(e, "SwRadioButton4").Checked = True
         fgDiagnosis(2, "select") = True
         Assert.True(DirectCast(e, swfrmBase.swfrmBase).Save())
         e.Close()
         f.Close()
-        Assert.Equal("Y", Scalar("select action_xray from patient_work_restriction where restriction_id = 1"))
+        Assert.Equal("Y 51-70 lbs.", Scalar("select action_xray || ' ' || lifting from patient_work_restriction where restriction_id = 1"))
         Assert.Equal("1:Y 3:Y 4:", Scalar("select group_concat(diagnostic_id || ':' || include_in_report, ' ') from (select * from patient_work_restriction_diagnosis " &
                                           "where restriction_id = 1 order by diagnostic_id)"))
     End Sub
