@@ -221,7 +221,7 @@ Public Class CustomSOAP
                     ElseIf tempControl.MyOriginalPhrase <> "" And tempControl.Checked = False Then
                         'this should only handle clearing the originals
                         AuditInsert(ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, tempControl.MyOriginalPhrase, "", "phys_exam_custom", nButton_Id.ToString, "M")
-                        LogVisitChanges(gnCurrentVisitId, "phys_exam_custom", nButton_Id.ToString, tempControl.MyPhrase, tempControl.MyOriginalPhrase)
+                        LogVisitChanges(gnCurrentVisitId, "phys_exam_custom", nButton_Id.ToString, "", tempControl.MyOriginalPhrase)
                     End If
 
                 End If
@@ -368,9 +368,9 @@ Public Class CustomSOAP
                 If tempControl.Checked Then tempControl.Checked = False
             End If
         Next
-        ' bLoading is not set here, so re-checking each saved button runs the CheckedChanged
-        ' handler on the saved phrase.
+        bLoading = True
         LoadSelectedButtons() 'reload the selected buttons
+        bLoading = False
         Return True
     End Function
 

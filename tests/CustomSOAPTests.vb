@@ -152,20 +152,28 @@ Public Class CustomSOAPTests
             Dim f = OpenCustom(101)
             Dim b1 = Button(f, 1)
             b1.Checked = True
+            Using d As New DialogDriver(Sub(dlg) Press(dlg, "swButtonSave", "swButtonClose"))
+                Button(f, 5).Checked = True                                             ' editable: CustomEdit
+            End Using
             Assert.True(f.Save())
             Const sPhrase As String = "Ms. Doe reports neck pain since the accident on 01/02/2026."
             Assert.Equal(sPhrase, Scalar("select phrase from phys_exam_custom where visit_id = 2 and screen_id = 101 and button_id = 1 and category = 'History'"))
             Assert.Equal(sPhrase, Scalar("select new_value from audit_trail where visit_id = 2 and table_name = 'phys_exam_custom' and column_name = '1' and original_value = ''"))
             Assert.Equal(sPhrase, Scalar("select new_value from visit_changes where visit_id = 2 and table_name = 'phys_exam_custom' and key_value = '1'"))
             b1.Checked = False
-            f.ResetScreen()
+            Using d As New DialogDriver()
+                f.ResetScreen()
+                Assert.True(d.AllAnswered)                                              ' no CustomEdit for button 5
+            End Using
             Assert.True(b1.Checked)
             Assert.Equal(sPhrase, b1.MyPhrase)
             b1.Checked = False
+            Button(f, 5).Checked = False
             f.Save()
             f.Close()
             Assert.Equal(0, CInt(Scalar("select count(*) from phys_exam_custom where visit_id = 2 and screen_id = 101")))
             Assert.Equal(sPhrase, Scalar("select original_value from audit_trail where visit_id = 2 and column_name = '1' and new_value = ''"))
+            Assert.Equal(sPhrase, Scalar("select old_value from visit_changes where visit_id = 2 and key_value = '1' and new_value = ''"))
         Finally
             Program.SetCurrentVisit(1, 1, 1)
         End Try
