@@ -501,8 +501,8 @@ Partial Public Class SOAPPlan2
     End Sub
 
     ''' <summary>
-    ''' Writes every queued entry to the audit trail under table "visits". PlanAudit is not emptied
-    ''' here, so each call writes all entries collected since it was last cleared.
+    ''' Writes every queued entry to the audit trail under table "visits", then empties PlanAudit so
+    ''' the next save writes only what changed after this one.
     ''' </summary>
     Private Sub PerformAudits()
         Dim audHolder As StructAudits
@@ -514,6 +514,7 @@ Partial Public Class SOAPPlan2
                 audHolder.OriginalValue, audHolder.CurrentValue, "visits", audHolder.Column, "M")
             nIndex += 1
         End While
+        PlanAudit.Clear()
     End Sub
 
     Public Overrides Function EraseFormData() As Boolean

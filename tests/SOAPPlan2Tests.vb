@@ -129,6 +129,7 @@ Public Class SOAPPlan2Tests
             Find(Of swButton)(f, "pbRemove").PerformClick()
 
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
+            Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())                    ' no change: no audit row again
             f.Close()
             Assert.Equal("3|week|15|4|week|2|To reduce swelling", RowText("select freq_count, freq, freq_time, freq_duration, freq_duration_span, " &
                 "diagnostic_id, purpose from phys_exam_treatments where visit_id = 2 and treatment_id = 4"))
