@@ -99,6 +99,7 @@ Partial Public Class SOAPTreatment
             AuditInsert(Me.ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, Audit.OriginalValue, Audit.CurrentValue, "visits", Audit.Column, "M")
             xCount += 1
         End While
+        PlanAudit.Clear()
     End Sub
 
     Public Overrides Function EraseFormData() As Boolean
@@ -393,7 +394,7 @@ Partial Public Class SOAPTreatment
             thisrow.Item(9) = sNullToEmpty(reader("comments"))
 
             ' Columns 10–11 hold the ids. Columns 12–21 repeat the loaded values of columns 0–9,
-            ' so the row keeps what was loaded even after edits.
+            ' so the row keeps what was loaded or last saved even after edits.
             thisrow.Item(10) = intNullToEmpty(reader("treatment_area_id"))
             thisrow.Item(11) = intNullToEmpty(reader("exercise_id"))
             thisrow.Item(12) = sNullToEmpty(reader("area"))

@@ -31,8 +31,8 @@ Partial Public Class SOAPTreatment
                         strInsert = strInsert & gnCurrentVisitId.ToString & "," & CLng(dr.Item(10)).ToString & "," & CLng(dr.Item(11)).ToString & "," & "'" & Replace(Me.NothingToEmptyString(dr.Item(1)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(3)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(4)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(5)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(6)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(7)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(8)), "'", "''") & "'," & "'" & Replace(Me.NothingToEmptyString(dr.Item(9)), "'", "''") & "',"
                         strInsert = strInsert & " 1, dbo.offsetdate(" & gTimeOffset.ToString & "))"
                         dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, strInsert)
-                        ' Columns 12 to 21 hold the values that columns 0 to 9 had when loaded, so
-                        ' an empty column 12 marks the row as newly added.
+                        ' Columns 12 to 21 hold the values that columns 0 to 9 had when loaded or
+                        ' last saved, so an empty column 12 marks the row as newly added.
                         If Me.NothingToEmptyString(dr.Item(12)) = "" Then
                             If dr.Item(1) <> Nothing And dr.Item(1) <> "" Then
                                 ' The audit text is the location, the area and then the
@@ -58,6 +58,9 @@ Partial Public Class SOAPTreatment
                                 PlanAudit.Add(su)
                             End If
                         End If
+                        For nCol As Integer = 0 To 9
+                            dr.Item(nCol + 12) = dr.Item(nCol)
+                        Next
                     End If
                 End If
                 i = i + 1

@@ -52,6 +52,7 @@ Public Class SOAPTreatmentTests
             fgTreatments.Row = nRows                                           ' C5
             Find(Of swButton)(f, "pbRemove").PerformClick()
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
+            Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())             ' no change: no audit row again
             f.Close()
             Assert.Equal(nRows, Scalar("select count(*) from phys_exam_daily_treatments_detail where visit_id = 2"))
             Assert.Equal(1, Scalar("select count(*) from phys_exam_daily_treatments_detail where visit_id = 2 and area = 'L4' and area_location = 'Right' and treatment_details = 'TENS for 15 minutes' and treatment_id = 3"))
@@ -86,6 +87,7 @@ Public Class SOAPTreatmentTests
             fgLog.Row = r + 1
             Find(Of swButton)(f, "pbRemoveLog").PerformClick()
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
+            Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())             ' no change: no audit row again
             f.Close()
             Const sRow As String = "from phys_exam_daily_treatments_log where visit_id = 2 and treatment_area_id = 31 and exercise_id = 4"
             Assert.Equal(1, Scalar("select count(*) " & sRow & " and area_location = 'Left' and set1_reps = '10' and set1_no = '3'"))
