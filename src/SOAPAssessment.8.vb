@@ -157,10 +157,9 @@ Partial Public Class SOAPAssessment
 				' throws InvalidCastException for any other type instead of skipping it.
 				StructCurrentComplaint = DirectCast(ComplaintArray(Index), melralin.solutions.globals.swglobals.structPatientCompliants)
 				' The original assessments are recorded only while bFormLoaded is False. Once it
-				' is True, later calls leave OriginalAssessments as it was, so it stays the
-				' first-load baseline that later changes are compared against. Nothing here clears
-				' OriginalAssessments, so each call made before bFormLoaded turns True appends a
-				' full set of entries again.
+				' is True, later calls leave OriginalAssessments as it was; each save then moves it
+				' to the values saved (CreateAudit). Nothing here clears OriginalAssessments, so
+				' each call made before bFormLoaded turns True appends a full set of entries again.
 				If Not Me.bFormLoaded Then
 					' All three fields are overwritten on every pass before the Add, so nothing
 					' from the previous complaint carries over into the next recorded entry.

@@ -186,6 +186,8 @@ Partial Public Class SOAPAssessment
                     auditstruc.Column = "Assessment Today"
                     AssessmentAudit.Add(auditstruc)
                 End If
+                os.AssessmentToday = CurrentValue
+                OriginalAssessments(ctr) = os
             End If
             ctr = ctr + 1
         Loop
@@ -205,6 +207,7 @@ Partial Public Class SOAPAssessment
 
             ctr = ctr + 1
         Loop
+        AssessmentAudit.Clear()
     End Sub
     ''' <summary>
     ''' Only unchecks the buttons on screen. Nothing is written until the next update.

@@ -56,12 +56,14 @@ Public Class SOAPAssessmentTests
             rb.Checked = False
         Next
         Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
+        Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())                     ' no change: no audit row again
         f.Close()
         Assert.Equal(sNew, StoredAssessment(1))
         Assert.Equal(DBNull.Value, Scalar("select assessment_today from patient_complaints where complaint_id = 2"))
         Dim sAudit As String = "from audit_trail where screen_id = 72 and table_name = 'visits' and column_name = 'Assessment Today' and original_value like 'Neck%' order by audit_id desc"
         Assert.Equal("Neck" & vbCrLf & sWas, Scalar("select top 1 original_value " & sAudit))
         Assert.Equal("Neck" & vbCrLf & sNew, Scalar("select top 1 new_value " & sAudit))
+        Assert.Equal(1, Scalar("select count(*) from audit_trail where screen_id = 72 and original_value = 'Neck" & vbCrLf & sWas & "'"))
     End Sub
 
     <Fact>
