@@ -364,6 +364,7 @@ Partial Public Class SOAPSubjective
 
                         Me.CompaintsAudit.Add(structAudit)
                     End If
+                    struct.FeelingToday = CurrentValue
                 Else
                     If Not CurrentValue = struct.PainToday Then
                         Dim structAudit As StructAudits
@@ -373,7 +374,10 @@ Partial Public Class SOAPSubjective
 
                         Me.CompaintsAudit.Add(structAudit)
                     End If
+                    struct.PainToday = CurrentValue
                 End If
+                ' What is saved is the original the next save compares against.
+                Me.OriginalSubjectives(i) = struct
 
             End If
 

@@ -61,6 +61,7 @@ Public Class SOAPSubjectiveTests
         Radio(f, "pnlF1", sFeeling).Checked = True
         Radio(f, "pnlP1", sPain).Checked = True
         Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
+        Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())                     ' no change: no audit row again
         f.Close()
         Assert.Equal(sFeeling, FirstComplaint("feeling_today"))
         Assert.Equal(sPain, FirstComplaint("pain_level"))
