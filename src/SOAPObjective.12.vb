@@ -54,6 +54,7 @@ Partial Public Class SOAPObjective
         If OriginalSubluxations <> CurrentSubluxations Then
             swglobals.AuditInsert(ZScreenId, gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, OriginalSubluxations, CurrentSubluxations, "visits", "Subluxation", "M")
         End If
+        OriginalSubluxations = CurrentSubluxations
         If gRunningQuixote Then
             If gEnableSOAPAutoGenForQuixote Then
                 ' Started after the rows are saved so the report reads this visit's new data. As a
@@ -277,6 +278,7 @@ Partial Public Class SOAPObjective
         End While
         dr.Close()
         'there is a separate update for this
+        OriginalSubluxations = ""
         For Each r In Me.fgSubluxation.Rows
             If r.Index <> 0 Then
                 If r.Style.Name = "Selected" Then
@@ -324,6 +326,7 @@ Partial Public Class SOAPObjective
 
         dr.Close()
         'there is a separate update for this
+        OriginalFixations = ""
         For Each r In Me.fgFixation.Rows
             If r.Index <> 0 Then
                 If r.Style.Name = "Selected" Then
@@ -378,6 +381,7 @@ Partial Public Class SOAPObjective
             ' exception goes to GlobalErrorHandler.
             sql = "delete from phys_exam_subluxation where visit_id = " & gnCurrentVisitId.ToString
             dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sql)
+            CurrentSubluxations = ""
 
             For Each r In Me.fgSubluxation.Rows
                 If r.Index <> 0 Then

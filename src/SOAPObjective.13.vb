@@ -24,6 +24,7 @@ Partial Public Class SOAPObjective
             sFixSQL = "delete from phys_exam_fixation where visit_id = " & gnCurrentVisitId.ToString()
             dbHelper.ExecuteNonQuery(gDBConnection1, _
                    CommandType.Text, sFixSQL)
+            CurrentFixations = ""
 
             For Each rRow In fgFixation.Rows
 

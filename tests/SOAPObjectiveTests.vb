@@ -47,6 +47,12 @@ Public Class SOAPObjectiveTests
         ClickCell(fg, RowOf(fg, "C5"), 1)                                                       ' ends the edit, unmarks C5
         Assert.Equal("Normal", StyleOf(fg, "C5"))
         Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
+        Dim sAudits As String = "select count(*) from audit_trail where visit_id = 1 and column_name = 'Subluxation'"
+        Dim nAudits As Integer = Scalar(sAudits)
+        Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())                     ' no change
+        DirectCast(f, swfrmBase.swfrmBase).ResetScreen()
+        Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())                     ' reset, no change
+        Assert.Equal(nAudits, Scalar(sAudits))
         f.Close()
         Assert.Equal("PLS", Scalar("select description from phys_exam_subluxation where visit_id = 1 and subluxation_area_id = 3 and prior_subluxation is null"))
         Assert.Equal(2, Scalar("select count(*) from phys_exam_subluxation where visit_id = 1"))
