@@ -224,6 +224,8 @@ Public Class CustomSOAP
                         LogVisitChanges(gnCurrentVisitId, "phys_exam_custom", nButton_Id.ToString, tempControl.MyPhrase, tempControl.MyOriginalPhrase)
                     End If
 
+                    ' What is saved is the original the next save compares against.
+                    If tempControl.Checked Then tempControl.MyOriginalPhrase = tempControl.MyPhrase Else tempControl.MyOriginalPhrase = ""
                 End If
 
                 nCount = nCount + 1

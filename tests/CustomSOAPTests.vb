@@ -157,6 +157,8 @@ Public Class CustomSOAPTests
             Assert.Equal(sPhrase, Scalar("select phrase from phys_exam_custom where visit_id = 2 and screen_id = 101 and button_id = 1 and category = 'History'"))
             Assert.Equal(sPhrase, Scalar("select new_value from audit_trail where visit_id = 2 and table_name = 'phys_exam_custom' and column_name = '1' and original_value = ''"))
             Assert.Equal(sPhrase, Scalar("select new_value from visit_changes where visit_id = 2 and table_name = 'phys_exam_custom' and key_value = '1'"))
+            Assert.True(f.Save())                                                       ' no change: no audit row again
+            Assert.Equal(1, Scalar("select count(*) from audit_trail where visit_id = 2 and table_name = 'phys_exam_custom'"))
             b1.Checked = False
             f.ResetScreen()
             Assert.True(b1.Checked)
