@@ -48,6 +48,8 @@ Partial Public Class DutiesDuress
 
     Public Overrides Function SaveComplete() As Boolean
         PerformAudit()
+        aPlanAudit.Clear()
+        Prev_Audit = Plan_Audit
         Return True
     End Function
 

@@ -69,6 +69,8 @@ Public Class FunctionLimits
 
     Public Overrides Function SaveComplete() As Boolean
         Call PerformAudit()
+        aPlanAudit.Clear()
+        Prev_Audit = Plan_Audit
         Return True
     End Function
 

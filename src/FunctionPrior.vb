@@ -56,6 +56,8 @@ Public Class FunctionPrior
         'Called from SaveData
         SaveComplete = True
         PerformAudit()
+        aPlanAudit.Clear()
+        Prev_Audit = Plan_Audit
     End Function
     Public Overrides Function ScreenHasDataCustom() As Boolean
         'called from NoteHasData
@@ -416,8 +418,8 @@ Public Class FunctionPrior
     ''' Writes the queued add and remove entries to the audit trail.
     ''' </summary>
     Private Sub PerformAudit()
-        ' Nothing is written unless the saved set differs from the one loaded. When it does
-        ' differ, every queued add and remove entry is written.
+        ' Nothing is written unless the saved set differs from the one loaded or last saved.
+        ' When it does differ, every queued add and remove entry is written.
         If Prev_Audit = Plan_Audit Then Exit Sub
 
         Dim ps As StructAudits

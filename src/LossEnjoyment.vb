@@ -4,8 +4,8 @@ Imports C1.Win.C1FlexGrid
 Public Class LossEnjoyment
 
     ''' <summary>
-    ''' Prev_Audit holds the item ids present at load, and Plan_Audit holds the ids written at save.
-    ''' aPlanAudit holds one entry per add or remove made after loading.
+    ''' Prev_Audit holds the item ids present at load or the last save, and Plan_Audit holds the ids
+    ''' written at save. aPlanAudit holds one entry per add or remove made since then.
     ''' </summary>
     Private aCollapsedRows As New ArrayList
     Private bLoadComplete As Boolean
@@ -52,6 +52,8 @@ Public Class LossEnjoyment
 
     Public Overrides Function SaveComplete() As Boolean
         PerformAudit()
+        aPlanAudit.Clear()
+        Prev_Audit = Plan_Audit
         Return True
     End Function
 

@@ -68,6 +68,7 @@ Public Class FunctionalScreensTests
         Assert.Equal(CheckEnum.Unchecked, fg.Rows(RowOf(fg, "Needs a cane to walk")).Node.Checked)
         Assert.Equal({"Stands less than 15 minutes", "Walks less than one block", "Cannot climb stairs"}, Listed(f))
         Assert.True(SaveWithComment(f, "Worse after standing."))
+        Assert.True(SaveWithComment(f, "Worse after standing."))                     ' no change: no audit row again
         f.Close()
         Assert.Equal("1;3;4", Saved("select functional_item_id from phys_exam_function_limits where visit_id = 1 order by 1"))
         Assert.Equal("|1 - Walks less than one block;|2 - Needs a cane to walk;|3 - Cannot climb stairs;2 - Needs a cane to walk|", Saved("select original_value, new_value from audit_trail where table_name = 'phys_exam_function_limits' and column_name like '% Functional Limitation' order by audit_id"))
@@ -87,6 +88,10 @@ Public Class FunctionalScreensTests
         ClickRow(fg, "Walks less than one block")                                     ' unticks it
         ClickRow(fg, "Lifting and carrying")
         Assert.True(SaveWithComment(f, "Lifted weights before the accident."))
+        Dim nAudits As Integer = Scalar("select count(*) from audit_trail where table_name = 'phys_exam_function_prior'")
+        ClickRow(fg, "Walks less than one block") : ClickRow(fg, "Walks less than one block")
+        Assert.True(SaveWithComment(f, "Lifted weights before the accident."))       ' as saved before: no audit row
+        Assert.Equal(nAudits, Scalar("select count(*) from audit_trail where table_name = 'phys_exam_function_prior'"))
         f.Close()
         Assert.Equal("11;12;13", Saved("select functional_item_id from phys_exam_function_prior where visit_id = 1 order by 1"))
         Assert.Equal("Lifted weights before the accident.", Scalar("select function_prior_comments from visits_large_text where visit_id = 1"))
@@ -110,10 +115,12 @@ Public Class FunctionalScreensTests
         Find(Of swButtonGeneric)(f, "pbApply").PerformClick()
         Assert.Equal("HeaderNode", fgSelected.Rows(2).Style.Name)
         Assert.True(SaveWithComment(f, "Still works full shifts."))
+        Assert.True(SaveWithComment(f, "Still works full shifts."))                  ' no change: no audit row again
         f.Close()
         Assert.Equal("1|10||;2|25|lower back|", Saved("select duress_loss_item_id, variable1, variable2, variable3 from phys_exam_duties_duress where visit_id = 1 order by 1"))
         Assert.Equal("Still works full shifts.", Scalar("select duties_duress_comments from visits_large_text where visit_id = 1"))
         Assert.Equal("2 - Lifts %1 pounds at work with pain in the %2", Scalar("select new_value from audit_trail where table_name = 'phys_exam_duties_duress'"))
+        Assert.Equal(1, Scalar("select count(*) from audit_trail where table_name = 'phys_exam_duties_duress'"))
         f = OpenScreen("DutiesDuress")
         Assert.Equal({"Works 10 hours a day despite pain", "Lifts 25 pounds at work with pain in the lower back"}, Listed(f))
         f.Close()
@@ -131,7 +138,9 @@ Public Class FunctionalScreensTests
         Find(Of swTextBox)(f, "txtBox1").Text = "three"
         Find(Of swButtonGeneric)(f, "pbApply").PerformClick()
         Assert.True(SaveWithComment(f, "Misses her grandchildren."))
+        Assert.True(SaveWithComment(f, "Misses her grandchildren."))                 ' no change: no audit row again
         f.Close()
+        Assert.Equal(2, Scalar("select count(*) from audit_trail where table_name = 'phys_exam_loss_enjoyment'"))
         Assert.Equal("7|golf;10|three;11|", Saved("select duress_loss_item_id, variable1 from phys_exam_loss_enjoyment where visit_id = 1 order by 1"))
         Assert.Equal("Misses her grandchildren.", Scalar("select loss_enjoyment_comments from visits_large_text where visit_id = 1"))
         f = OpenScreen("LossEnjoyment")
