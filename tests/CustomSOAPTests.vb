@@ -161,7 +161,7 @@ Public Class CustomSOAPTests
             Assert.Equal(sPhrase, Scalar("select new_value from audit_trail where visit_id = 2 and table_name = 'phys_exam_custom' and column_name = '1' and original_value = ''"))
             Assert.Equal(sPhrase, Scalar("select new_value from visit_changes where visit_id = 2 and table_name = 'phys_exam_custom' and key_value = '1'"))
             Assert.True(f.Save())                                                       ' no change: no audit row again
-            Assert.Equal(1, Scalar("select count(*) from audit_trail where visit_id = 2 and table_name = 'phys_exam_custom'"))
+            Assert.Equal(2, Scalar("select count(*) from audit_trail where visit_id = 2 and table_name = 'phys_exam_custom'"))   ' buttons 1 and 5
             b1.Checked = False
             Using d As New DialogDriver()
                 f.ResetScreen()
