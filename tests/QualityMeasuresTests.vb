@@ -23,6 +23,9 @@ Public Class QualityMeasuresTests
         Assert.Equal("8517006", Find(Of swTextBox)(f, "txtSnomed").Text)
         Assert.Equal("1998", Find(Of swTextBox)(f, "txtYearStart").Text)
 
+        Find(Of swComboBox)(f, "cmbBMIException").SelectedValue = "G8938"
+        f.ResetScreen()                                                          ' bmi_exception_code is NULL
+        Assert.Equal(-1, Find(Of swComboBox)(f, "cmbBMIException").SelectedIndex)
         Find(Of swComboBox)(f, "cmbBMIException").SelectedValue = "G8421"
         Find(Of swCheckBox)(f, "SwCheckBox1").Checked = False                    ' fall_assessment_today
         Dim dtpEnd = Find(Of swDateTimePicker)(f, "dtpBedBoundEndDt")

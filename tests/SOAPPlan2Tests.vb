@@ -111,6 +111,13 @@ Public Class SOAPPlan2Tests
             Dim f = OpenScreen("SOAPPlan2")
             Dim fg = Find(Of C1FlexGrid)(f, "fgSelectedTreatments")
             Find(Of swRadioButton)(f, "rbChangePlan").Checked = True
+            SelectTreatment(f, "Electrical stimulation")
+            Assert.Equal("To relax the muscles", Find(Of swTextBox)(f, "txtPurpose").Text)
+            Find(Of swRadioButton)(f, "rbCount2").Checked = True
+            Find(Of inkcontrols.swInkEditNumbers)(f, "txtCountOther").Text = "4"
+            Find(Of swComboBox)(f, "cmbFreqOther").Text = "on a PRN basis"
+            Find(Of swButton)(f, "pbAdd").PerformClick()
+
             SelectTreatment(f, "Ultrasound")
             For Each sName In {"rbCount3", "rbFreqWeek", "rbTime15", "rbDuration4", "rbDurationWeek"}
                 Find(Of swRadioButton)(f, sName).Checked = True
@@ -118,14 +125,8 @@ Public Class SOAPPlan2Tests
             Find(Of swComboBox)(f, "cmbDiagnosis").SelectedIndex = 0
             Find(Of swTextBox)(f, "txtPurpose").Text = "To reduce swelling"
             Find(Of swButton)(f, "pbAdd").PerformClick()
-
-            SelectTreatment(f, "Electrical stimulation")
-            Assert.Equal("To relax the muscles", Find(Of swTextBox)(f, "txtPurpose").Text)
-            Find(Of swRadioButton)(f, "rbCount2").Checked = True
-            Find(Of inkcontrols.swInkEditNumbers)(f, "txtCountOther").Text = "4"
-            Find(Of swButton)(f, "pbAdd").PerformClick()
-            Assert.Equal("2-4", fg(1, 2))
-            fg.Row = 1
+            Assert.Equal("2-4", fg(0, 2))
+            fg.Row = 0
             Find(Of swButton)(f, "pbRemove").PerformClick()
 
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())

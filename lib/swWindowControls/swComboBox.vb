@@ -71,6 +71,28 @@ Namespace Melralin.Solutions.swWindowControls
             If Not bLoading Then MyBase.OnSelectedIndexChanged(e)
         End Sub
 
+        ''' <summary>
+        ''' The list's position chooses no entry: Mono would put a list cleared by SelectedIndex = -1
+        ''' back on its first row.
+        ''' </summary>
+        Protected Overrides ReadOnly Property AllowSelection As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Setting the text to "" clears the choice, as Nothing does (Mono keeps a drop-down list's).
+        ''' </summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                MyBase.Text = If(value = "", Nothing, value)
+            End Set
+        End Property
+
         Public Sub SetDatabaseValue(ByVal oValue As Object) Implements IDataControl.SetDatabaseValue
             Me.SelectedIndex = -1
             If IsDBNull(oValue) OrElse oValue Is Nothing OrElse oItems Is Nothing Then Exit Sub
