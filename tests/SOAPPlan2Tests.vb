@@ -215,6 +215,8 @@ Public Class SOAPPlan2Tests
         Assert.Equal(aExpected, Enumerable.Range(nRow + 1, fg.Rows.Count - nRow - 1).SelectMany(Function(r) {fg(r, "colTerm"), fg(r, "colDescription")}))
         Find(Of swCheckBox)(f, "cbWrapText").Checked = True
         Assert.True(fg.Rows(1).Height > fg.Rows.DefaultSize)
+        Find(Of swCheckBox)(f, "cbWrapText").Checked = False
+        Assert.Equal(fg.Rows.DefaultSize, fg.Rows(1).Height)
         Dim nCount As Integer = fg.Rows.Count
         fg.Row = nCount - 1
         Find(Of swButton)(f, "pbRemoveGoal").PerformClick()

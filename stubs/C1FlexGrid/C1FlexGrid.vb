@@ -744,7 +744,7 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
         Private Shared Function TextFlags(ByVal st As CellStyle) As TextFormatFlags
-            Dim f As TextFormatFlags = TextFormatFlags.NoPrefix Or If(st.WordWrap, TextFormatFlags.WordBreak, TextFormatFlags.EndEllipsis)
+            Dim f As TextFormatFlags = TextFormatFlags.NoPrefix Or If(st.WordWrap, TextFormatFlags.WordBreak, TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine)
             Dim a As String = st.TextAlign.ToString()
             If a.EndsWith("Top") Then
                 f = f Or TextFormatFlags.Top
