@@ -139,6 +139,7 @@ Public Class SOAPTreatmentTests
     Public Sub ProvidersNotesAndMyNotes_LoadAndSave()
         Dim f = OpenScreen("SOAPTreatment")
         Assert.Equal(1, Find(Of swComboBox)(f, "cmbTreatingProvider").SelectedValue)
+        Assert.True(Find(Of swComboBox)(f, "cmbTreatingProvider").Bottom <= Find(Of TabPage)(f, "TabPage1").ClientSize.Height)
         Assert.True(Find(Of swRadioButton)(f, "SwRadioButton1").Checked)       ' No Pain
         Dim txtNotes = Find(Of swTextBox)(f, "SwTextBox1")
         Assert.Equal(Scalar("select notes from phys_exam_daily_treatments where visit_id = 1"), txtNotes.Text)

@@ -81,6 +81,39 @@ Namespace Melralin.Solutions.swfrmBase
             CompleteLoad()
         End Sub
 
+        ''' <summary>
+        ''' Mono lays a tab control's pages out only once it has a handle, taking the tab strip off them
+        ''' then, and scaling resizes the pages before it scales their controls: either would move the
+        ''' pages' anchored controls off their places. So the pages first follow their tab control as it
+        ''' stands; then the tab controls get their handles (reading Handle makes one), and the screen is
+        ''' scaled, with the pages' layout held, after which they anchor their controls where they are.
+        ''' </summary>
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            TabPages(Me).ForEach(Sub(p) p.Bounds = p.Parent.DisplayRectangle)
+            HoldTabPages(Sub() TabPages(Me).ForEach(Sub(p) p.Parent.Handle.ToString()))
+        End Sub
+
+        Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+            HoldTabPages(Sub() MyBase.ScaleCore(dx, dy))
+        End Sub
+
+        Private Sub HoldTabPages(ByVal oLayOut As Action)
+            Dim aPages As List(Of Control) = TabPages(Me)
+            aPages.ForEach(Sub(p) p.SuspendLayout())
+            oLayOut()
+            aPages.ForEach(Sub(p) p.ResumeLayout(False))
+        End Sub
+
+        Private Shared Function TabPages(ByVal oParent As Control) As List(Of Control)
+            Dim aPages As New List(Of Control)
+            For Each oChild As Control In oParent.Controls
+                If TypeOf oChild Is TabPage Then aPages.Add(oChild)
+                aPages.AddRange(TabPages(oChild))
+            Next
+            Return aPages
+        End Function
+
         Private ReadOnly Property HasTable As Boolean
             Get
                 Return Not String.IsNullOrEmpty(ZTableName) AndAlso ZTableName <> NO_TABLE
