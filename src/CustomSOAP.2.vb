@@ -79,10 +79,9 @@ Public Class CustomSOAP
                             ' The template is kept so that unchecking a button can restore it.
                             customCheckBox.MyAdminPhrase = customCheckBox.MyPhrase
                             ' A colour name starting with "FF" means the ARGB integer in
-                            ' button_color is used instead of a named colour. The name must
-                            ' have at least two characters, or Substring throws and the Catch
-                            ' ends loading of the remaining rows.
-                            If dr(5).ToString.Substring(0, 2) <> "FF" Then
+                            ' button_color is used instead of a named colour. A shorter or
+                            ' null name is treated as a named colour.
+                            If Not dr(5).ToString.StartsWith("FF") Then
                                 customCheckBox.MyColor = Color.FromName(dr(5).ToString)
                             Else
                                 customCheckBox.MyColor = Color.FromArgb(dr.Item(3))
@@ -316,7 +315,9 @@ Public Class CustomSOAP
                 End If
             End If
         Next
+        bLoading = True
         LoadSelectedButtons()
+        bLoading = False
         Return True
     End Function
 End Class
