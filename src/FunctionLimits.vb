@@ -424,7 +424,7 @@ Public Class FunctionLimits
             Dim myDataRow As Row
             Dim myNodeData As swglobals.NodeData = CType(curNode.Row.UserData, swglobals.NodeData)
             Dim myTempNodeData As swglobals.NodeData
-            Dim DeletedRow As String = ""
+            Dim DeletedRow As String = Nothing
 
             For Each myDataRow In fgSelectedItems.Rows
                 If myDataRow.Index > 0 Then
@@ -439,7 +439,7 @@ Public Class FunctionLimits
                 End If
             Next
 
-            If bLoadComplete Then
+            If bLoadComplete AndAlso Not DeletedRow Is Nothing Then
                 Dim Audits As New StructAudits
                 Audits.CurrentValue = ""
                 Audits.OriginalValue = myNodeData.ItemLevelId.ToString & " - " & DeletedRow
