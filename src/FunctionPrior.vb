@@ -16,6 +16,7 @@ Public Class FunctionPrior
     Dim Prev_Audit As String
     Dim Plan_Audit As String
     Dim aPlanAudit As New ArrayList
+    Dim bSaveOk As Boolean
     Dim cs As CellStyle
     Dim cs2 As CellStyle
     Dim cs3 As CellStyle
@@ -51,6 +52,7 @@ Public Class FunctionPrior
         ' Builds Plan_Audit, which PerformAudit in SaveComplete compares with Prev_Audit, so this
         ' has to run before SaveComplete.
         SaveSelections()
+        SaveBegin = bSaveOk
     End Function
     Public Overrides Function SaveComplete() As Boolean
         'Called from SaveData
@@ -283,6 +285,7 @@ Public Class FunctionPrior
         Dim nd As swglobals.NodeData
         Dim sSql As String
         Dim sItem As String = "null"
+        bSaveOk = True
         Try
 
             'delete the existing selected items
@@ -307,6 +310,7 @@ Public Class FunctionPrior
                 Plan_Audit &= sItem.ToString & ";"
             Next
         Catch x As Exception
+            bSaveOk = False
             GlobalErrorHandler(x)
         End Try
     End Sub
@@ -390,7 +394,7 @@ Public Class FunctionPrior
         Dim ndSel As swglobals.NodeData
         Dim sDesc As String
         nd = node.Row.UserData
-        sDesc = ""
+        sDesc = Nothing
         For Each r As Row In fgSelectedItems.Rows
             If r.Index <= 0 Then Continue For
             ndSel = r.UserData
@@ -403,7 +407,7 @@ Public Class FunctionPrior
             End If
         Next
 
-        If bLoadComplete = True Then
+        If bLoadComplete = True AndAlso sDesc IsNot Nothing Then
             Dim s As New StructAudits
             s.CurrentValue = ""
             s.OriginalValue = nd.ItemLevelId.ToString & " - " & sDesc
