@@ -20,9 +20,9 @@ Partial Public Class PatientWorkRestrictionEdit
         ' decide whether to default the dates or mark saved diagnoses.
         If Not restriction_id = -1 Then
             txtRestrictionId.Text = restriction_id
-            Me.bNew = True
-        Else
             Me.bNew = False
+        Else
+            Me.bNew = True
 
         End If
 
