@@ -61,14 +61,17 @@ Public Class PriorVisits
 
         rdr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sSQL)
 
-        Do While rdr.Read()
-            li = New ListViewItem(CStr(rdr("visit_id")))
-            li.SubItems.Add(CStr(rdr("visit_date")))
-            li.SubItems.Add(CStr(rdr("Description")))
-            li.SubItems.Add(CStr(rdr("case_id")))
-            Me.lvVisits.AddRow(li)
-        Loop
-        rdr.Close()
+        Try
+            Do While rdr.Read()
+                li = New ListViewItem(CStr(rdr("visit_id")))
+                li.SubItems.Add(CStr(rdr("visit_date")))
+                li.SubItems.Add(CStr(rdr("Description")))
+                li.SubItems.Add(rdr("case_id").ToString())
+                Me.lvVisits.AddRow(li)
+            Loop
+        Finally
+            rdr.Close()
+        End Try
         If Me.lvVisits.Items.Count > 0 Then
             Me.lvVisits.Focus()
             Me.lvVisits.Items(0).Selected = True
