@@ -39,6 +39,7 @@ Partial Public Class SOAPAssessment
         If NewAssessment Then
             UpdateAssessment()
             PerformAudits()
+            AssessmentAudit.Clear()
         End If
         Return True
     End Function
@@ -46,10 +47,11 @@ Partial Public Class SOAPAssessment
     Public Overrides Function SaveComplete() As Boolean
         If gRunningQuixote Then
             If gEnableSOAPAutoGenForQuixote Then  '12515
-                ' The thread reads gnCurrentVisitId and gnCurrentPatientId when it runs, not when
-                ' the save finished. If those globals change first, the report is made for the new
-                ' values.
-                Dim T As New Thread(AddressOf ReportThreadStart)
+                ' gnCurrentVisitId and gnCurrentPatientId are taken when the save finished and
+                ' passed to the thread, so later changes to those globals do not affect the report.
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentPatientId
+                Dim T As New Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
                 T.Name = "Assessment"
                 ' A background thread does not keep the process alive, so a report still running
                 ' at exit is abandoned.
@@ -60,11 +62,11 @@ Partial Public Class SOAPAssessment
         Return True
     End Function
 
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
         Dim report As New reportengine.generateReport
         ' gReportLock lets only one report generation that takes this lock run at a time.
         SyncLock gReportLock
-            report.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 3, -1)
+            report.SaveReportPart(nVisitId, nPatientId, 8, 3, -1)
         End SyncLock
     End Sub
 
