@@ -60,7 +60,9 @@ Partial Public Class SOAPObjective
                 ' Started after the rows are saved so the report reads this visit's new data. As a
                 ' background thread, it does not keep the process alive, so it can be cut off if
                 ' the application exits.
-                Dim Thread As system.threading.thread = New system.threading.thread(AddressOf ReportThreadStart)
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentPatientId
+                Dim Thread As system.threading.thread = New system.threading.thread(Sub() ReportThreadStart(nVisitId, nPatientId))
                 Thread.Name = "Objective"
                 Thread.IsBackground = True
                 Thread.Start()
@@ -107,13 +109,13 @@ Partial Public Class SOAPObjective
         Return True
     End Function
 
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
         'call the report
         Dim r As melralin.solutions.reportengine.generateReport = New melralin.solutions.reportengine.generateReport
         ' gReportLock serializes report generation with any other holder of the lock. The visit
-        ' and patient ids are read when this line runs, not when the thread was started.
+        ' and patient ids are the ones of the save that started the thread.
         SyncLock gReportLock
-            r.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, Common.CPageAndReportPart.ePageType.SOAP, Common.CPageAndReportPart.eSOAPPageId.Objective, -1)
+            r.SaveReportPart(nVisitId, nPatientId, Common.CPageAndReportPart.ePageType.SOAP, Common.CPageAndReportPart.eSOAPPageId.Objective, -1)
         End SyncLock
     End Sub
 
