@@ -102,8 +102,14 @@ Partial Public Class SOAPPlan2
 
     End Function
 
+    Private bSaveFailed As Boolean
+
     Public Overrides Function SaveComplete() As Boolean
+        bSaveFailed = False
         UpdateTreatmentInfo()
+        If bSaveFailed Then
+            Return False
+        End If
 
         ' The report part is built only after UpdateTreatmentInfo returns, so it reads the rows
         ' just saved.
@@ -488,6 +494,7 @@ Partial Public Class SOAPPlan2
             PerformAudits()
 
         Catch ex As Exception
+            bSaveFailed = True
             GlobalErrorHandler(ex)
         End Try
 
