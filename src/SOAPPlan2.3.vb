@@ -247,6 +247,7 @@ Partial Public Class SOAPPlan2
 
         PopulateGoals()
 
+        MyContextMenu.MenuItems.Clear()
         MyContextMenu.MenuItems.Add("Copy", AddressOf Copy_Click)
         MyContextMenu.MenuItems.Add("Paste", AddressOf Paste_Click)
 
@@ -263,7 +264,9 @@ Partial Public Class SOAPPlan2
 
                 ' Runs after treatments and goals are saved, so the report reads the stored
                 ' data. As a background thread it does not keep the application open.
-                Dim formThread = New Thread(AddressOf ReportThreadStart)
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentPatientId
+                Dim formThread = New Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
 
                 formThread.Name = "Plan"
                 formThread.IsBackground = True
@@ -275,7 +278,7 @@ Partial Public Class SOAPPlan2
         Return True
     End Function
 
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
 
 
         Dim objReport As New reportengine.generateReport
@@ -283,7 +286,7 @@ Partial Public Class SOAPPlan2
 
         ' gReportLock makes this report generation wait on others that hold the same lock.
         SyncLock (gReportLock)
-            objReport.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 4, -1)
+            objReport.SaveReportPart(nVisitId, nPatientId, 8, 4, -1)
         End SyncLock
 
     End Sub
