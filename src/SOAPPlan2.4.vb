@@ -390,23 +390,25 @@ Partial Public Class SOAPPlan2
             End If
         End If
 
-        sFormattedLine += "\b " + Treatment + " \b0 \par "
+        sFormattedLine += "\b " + EscapeRtf(Treatment) + " \b0 \par "
 
         If Count <> "" And sEvery = "" Then
-            sFormattedLine += "     " + Count + "x"
+            sFormattedLine += "     " + EscapeRtf(Count) + "x"
         End If
         If Freq <> "" Then
             If sEvery <> "" And Count <> "" Then
                 sFormattedLine += "     once every " + _
-                    Count + " " + sEvery + "s"
+                    EscapeRtf(Count) + " " + EscapeRtf(sEvery) + "s"
+            ElseIf sEvery <> "" Then
+                sFormattedLine += "     once every " + EscapeRtf(sEvery)
             ElseIf Freq = "on a PRN basis" Or Freq = "as needed" Then
                 sFormattedLine += " " + Freq
             Else
-                sFormattedLine += " per " + Freq
+                sFormattedLine += " per " + EscapeRtf(Freq)
             End If
         End If
         If Time <> "" Then
-            sFormattedLine += " for " + Time + " minutes"
+            sFormattedLine += " for " + EscapeRtf(Time) + " minutes"
         End If
 
         If Duration <> "" And DurationSpan <> "" Then
@@ -417,11 +419,11 @@ Partial Public Class SOAPPlan2
                     DurationSpan
             Else
                 sFormattedLine += " \par     duration of " + _
-                    Duration + " " + DurationSpan + "s"
+                    EscapeRtf(Duration) + " " + DurationSpan + "s"
             End If
         End If
         If Purpose <> "" Then
-            sFormattedLine += " \par     " + Purpose
+            sFormattedLine += " \par     " + EscapeRtf(Purpose)
         End If
         If DiagnosisId <> "" Then
             ' The diagnosis code and description are read from diagnostic_codes through
@@ -437,6 +439,10 @@ Partial Public Class SOAPPlan2
         sFormattedLine += " }"
 
         Return sFormattedLine
+    End Function
+
+    Private Function EscapeRtf(ByVal sText As String) As String
+        Return sText.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
     End Function
 
     ''' <summary>
