@@ -143,7 +143,7 @@ Partial Public Class SOAPSubjective
             End If
 
             If TypeOf cControl Is swButtonDetails Then
-                Dim cName As String
+                Dim cName As String = Nothing
                 Dim cButtonDetails As swButtonDetails = cControl
                 ' Only a radio-button column control yields a column name. Any other control
                 ' leaves cName empty and the button is skipped.
@@ -197,7 +197,7 @@ Partial Public Class SOAPSubjective
                 ' button is left as it was.
                 If cButtonDetails.PainScale <> Nothing And cButtonDetails.PainScale <> "" Then
 
-                    Dim cName As String
+                    Dim cName As String = Nothing
                     If TypeOf cButtonDetails.ZColumnControl Is swRadioButton Then
                         cName = CType(cButtonDetails.ZColumnControl, swRadioButton).ZColumnName
                     End If
