@@ -95,7 +95,9 @@ Partial Public Class SOAPSubjective
             If gEnableSOAPAutoGenForQuixote Then
                 Dim tThread As Thread
 
-                tThread = New System.Threading.Thread(New ThreadStart(AddressOf Me.ReportThreadStart))
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentPatientId
+                tThread = New System.Threading.Thread(New ThreadStart(Sub() Me.ReportThreadStart(nVisitId, nPatientId)))
                 tThread.Name = "Subjective"
                 ' A background thread does not keep the process alive, so closing the application
                 ' can end report generation before it finishes.
@@ -107,15 +109,14 @@ Partial Public Class SOAPSubjective
     End Function
 
     ''' <summary>
-    ''' The visit and patient ids are read from the globals when this thread runs, not when the save
-    ''' started it.
+    ''' The visit and patient ids are the ones of the save that started this thread.
     ''' </summary>
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
         Dim lReportBuilder As New generateReport
 
         ' gReportLock lets only one thread at a time build a report part.
         SyncLock gReportLock
-            lReportBuilder.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 1, -1)
+            lReportBuilder.SaveReportPart(nVisitId, nPatientId, 8, 1, -1)
         End SyncLock
 
     End Sub
@@ -157,6 +158,7 @@ Partial Public Class SOAPSubjective
             If TypeOf lobj Is swButtonDetails Then
                 lbtnD = CType(lobj, swButtonDetails)
 
+                lstrColumnToLoad = ""
                 If TypeOf lbtnD.ZColumnControl Is swRadioButton Then
                     lstrColumnToLoad = CType(lbtnD.ZColumnControl, swRadioButton).ZColumnName
                 End If
@@ -211,6 +213,7 @@ Partial Public Class SOAPSubjective
                 lbtnD = CType(lobj, swButtonDetails)
 
                 If lbtnD.PainScale <> Nothing And lbtnD.PainScale <> "" Then
+                    lstrColumnToLoad = ""
                     If TypeOf lbtnD.ZColumnControl Is swRadioButton Then
                         lstrColumnToLoad = CType(lbtnD.ZColumnControl, swRadioButton).ZColumnName
                     End If
