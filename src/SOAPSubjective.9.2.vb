@@ -208,6 +208,7 @@ Partial Class SOAPSubjective
     Private Sub pbCopyComplaints_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbCopyComplaints.Click
         Dim getComplaints As New PriorVisits(gnCurrentPatientId, gnCurrentCaseId, 0, gnCurrentVisitId)
         getComplaints.ShowDialog()
+        getComplaints.Dispose()
         ' The screen is reloaded after the dialog closes, whatever the user did in it.
         LoadNewSubjective()
     End Sub
@@ -269,6 +270,7 @@ Partial Class SOAPSubjective
     Private Sub EditCompaint(ByVal ImageAreaId As Integer, ByVal ComplaintId As Integer)
         Dim frmComplaint As ComplaintsBuilder.Complaints = New ComplaintsBuilder.Complaints(gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, dsParams.dsiSubjective, ImageAreaId, ComplaintId)
         frmComplaint.ShowDialog()
+        frmComplaint.Dispose()
         ' The screen is reloaded after editing so changed complaints show.
         LoadNewSubjective()
     End Sub
