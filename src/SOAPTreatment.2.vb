@@ -136,7 +136,9 @@ Partial Public Class SOAPTreatment
         UpdateDailyTreatments()
         If gRunningQuixote Then
             If gEnableSOAPAutoGenForQuixote Then
-                Dim oRepThread As New System.Threading.Thread(AddressOf ReportThreadStart)
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentpatientId
+                Dim oRepThread As New System.Threading.Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
                 oRepThread.Name = "Treatments"
                 ' As a background thread it does not keep the process alive, so closing the
                 ' application can stop the report part before it finishes.
@@ -160,12 +162,12 @@ Partial Public Class SOAPTreatment
         LoadDailyTreatments()
     End Function
 
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
         Dim oReportCode As New ReportEngine.generateReport
         ' gReportLock runs this report build one at a time with any other code that holds the same
         ' lock.
         SyncLock gReportLock
-            oReportCode.SaveReportPart(gnCurrentVisitId, gnCurrentpatientId, 8, 5, -1)
+            oReportCode.SaveReportPart(nVisitId, nPatientId, 8, 5, -1)
         End SyncLock
     End Sub
 
