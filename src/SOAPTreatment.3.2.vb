@@ -42,7 +42,9 @@ Partial Public Class SOAPTreatment
 
 		If gRunningQuixote Then
 			If gEnableSOAPAutoGenForQuixote Then
-				Dim ReportThread As New System.Threading.Thread(AddressOf ReportThreadStart)
+				Dim nVisitId As Integer = gnCurrentVisitId
+				Dim nPatientId As Integer = gnCurrentPatientId
+				Dim ReportThread As New System.Threading.Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
 				ReportThread.Name = "Treatments"
 				' A background thread does not keep the process alive at exit.
 				ReportThread.IsBackground = True
@@ -59,13 +61,13 @@ Partial Public Class SOAPTreatment
 		LoadDailyTreatments()
 	End Function
 
-	Private Sub ReportThreadStart()
+	Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
 		Dim oReport As New melralin.solutions.reportengine.generateReport
 		SyncLock gReportLock
-			' The visit and patient ids are read when the thread runs, not when it is started.
+			' The visit and patient ids are the ones taken when the thread was started.
 			' The lock keeps this report build from running at the same time as others that
 			' take gReportLock.
-			oReport.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, enumReportParts.SOAPTreatmentreport, enumSOAPChildTables.tblTreatments, -1)
+			oReport.SaveReportPart(nVisitId, nPatientId, enumReportParts.SOAPTreatmentreport, enumSOAPChildTables.tblTreatments, -1)
 		End SyncLock
 	End Sub
 
