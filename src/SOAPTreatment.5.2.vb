@@ -141,7 +141,7 @@ Partial Public Class SOAPTreatment
                         bAddedAreas = True
 
                     End If
-                    rFgRow.Style = fgArea.Styles.Item(rFgRow.Item(4))
+                    rFgRow.Style = fgArea2.Styles.Item(rFgRow.Item(4))
                     rFgRow.Selected = False
                     rFgRow.Item(0) = False
                     rFgRow.Item(3) = False
@@ -220,10 +220,11 @@ Partial Public Class SOAPTreatment
         Dim sSQL As String
         Dim rFgRow As C1.Win.C1FlexGrid.Row
         Dim nRowLoop As Integer = 1
+        Dim sBatch As String
 
         Try
             sSQL = "delete from phys_exam_daily_treatments_detail where visit_id = " & gnCurrentVisitId.ToString
-            dbhelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+            sBatch = "set xact_abort on; begin tran; " & sSQL & "; "
 
             For Each rFgRow In fgTreatments.Rows
                 If nRowLoop <> 1 Then
@@ -244,10 +245,11 @@ Partial Public Class SOAPTreatment
                     End If
 
                     sSQL = sSQL & fgTreatments.Item(rFgRow.Index, 3) & ", 1)"
-                    dbhelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+                    sBatch = sBatch & sSQL & "; "
                 End If
                 nRowLoop += 1
             Next
+            dbhelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
 
             PerformAudits()
         Catch ex As Exception
