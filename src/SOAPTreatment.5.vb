@@ -193,7 +193,7 @@ Partial Public Class SOAPTreatment
                         bTreatmentAdded = True
                     End If
 
-                    rowArea.Style = fgArea.Styles(rowArea(4))
+                    rowArea.Style = fgArea2.Styles(rowArea(4))
                     rowArea.Selected = False
                     rowArea(0) = False
                     rowArea(3) = False
