@@ -417,32 +417,35 @@ Partial Public Class SOAPTreatment
         sqlstmt = "select b.area, a.description from phys_exam_subluxation a, subluxation_areas b where visit_id = " & gnCurrentVisitId.ToString & " and a.subluxation_area_id = b.subluxation_area_id and prior_subluxation is null"
         dr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sqlstmt)
         Dim row As Row
-        While dr.Read
-            For Each row In Me.fgArea.Rows
-                If row.Index <> 0 Then
-                    If Me.fgArea.Item(row.Index, 1) = sNullToEmpty(dr(0)) Then
-                        row.Style = Me.fgArea.Styles("Selected")
-                        If sNullToEmpty(dr(1)) <> "" Then
-                            Me.fgArea.Item(row.Index, 2) = CheckIsListing(sNullToEmpty(dr(0)), sNullToEmpty(dr(1)))
-                        End If
-                    End If
-                End If
-            Next
-            ' The second grid is matched only when gDualTreatmentAreas is on.
-            If gDualTreatmentAreas = True Then
-                For Each row In Me.fgArea2.Rows
+        Try
+            While dr.Read
+                For Each row In Me.fgArea.Rows
                     If row.Index <> 0 Then
-                        If Me.fgArea2.Item(row.Index, 1) = sNullToEmpty(dr(0)) Then
+                        If Me.fgArea.Item(row.Index, 1) = sNullToEmpty(dr(0)) Then
                             row.Style = Me.fgArea.Styles("Selected")
                             If sNullToEmpty(dr(1)) <> "" Then
-                                Me.fgArea2.Item(row.Index, 2) = CheckIsListing(sNullToEmpty(dr(0)), sNullToEmpty(dr(1)))
+                                Me.fgArea.Item(row.Index, 2) = CheckIsListing(sNullToEmpty(dr(0)), sNullToEmpty(dr(1)))
                             End If
                         End If
                     End If
                 Next
-            End If
-        End While
-        dr.Close()
+                ' The second grid is matched only when gDualTreatmentAreas is on.
+                If gDualTreatmentAreas = True Then
+                    For Each row In Me.fgArea2.Rows
+                        If row.Index <> 0 Then
+                            If Me.fgArea2.Item(row.Index, 1) = sNullToEmpty(dr(0)) Then
+                                row.Style = Me.fgArea2.Styles("Selected")
+                                If sNullToEmpty(dr(1)) <> "" Then
+                                    Me.fgArea2.Item(row.Index, 2) = CheckIsListing(sNullToEmpty(dr(0)), sNullToEmpty(dr(1)))
+                                End If
+                            End If
+                        End If
+                    Next
+                End If
+            End While
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -454,7 +457,7 @@ Partial Public Class SOAPTreatment
         Dim i As Integer
         Dim sResults As String
         While i < Me.SubluxationListings.Count
-            If SubluxationListings.Item(i).ToString.Substring(0, Area.Length) = Area.Trim Then
+            If Area.Length <= SubluxationListings.Item(i).ToString.Length AndAlso SubluxationListings.Item(i).ToString.Substring(0, Area.Length) = Area.Trim Then
                 If SubluxationListings.Item(i).ToString.LastIndexOf(Listing) > 0 Then
                     sResults = Listing & " *"
                     i = SubluxationListings.Count
