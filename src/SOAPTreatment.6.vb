@@ -404,15 +404,15 @@ Partial Public Class SOAPTreatment
         Dim I As Integer
         Dim Listing As String
         While I < SubluxationListings.Count
-            ' Compares the first Area.Length characters of each entry with the trimmed area, so
+            ' Compares the first Area.Trim.Length characters of each entry with the trimmed area, so
             ' the first entry in area order that starts with it wins. The length guard keeps
             ' Substring in range.
             If Area.Trim.Length <= SubluxationListings.Item(I).ToString.Length _
             AndAlso _
-            SubluxationListings.Item(I).ToString.Substring(0, Area.Length) = Area.Trim Then
+            SubluxationListings.Item(I).ToString.Substring(0, Area.Trim.Length) = Area.Trim Then
                 ' Skips the area and its comma: for "A,x *|y *|" and area "A" this returns "x *|y
                 ' *|".
-                Listing = SubluxationListings.Item(I).ToString.Substring(Area.Length + 1)
+                Listing = SubluxationListings.Item(I).ToString.Substring(Area.Trim.Length + 1)
                 I = SubluxationListings.Count
             End If
             I = I + 1
