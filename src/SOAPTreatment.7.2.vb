@@ -52,6 +52,11 @@ Partial Public Class SOAPTreatment
         notes_ink.InkEnabled = True
         notes_ink.Refresh()
 
+        notes_ink2.InkEnabled = False
+        notes_ink2.Ink.DeleteStrokes()
+        notes_ink2.InkEnabled = True
+        notes_ink2.Refresh()
+
         ' Row 0 is kept and every row after it is removed.
         fgTreatments.Rows.RemoveRange(1, fgTreatments.Rows.Count - 1)
 
