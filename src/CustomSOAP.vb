@@ -108,7 +108,7 @@ Public Class CustomSOAP
                             ' A button_color_name starting with "FF" means the colour is stored as
                             ' an ARGB integer in button_color. Any other value is read as a known
                             ' colour name.
-                            If sngl_drCustomSettings.Item(5).ToString.Substring(0, 2) <> "FF" Then
+                            If Not sngl_drCustomSettings.Item(5).ToString.StartsWith("FF") Then
                                 tempControl.MyColor = Color.FromName(sngl_drCustomSettings.Item(5).ToString) 'use the name color so your going to have a string here
                             Else
                                 tempControl.MyColor = Color.FromArgb(CType(sngl_drCustomSettings.Item(3), Integer))
