@@ -31,7 +31,9 @@ Partial Public Class SOAPAssessment
 			If gEnableSOAPAutoGenForQuixote Then
 				' The report is built only when both flags are set, and the save returns True
 				' without waiting for it.
-				Dim thdGenReport As New System.Threading.Thread(AddressOf Me.ReportThreadStart)
+				Dim nVisitId As Integer = gnCurrentVisitId
+				Dim nPatientId As Integer = gnCurrentPatientId
+				Dim thdGenReport As New System.Threading.Thread(Sub() Me.ReportThreadStart(nVisitId, nPatientId))
 				thdGenReport.Name = "Assessment"
 				' A background thread does not keep the process alive, so the report part may
 				' not be written if the application exits first.
@@ -42,15 +44,14 @@ Partial Public Class SOAPAssessment
 		Return True
 	End Function
 
-	Private Sub ReportThreadStart()
+	Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
 		'one time only report
 		Dim Report As New generateReport
 		' SyncLock on the shared gReportLock lets only one thread build report parts at a
 		' time, so this waits while another report is being built.
 		SyncLock gReportLock
-			' The visit and patient ids are read from the globals when this thread runs, not
-			' when the save ran.
-			Report.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, SOAPreportID.Assessment, SOAPreportID.Therapies, -1)
+			' The visit and patient ids are the ones of the save that started this thread.
+			Report.SaveReportPart(nVisitId, nPatientId, SOAPreportID.Assessment, SOAPreportID.Therapies, -1)
 		End SyncLock
 	End Sub
 

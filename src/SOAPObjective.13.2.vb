@@ -24,7 +24,9 @@ Partial Public Class SOAPObjective
 
 		If gRunningQuixote Then
 			If gEnableSOAPAutoGenForQuixote Then
-				Dim oThread As New Threading.Thread(AddressOf ReportThreadStart)
+				Dim nVisitId As Integer = gnCurrentVisitId
+				Dim nPatientId As Integer = gnCurrentPatientId
+				Dim oThread As New Threading.Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
 				oThread.Name = "Objective"
 				oThread.IsBackground = True
 				oThread.Start()
@@ -33,11 +35,11 @@ Partial Public Class SOAPObjective
 		Return True
 	End Function
 
-	Private Sub ReportThreadStart()
+	Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
 		Dim oRepEng As New reportengine.generateReport
 		' Every thread that takes gReportLock is serialized with this report write.
 		SyncLock gReportLock
-            oRepEng.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 2, -1)
+            oRepEng.SaveReportPart(nVisitId, nPatientId, 8, 2, -1)
         End SyncLock
     End Sub
 

@@ -115,7 +115,9 @@ Partial Public Class SOAPPlan2
         ' just saved.
         If gRunningQuixote Then
             If gEnableSOAPAutoGenForQuixote Then
-                Dim ReportThread As New Threading.Thread(AddressOf ReportThreadStart)
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentPatientId
+                Dim ReportThread As New Threading.Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
                 ReportThread.Name = "Plan"
                 ' A background thread does not keep the process alive, so a report still running
                 ' at exit is abandoned.
@@ -128,11 +130,11 @@ Partial Public Class SOAPPlan2
 
     End Function
 
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
         Dim CreateReport As New reportengine.generateReport
         ' gReportLock makes report generation from different steps run one at a time.
         SyncLock gReportLock
-            CreateReport.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 4, -1)
+            CreateReport.SaveReportPart(nVisitId, nPatientId, 8, 4, -1)
         End SyncLock
     End Sub
 

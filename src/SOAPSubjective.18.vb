@@ -100,7 +100,9 @@ Partial Public Class SOAPSubjective
                 ' The report part is built on its own thread so the save returns at once. As a
                 ' background thread it does not keep the application running on exit, so a
                 ' report still being built can be cut off.
-                Dim th As New System.Threading.Thread(AddressOf ReportThreadStart)
+                Dim nVisitId As Integer = gnCurrentVisitId
+                Dim nPatientId As Integer = gnCurrentPatientId
+                Dim th As New System.Threading.Thread(Sub() ReportThreadStart(nVisitId, nPatientId))
                 th.Name = "Subjective"
                 th.IsBackground = True
                 th.Start()
@@ -109,12 +111,12 @@ Partial Public Class SOAPSubjective
         Return True
     End Function
 
-    Private Sub ReportThreadStart()
+    Private Sub ReportThreadStart(ByVal nVisitId As Integer, ByVal nPatientId As Integer)
         Dim save_report As New generateReport
         ' gReportLock lets only one report part be saved at a time. The visit and patient ids
-        ' are read when the thread runs, not when the save finished.
+        ' are the ones of the save that started this thread.
         SyncLock (gReportLock)
-            save_report.SaveReportPart(gnCurrentVisitId, gnCurrentPatientId, 8, 1, -1)
+            save_report.SaveReportPart(nVisitId, nPatientId, 8, 1, -1)
         End SyncLock
     End Sub
 
