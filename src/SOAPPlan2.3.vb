@@ -254,9 +254,13 @@ Partial Public Class SOAPPlan2
 
     End Function
 
+    Private bSaveFailed As Boolean
+
     Public Overrides Function SaveComplete() As Boolean
+        bSaveFailed = False
         UpdateTreatmentInfo()
         UpdateDetailedGoals()
+        If bSaveFailed Then Return False
 
         If gRunningQuixote Then
 

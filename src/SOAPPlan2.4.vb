@@ -314,6 +314,7 @@ Partial Public Class SOAPPlan2
             'Perform auditing here
             PerformAudits()
         Catch ex As Exception
+            bSaveFailed = True
             GlobalErrorHandler(ex)
         End Try
 
