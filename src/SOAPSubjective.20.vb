@@ -105,6 +105,7 @@ Partial Public Class SOAPSubjective
         If NewSubjective = True And Me.TabControl1.SelectedIndex = 1 Then
             Dim frmComplaints = New ComplaintsBuilder.Complaints(gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, 2, 0, 0)
             frmComplaints.ShowDialog()
+            frmComplaints.Dispose()
             Me.bCalledAfterNewCondition = True
             ' bCalledAfterNewCondition is True around the reload and stays True afterwards.
             LoadNewSubjective()
@@ -210,6 +211,7 @@ Partial Public Class SOAPSubjective
 
         Dim frmComplaints = New ComplaintsBuilder.Complaints(gnCurrentPatientId, gnCurrentCaseId, gnCurrentVisitId, 2, ImageAreaId, ComplaintId)
         frmComplaints.ShowDialog()
+        frmComplaints.Dispose()
         ' The flag is True only while the reload runs after the editor closes.
         bCalledAfterEditDetails = True
         LoadNewSubjective()
@@ -435,6 +437,7 @@ Partial Public Class SOAPSubjective
 
         Dim CopySoap = New PriorVisits(gnCurrentPatientId, gnCurrentCaseId, 0, gnCurrentVisitId)
         CopySoap.ShowDialog()
+        CopySoap.Dispose()
 
 
         ' Reloads whatever the dialog result was, so cancelling still refreshes the screen.
