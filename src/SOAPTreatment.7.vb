@@ -26,44 +26,45 @@ Partial Public Class SOAPTreatment
         Dim ThisRow As Row
         Dim xCount As Integer = 1
         Dim reader As SqlDataReader = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, subluxationCommand)
-        While reader.Read
-            For Each ThisRow In fgArea.Rows
-                If ThisRow.Index <> 0 Then
-                    If fgArea(ThisRow.Index, 1) = sNullToEmpty(reader(0)) Then
-                        ' HighLightOnly replaces the Selected style, and column 4 records that the
-                        ' row was only highlighted.
-                        ThisRow.Style = fgArea.Styles("Selected")
-                        If OnlyHighlightSublux Then
-                            ThisRow.Style = fgArea.Styles("HighLightOnly")
-                            ThisRow.Item(4) = "HighLightOnly"
-                        End If
-                        If sNullToEmpty(reader(1)) <> "" Then
-                            fgArea(ThisRow.Index, 2) = CheckIsListing(sNullToEmpty(reader(0)), sNullToEmpty(reader(1)))
-                        End If
-                    End If
-                End If
-            Next
-            If gDualTreatmentAreas Then
-                For Each ThisRow In fgArea2.Rows
+        Try
+            While reader.Read
+                For Each ThisRow In fgArea.Rows
                     If ThisRow.Index <> 0 Then
-                        If fgArea2(ThisRow.Index, 1) = sNullToEmpty(reader(0)) Then
-                            ' The second grid uses fgArea's named styles, so both grids look the
-                            ' same.
+                        If fgArea(ThisRow.Index, 1) = sNullToEmpty(reader(0)) Then
+                            ' HighLightOnly replaces the Selected style, and column 4 records that the
+                            ' row was only highlighted.
                             ThisRow.Style = fgArea.Styles("Selected")
                             If OnlyHighlightSublux Then
                                 ThisRow.Style = fgArea.Styles("HighLightOnly")
                                 ThisRow.Item(4) = "HighLightOnly"
                             End If
                             If sNullToEmpty(reader(1)) <> "" Then
-                                fgArea2(ThisRow.Index, 2) = CheckIsListing(sNullToEmpty(reader(0)), sNullToEmpty(reader(1)))
+                                fgArea(ThisRow.Index, 2) = CheckIsListing(sNullToEmpty(reader(0)), sNullToEmpty(reader(1)))
                             End If
                         End If
-
                     End If
                 Next
-            End If
-        End While
-        reader.Close()
+                If gDualTreatmentAreas Then
+                    For Each ThisRow In fgArea2.Rows
+                        If ThisRow.Index <> 0 Then
+                            If fgArea2(ThisRow.Index, 1) = sNullToEmpty(reader(0)) Then
+                                ThisRow.Style = fgArea2.Styles("Selected")
+                                If OnlyHighlightSublux Then
+                                    ThisRow.Style = fgArea2.Styles("HighLightOnly")
+                                    ThisRow.Item(4) = "HighLightOnly"
+                                End If
+                                If sNullToEmpty(reader(1)) <> "" Then
+                                    fgArea2(ThisRow.Index, 2) = CheckIsListing(sNullToEmpty(reader(0)), sNullToEmpty(reader(1)))
+                                End If
+                            End If
+
+                        End If
+                    Next
+                End If
+            End While
+        Finally
+            reader.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -73,7 +74,7 @@ Partial Public Class SOAPTreatment
     Private Function CheckIsListing(ByVal Area As String, ByVal Listing As String) As String
         Dim xcount As Integer
         While xcount < SubluxationListings.Count
-            If SubluxationListings.Item(xcount).ToString.Substring(0, Area.Length) = Area.Trim Then
+            If Area.Trim.Length <= SubluxationListings.Item(xcount).ToString.Length AndAlso SubluxationListings.Item(xcount).ToString.Substring(0, Area.Trim.Length) = Area.Trim Then
                 ' The last occurrence must be past position 0, so a match only at the start of the
                 ' entry does not count.
                 If SubluxationListings.Item(xcount).ToString.LastIndexOf(Listing) > 0 Then
