@@ -272,10 +272,11 @@ Partial Public Class SOAPTreatment
         Try
             Dim sSQL As String
             Dim nRowCount As Integer = 1
+            Dim sBatch As String
 
             sSQL = ("delete from phys_exam_daily_treatments_detail where visit_id = " &
                       gnCurrentVisitId.ToString)
-            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+            sBatch = "set xact_abort on; begin tran; " & sSQL & "; "
 
             For Each rowDailyTreatment As Row In fgTreatments.Rows
                 ' The first row is the grid header and is not saved.
@@ -304,11 +305,12 @@ Partial Public Class SOAPTreatment
                     ' id.
                     sSQL = sSQL & CStr(fgTreatments(rowDailyTreatment.Index, 3)) & ", 1)"
 
-                    dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+                    sBatch = sBatch & sSQL & "; "
                 End If
 
                 nRowCount += 1
             Next
+            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
 
             ' Audits are written only after every statement above succeeds. Any exception
             ' skips them and goes to the global handler.

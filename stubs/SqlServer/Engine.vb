@@ -29,6 +29,8 @@ Friend Class Engine
     Private ReadOnly conn As SqliteConnection
     Private ReadOnly kinds As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly gate As New Object()
+    ' True from a BEGIN TRAN to its COMMIT or ROLLBACK.
+    Private inTran As Boolean
     ' SQLSERVER_TRACE=1 prints each statement as SQLite gets it, to stderr.
     Private Shared ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLSERVER_TRACE") = "1"
 
@@ -132,6 +134,8 @@ Friend Class Engine
             Catch ex As Exception
                 outs.Add(Translate(ex))
             End Try
+            ' An error ends the batch and, as under SET XACT_ABORT ON, undoes the open transaction.
+            If inTran AndAlso outs.Count > 0 AndAlso outs(outs.Count - 1).ErrorMessage IsNot Nothing Then Raw("ROLLBACK") : inTran = False
         End SyncLock
         Return outs
     End Function
@@ -173,8 +177,11 @@ Friend Class Engine
             Case Else
                 Dim first = nd.Toks(0).U
                 Select Case first
-                    Case "SET", "USE", "PRINT", "DECLARE", "BEGIN", "COMMIT", "ROLLBACK"
-                        ' session settings and transactions: nothing to do on the shared connection
+                    Case "SET", "USE", "PRINT", "DECLARE"
+                        ' session settings: nothing to do on the shared connection
+                    Case "BEGIN", "COMMIT", "ROLLBACK"
+                        Raw(first)
+                        inTran = first = "BEGIN"
                     Case "EXEC", "EXECUTE"
                         Throw New SqlError(2812, "Could not find stored procedure '" & If(nd.Toks.Count > 1, nd.Toks(1).T, "") & "'.")
                     Case "CREATE", "ALTER"
