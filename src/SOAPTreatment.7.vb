@@ -110,6 +110,10 @@ Partial Public Class SOAPTreatment
         notes_ink.Ink.DeleteStrokes()
         notes_ink.InkEnabled = True
         notes_ink.Refresh()
+        notes_ink2.InkEnabled = False
+        notes_ink2.Ink.DeleteStrokes()
+        notes_ink2.InkEnabled = True
+        notes_ink2.Refresh()
         ' Row 0 of fgTreatments is kept and every row below it is removed.
         fgTreatments.Rows.RemoveRange(1, fgTreatments.Rows.Count - 1)
         Me.TabControl1.SelectedIndex = 0
