@@ -14,6 +14,7 @@ Partial Public Class DutiesDuress
     Private bLoadComplete As Boolean
     Private Prev_Audit, Plan_Audit As String
     Private aPlanAudit As New ArrayList
+    Private bSaveOk As Boolean
     Private cs, cs2, cs3, cs4 As CellStyle
 
     Public Sub New()
@@ -42,7 +43,7 @@ Partial Public Class DutiesDuress
 
     Public Overrides Function SaveBegin() As Boolean
         SaveSelections()
-        Return True
+        Return bSaveOk
     End Function
 
 
@@ -359,6 +360,7 @@ Partial Public Class DutiesDuress
         Dim sVariable2 As String = "null"
         Dim sVariable3 As String = "null"
 
+        bSaveOk = True
         Try
 
             Plan_Audit = ""
@@ -402,6 +404,7 @@ Partial Public Class DutiesDuress
             Next
 
         Catch ex As Exception
+            bSaveOk = False
             GlobalErrorHandler(ex)
         End Try
 
@@ -526,12 +529,10 @@ Partial Public Class DutiesDuress
         Dim sDesc As String
         Dim ndNode As NodeData
         ndNode = CType(node.Row.UserData, NodeData)
-        sDesc = ""
+        sDesc = Nothing
         For Each r As Row In fgSelectedItems.Rows
             If r.Index > 0 Then
                 With CType(r.UserData, NodeData)
-                    ' sDesc stays empty if no matching row is found, and the removal is still
-                    ' logged with the id alone.
                     If ndNode.LevelId = .LevelId And ndNode.SubLevelId = .SubLevelId And ndNode.ItemLevelId = .ItemLevelId Then
                         sDesc = r.Item("description").ToString
                         fgSelectedItems.Rows.Remove(r)
@@ -542,7 +543,7 @@ Partial Public Class DutiesDuress
         Next
 
 
-        If bLoadComplete Then
+        If bLoadComplete AndAlso sDesc IsNot Nothing Then
             Dim Audit As StructAudits
             Audit = New StructAudits
             Audit.CurrentValue = ""

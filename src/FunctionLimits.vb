@@ -21,6 +21,7 @@ Public Class FunctionLimits
     Private Prev_Audit As String
     Private Plan_Audit As String
     Private aPlanAudit As New ArrayList
+    Private bSaveOk As Boolean
 
     Private cs As CellStyle
     Private cs2 As CellStyle
@@ -64,7 +65,7 @@ Public Class FunctionLimits
     ''' </summary>
     Public Overrides Function SaveBegin() As Boolean
         Call SaveSelections()
-        Return True
+        Return bSaveOk
     End Function
 
     Public Overrides Function SaveComplete() As Boolean
@@ -312,6 +313,7 @@ Public Class FunctionLimits
         Dim FuncLimID As String = "null"
         Dim UserData As swglobals.NodeData
 
+        bSaveOk = True
         Try
             Plan_Audit = ""
             ' All rows for the visit are deleted and the list is rewritten, so an empty list
@@ -331,8 +333,7 @@ Public Class FunctionLimits
                 End If
             Next
         Catch ex As Exception
-            ' The exception is not rethrown; SaveBegin returns True whether or not the rows were
-            ' written.
+            bSaveOk = False
             swglobals.GlobalErrorHandler(ex)
         End Try
     End Sub

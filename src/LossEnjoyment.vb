@@ -12,6 +12,7 @@ Public Class LossEnjoyment
     Private Prev_Audit As String 'used for auditing purposes
     Private Plan_Audit As String 'used for auditing purposes
     Private aPlanAudit As New ArrayList 'used for auditing purposes
+    Private bSaveOk As Boolean
 
     ''' <summary>
     ''' cs is the root row and cs2 is a selected tree item. cs3 is an unselected item or a fully
@@ -47,7 +48,7 @@ Public Class LossEnjoyment
     ''' </summary>
     Public Overrides Function SaveBegin() As Boolean
         SaveSelections()
-        Return True
+        Return bSaveOk
     End Function
 
     Public Overrides Function SaveComplete() As Boolean
@@ -373,11 +374,12 @@ Public Class LossEnjoyment
         Dim variable2 As String = "null"
         Dim variable3 As String = "null"
 
+        bSaveOk = True
         Try
             Plan_Audit = ""
             ' Saving replaces every row for the visit. If the selected grid is empty, the visit is
             ' left with no rows. If an insert throws, the loop stops, the remaining rows are not
-            ' inserted and GlobalErrorHandler gets the error, but SaveBegin still returns True.
+            ' inserted, GlobalErrorHandler gets the error and SaveBegin returns False.
             s = "delete from phys_exam_loss_enjoyment where visit_id = " & gnCurrentVisitId.ToString
             dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, s)
             For Each cr As Row In fgSelectedItems.Rows
@@ -414,6 +416,7 @@ Public Class LossEnjoyment
                 Plan_Audit = Plan_Audit & levelId.ToString & ";"
             Next cr
         Catch ex As Exception
+            bSaveOk = False
             GlobalErrorHandler(ex)
         End Try
     End Sub
@@ -541,7 +544,7 @@ Public Class LossEnjoyment
             Dim rr2 As Row = fgLossEnjoyment.Rows(node.Row.Index)
             snData = CType(rr2.UserData, NodeData)
 
-            inItem = ""
+            inItem = Nothing
             ' find row in item grid, remove it and exit loop 
             For Each r As Row In fgSelectedItems.Rows
 
@@ -558,7 +561,7 @@ Public Class LossEnjoyment
                 End If
             Next
             ' Add audit record when functinal limit is removed
-            If bLoadComplete = True Then
+            If bLoadComplete = True AndAlso inItem IsNot Nothing Then
                 l = New StructAudits
                 l.CurrentValue = ""
                 l.OriginalValue = snData.ItemLevelId.ToString & " - " & inItem
