@@ -131,6 +131,16 @@ Public Class SOAPPlan2Tests
 
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())
             Assert.True(DirectCast(f, swfrmBase.swfrmBase).Save())                    ' no change: no audit row again
+
+            SelectTreatment(f, "Electrical stimulation")                              ' every day, no count, a backslash in its purpose
+            Find(Of swComboBox)(f, "cmbFreqOther").Text = "Every"
+            Find(Of swRadioButton)(f, "rbFreqDay").Checked = True
+            Find(Of swTextBox)(f, "txtPurpose").Text = "Flexion\extension {left}"
+            Find(Of swButton)(f, "pbAdd").PerformClick()
+            Using rtf As New RichTextBox With {.Rtf = CStr(fg(fg.Rows.Count - 1, 0))}
+                Assert.Contains("once every day", rtf.Text)
+                Assert.Contains("Flexion\extension {left}", rtf.Text)
+            End Using
             f.Close()
             Assert.Equal("3|week|15|4|week|2|To reduce swelling", RowText("select freq_count, freq, freq_time, freq_duration, freq_duration_span, " &
                 "diagnostic_id, purpose from phys_exam_treatments where visit_id = 2 and treatment_id = 4"))
