@@ -97,7 +97,12 @@ Public Class FunctionalScreensTests
         Assert.Equal("Lifted weights before the accident.", Scalar("select function_prior_comments from visits_large_text where visit_id = 1"))
         f = OpenScreen("FunctionPrior")
         Assert.Equal({"Cannot lift more than 10 pounds", "Cannot lift from the floor", "Cannot carry groceries"}, Listed(f))
+        fg = Find(Of C1FlexGrid)(f, "fgFunctionalPrior")
+        ClickRow(fg, "Lifting and carrying") : ClickRow(fg, "Cannot carry groceries") : ClickRow(fg, "Lifting and carrying")   ' an item, then its level
+        Assert.True(SaveWithComment(f, "Lifted weights before the accident."))
         f.Close()
+        Assert.Equal(3, Scalar("select count(*) from audit_trail where table_name = 'phys_exam_function_prior' and original_value like '1_ - Cannot %'"))
+        Assert.Equal(0, Scalar("select count(*) from audit_trail where table_name = 'phys_exam_function_prior' and original_value like '% - '"))    ' none for the item already removed
     End Sub
 
     <Fact>
