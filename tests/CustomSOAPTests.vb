@@ -95,6 +95,14 @@ Public Class CustomSOAPTests
         Assert.False(Button(f, 1).Checked)
         Assert.False(Button(f, 2).Enabled)
         f.Close()
+        Scalar("insert into custom_screens (screen_id, button_id, button_text, button_color_name) values (103, 1, 'Spasm', null); " &
+               "insert into custom_screens (screen_id, button_id, button_text, button_color_name) values (103, 2, 'Swelling', 'LightGreen')")
+        Using d As New DialogDriver()
+            f = OpenCustom(103)                                                      ' a button without a colour name
+            Assert.True(d.AllAnswered)
+        End Using
+        Assert.Equal("Swelling", Button(f, 2).Text)
+        f.Close()
     End Sub
 
     <Fact>
