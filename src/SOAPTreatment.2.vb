@@ -119,9 +119,11 @@ Partial Public Class SOAPTreatment
         If gDebugTreatmentScreen = True Then
             LogErrorToFile("End load complete Treatment screen: " & Now.ToString)
         End If
+        MyContextMenu.MenuItems.Clear()
         MyContextMenu.MenuItems.Add("Copy", New System.EventHandler(AddressOf CopyTreatments))
         MyContextMenu.MenuItems.Add("Paste", New System.EventHandler(AddressOf PasteTreatments))
 
+        MyContextMenu2.MenuItems.Clear()
         MyContextMenu2.MenuItems.Add("Copy", New System.EventHandler(AddressOf CopyLog))
         MyContextMenu2.MenuItems.Add("Paste", New System.EventHandler(AddressOf PasteLog))
 
