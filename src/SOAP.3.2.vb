@@ -70,8 +70,8 @@ Partial Public Class SOAP
         Me.SwRadioButton4 = New melralin.solutions.swWindowControls.swRadioButton
         Me.Panel1 = New melralin.solutions.swWindowControls.swPanel
         Me.SwRadioButton1 = New melralin.solutions.swWindowControls.swRadioButton
-        Me.rbFemale = New melralin.solutions.swWindowControls.swRadioButton
-        Me.rbMale = New melralin.solutions.swWindowControls.swRadioButton
+        Me.rbHeadacheBetter = New melralin.solutions.swWindowControls.swRadioButton
+        Me.rbHeadacheSame = New melralin.solutions.swWindowControls.swRadioButton
         Me.txtDiagnosis = New melralin.solutions.swWindowControls.swTextBox
         Me.SwLabel16 = New melralin.solutions.swWindowControls.swLabel
         Me.SwLabel15 = New melralin.solutions.swWindowControls.swLabel
@@ -1052,8 +1052,8 @@ Partial Public Class SOAP
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.SwRadioButton1)
-        Me.Panel1.Controls.Add(Me.rbFemale)
-        Me.Panel1.Controls.Add(Me.rbMale)
+        Me.Panel1.Controls.Add(Me.rbHeadacheBetter)
+        Me.Panel1.Controls.Add(Me.rbHeadacheSame)
         Me.Panel1.Location = New System.Drawing.Point(104, 16)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(224, 24)
@@ -1074,35 +1074,35 @@ Partial Public Class SOAP
         Me.SwRadioButton1.ZSaveValue = ""
         Me.SwRadioButton1.ZTableName = Nothing
         '
-        'rbFemale
+        'rbHeadacheBetter
         '
-        Me.rbFemale.Location = New System.Drawing.Point(0, -8)
-        Me.rbFemale.Name = "rbFemale"
-        Me.rbFemale.Size = New System.Drawing.Size(72, 32)
-        Me.rbFemale.TabIndex = 26
-        Me.rbFemale.Text = "Better"
-        Me.rbFemale.ZColumnName = "Headache"
-        Me.rbFemale.ZControlId = CType(0, Short)
-        Me.rbFemale.ZDatabaseValue = ""
-        Me.rbFemale.ZFamily = CType(1, Short)
-        Me.rbFemale.ZIsKey = False
-        Me.rbFemale.ZSaveValue = ""
-        Me.rbFemale.ZTableName = Nothing
+        Me.rbHeadacheBetter.Location = New System.Drawing.Point(0, -8)
+        Me.rbHeadacheBetter.Name = "rbHeadacheBetter"
+        Me.rbHeadacheBetter.Size = New System.Drawing.Size(72, 32)
+        Me.rbHeadacheBetter.TabIndex = 26
+        Me.rbHeadacheBetter.Text = "Better"
+        Me.rbHeadacheBetter.ZColumnName = "Headache"
+        Me.rbHeadacheBetter.ZControlId = CType(0, Short)
+        Me.rbHeadacheBetter.ZDatabaseValue = ""
+        Me.rbHeadacheBetter.ZFamily = CType(1, Short)
+        Me.rbHeadacheBetter.ZIsKey = False
+        Me.rbHeadacheBetter.ZSaveValue = ""
+        Me.rbHeadacheBetter.ZTableName = Nothing
         '
-        'rbMale
+        'rbHeadacheSame
         '
-        Me.rbMale.Location = New System.Drawing.Point(72, -8)
-        Me.rbMale.Name = "rbMale"
-        Me.rbMale.Size = New System.Drawing.Size(64, 32)
-        Me.rbMale.TabIndex = 27
-        Me.rbMale.Text = "Same"
-        Me.rbMale.ZColumnName = "Headache"
-        Me.rbMale.ZControlId = CType(0, Short)
-        Me.rbMale.ZDatabaseValue = ""
-        Me.rbMale.ZFamily = CType(0, Short)
-        Me.rbMale.ZIsKey = False
-        Me.rbMale.ZSaveValue = ""
-        Me.rbMale.ZTableName = Nothing
+        Me.rbHeadacheSame.Location = New System.Drawing.Point(72, -8)
+        Me.rbHeadacheSame.Name = "rbHeadacheSame"
+        Me.rbHeadacheSame.Size = New System.Drawing.Size(64, 32)
+        Me.rbHeadacheSame.TabIndex = 27
+        Me.rbHeadacheSame.Text = "Same"
+        Me.rbHeadacheSame.ZColumnName = "Headache"
+        Me.rbHeadacheSame.ZControlId = CType(0, Short)
+        Me.rbHeadacheSame.ZDatabaseValue = ""
+        Me.rbHeadacheSame.ZFamily = CType(0, Short)
+        Me.rbHeadacheSame.ZIsKey = False
+        Me.rbHeadacheSame.ZSaveValue = ""
+        Me.rbHeadacheSame.ZTableName = Nothing
         '
         'txtDiagnosis
         '

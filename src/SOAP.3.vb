@@ -72,8 +72,8 @@ Partial Public Class SOAP
         Me.SwRadioButton4 = New Melralin.Solutions.swWindowControls.swRadioButton
         Me.Panel1 = New Melralin.Solutions.swWindowControls.swPanel
         Me.SwRadioButton1 = New Melralin.Solutions.swWindowControls.swRadioButton
-        Me.rbFemale = New Melralin.Solutions.swWindowControls.swRadioButton
-        Me.rbMale = New Melralin.Solutions.swWindowControls.swRadioButton
+        Me.rbHeadacheBetter = New Melralin.Solutions.swWindowControls.swRadioButton
+        Me.rbHeadacheSame = New Melralin.Solutions.swWindowControls.swRadioButton
         Me.txtDiagnosis = New Melralin.Solutions.swWindowControls.swTextBox
         Me.SwLabel16 = New Melralin.Solutions.swWindowControls.swLabel
         Me.SwLabel15 = New Melralin.Solutions.swWindowControls.swLabel
@@ -1054,8 +1054,8 @@ Partial Public Class SOAP
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.SwRadioButton1)
-        Me.Panel1.Controls.Add(Me.rbFemale)
-        Me.Panel1.Controls.Add(Me.rbMale)
+        Me.Panel1.Controls.Add(Me.rbHeadacheBetter)
+        Me.Panel1.Controls.Add(Me.rbHeadacheSame)
         Me.Panel1.Location = New System.Drawing.Point(104, 16)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(224, 24)
@@ -1076,35 +1076,35 @@ Partial Public Class SOAP
         Me.SwRadioButton1.ZSaveValue = ""
         Me.SwRadioButton1.ZTableName = Nothing
         '
-        'rbFemale
+        'rbHeadacheBetter
         '
-        Me.rbFemale.Location = New System.Drawing.Point(0, -8)
-        Me.rbFemale.Name = "rbFemale"
-        Me.rbFemale.Size = New System.Drawing.Size(72, 32)
-        Me.rbFemale.TabIndex = 26
-        Me.rbFemale.Text = "Better"
-        Me.rbFemale.ZColumnName = "Headache"
-        Me.rbFemale.ZControlId = 0
-        Me.rbFemale.ZDatabaseValue = ""
-        Me.rbFemale.ZFamily = 1
-        Me.rbFemale.ZIsKey = False
-        Me.rbFemale.ZSaveValue = ""
-        Me.rbFemale.ZTableName = Nothing
+        Me.rbHeadacheBetter.Location = New System.Drawing.Point(0, -8)
+        Me.rbHeadacheBetter.Name = "rbHeadacheBetter"
+        Me.rbHeadacheBetter.Size = New System.Drawing.Size(72, 32)
+        Me.rbHeadacheBetter.TabIndex = 26
+        Me.rbHeadacheBetter.Text = "Better"
+        Me.rbHeadacheBetter.ZColumnName = "Headache"
+        Me.rbHeadacheBetter.ZControlId = 0
+        Me.rbHeadacheBetter.ZDatabaseValue = ""
+        Me.rbHeadacheBetter.ZFamily = 1
+        Me.rbHeadacheBetter.ZIsKey = False
+        Me.rbHeadacheBetter.ZSaveValue = ""
+        Me.rbHeadacheBetter.ZTableName = Nothing
         '
-        'rbMale
+        'rbHeadacheSame
         '
-        Me.rbMale.Location = New System.Drawing.Point(72, -8)
-        Me.rbMale.Name = "rbMale"
-        Me.rbMale.Size = New System.Drawing.Size(64, 32)
-        Me.rbMale.TabIndex = 27
-        Me.rbMale.Text = "Same"
-        Me.rbMale.ZColumnName = "Headache"
-        Me.rbMale.ZControlId = 0
-        Me.rbMale.ZDatabaseValue = ""
-        Me.rbMale.ZFamily = 0
-        Me.rbMale.ZIsKey = False
-        Me.rbMale.ZSaveValue = ""
-        Me.rbMale.ZTableName = Nothing
+        Me.rbHeadacheSame.Location = New System.Drawing.Point(72, -8)
+        Me.rbHeadacheSame.Name = "rbHeadacheSame"
+        Me.rbHeadacheSame.Size = New System.Drawing.Size(64, 32)
+        Me.rbHeadacheSame.TabIndex = 27
+        Me.rbHeadacheSame.Text = "Same"
+        Me.rbHeadacheSame.ZColumnName = "Headache"
+        Me.rbHeadacheSame.ZControlId = 0
+        Me.rbHeadacheSame.ZDatabaseValue = ""
+        Me.rbHeadacheSame.ZFamily = 0
+        Me.rbHeadacheSame.ZIsKey = False
+        Me.rbHeadacheSame.ZSaveValue = ""
+        Me.rbHeadacheSame.ZTableName = Nothing
         '
         'txtDiagnosis
         '

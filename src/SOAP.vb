@@ -68,10 +68,10 @@ Partial Public Class SOAP
     ''' Radio buttons exclude each other only within the same parent container. Clicking one clears
     ''' the others that share its parent.
     ''' </summary>
-    Friend WithEvents rbMale As Melralin.Solutions.swWindowControls.swRadioButton
-    Friend WithEvents rbFemale As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbHeadacheSame As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbHeadacheBetter As Melralin.Solutions.swWindowControls.swRadioButton
     ''' <summary>
-    ''' This option is not named like rbMale and rbFemale, so code must refer to it by this name.
+    ''' This option is not named like rbHeadacheSame and rbHeadacheBetter, so code must refer to it by this name.
     ''' </summary>
     Friend WithEvents SwRadioButton1 As Melralin.Solutions.swWindowControls.swRadioButton
     Friend WithEvents SwLabel1 As Melralin.Solutions.swWindowControls.swLabel

@@ -38,9 +38,9 @@ Partial Public Class SOAPSubjective
         Me.SwRadioButton4 = New Melralin.Solutions.swWindowControls.swRadioButton
         Me.SwRadioButton3 = New Melralin.Solutions.swWindowControls.swRadioButton
         Me.Panel1 = New Melralin.Solutions.swWindowControls.swPanel
-        Me.rbMale = New Melralin.Solutions.swWindowControls.swRadioButton
+        Me.rbHeadacheSame = New Melralin.Solutions.swWindowControls.swRadioButton
         Me.rbHeadacheWorse = New Melralin.Solutions.swWindowControls.swRadioButton
-        Me.rbFemale = New Melralin.Solutions.swWindowControls.swRadioButton
+        Me.rbHeadacheBetter = New Melralin.Solutions.swWindowControls.swRadioButton
         Me.txtDiagnosis = New Melralin.Solutions.swWindowControls.swTextBox
         Me.SwLabel16 = New Melralin.Solutions.swWindowControls.swLabel
         Me.lblChest = New Melralin.Solutions.swWindowControls.swLabel

@@ -772,9 +772,9 @@ Partial Public Class SOAPSubjective
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.Controls.Add(Me.rbMale)
+        Me.Panel1.Controls.Add(Me.rbHeadacheSame)
         Me.Panel1.Controls.Add(Me.rbHeadacheWorse)
-        Me.Panel1.Controls.Add(Me.rbFemale)
+        Me.Panel1.Controls.Add(Me.rbHeadacheBetter)
         Me.Panel1.Location = New System.Drawing.Point(96, 8)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(232, 24)
@@ -782,23 +782,23 @@ Partial Public Class SOAPSubjective
         Me.Panel1.ZColumnName = ""
         Me.Panel1.ZPanelType = 1
         '
-        'rbMale
+        'rbHeadacheSame
         '
-        Me.rbMale.BackColor = System.Drawing.Color.Transparent
-        Me.rbMale.Location = New System.Drawing.Point(72, -8)
-        Me.rbMale.Name = "rbMale"
-        Me.rbMale.Size = New System.Drawing.Size(64, 32)
-        Me.rbMale.TabIndex = 27
-        Me.rbMale.Text = "Same"
-        Me.rbMale.UseVisualStyleBackColor = False
-        Me.rbMale.ZCheckedColor = 2
-        Me.rbMale.ZColumnName = "Headache"
-        Me.rbMale.ZControlId = 0
-        Me.rbMale.ZDatabaseValue = ""
-        Me.rbMale.ZFamily = 0
-        Me.rbMale.ZIsKey = False
-        Me.rbMale.ZSaveValue = ""
-        Me.rbMale.ZTableName = Nothing
+        Me.rbHeadacheSame.BackColor = System.Drawing.Color.Transparent
+        Me.rbHeadacheSame.Location = New System.Drawing.Point(72, -8)
+        Me.rbHeadacheSame.Name = "rbHeadacheSame"
+        Me.rbHeadacheSame.Size = New System.Drawing.Size(64, 32)
+        Me.rbHeadacheSame.TabIndex = 27
+        Me.rbHeadacheSame.Text = "Same"
+        Me.rbHeadacheSame.UseVisualStyleBackColor = False
+        Me.rbHeadacheSame.ZCheckedColor = 2
+        Me.rbHeadacheSame.ZColumnName = "Headache"
+        Me.rbHeadacheSame.ZControlId = 0
+        Me.rbHeadacheSame.ZDatabaseValue = ""
+        Me.rbHeadacheSame.ZFamily = 0
+        Me.rbHeadacheSame.ZIsKey = False
+        Me.rbHeadacheSame.ZSaveValue = ""
+        Me.rbHeadacheSame.ZTableName = Nothing
         '
         'rbHeadacheWorse
         '
@@ -818,23 +818,23 @@ Partial Public Class SOAPSubjective
         Me.rbHeadacheWorse.ZSaveValue = ""
         Me.rbHeadacheWorse.ZTableName = Nothing
         '
-        'rbFemale
+        'rbHeadacheBetter
         '
-        Me.rbFemale.BackColor = System.Drawing.Color.Transparent
-        Me.rbFemale.Location = New System.Drawing.Point(0, -8)
-        Me.rbFemale.Name = "rbFemale"
-        Me.rbFemale.Size = New System.Drawing.Size(80, 32)
-        Me.rbFemale.TabIndex = 26
-        Me.rbFemale.Text = "Better"
-        Me.rbFemale.UseVisualStyleBackColor = False
-        Me.rbFemale.ZCheckedColor = 1
-        Me.rbFemale.ZColumnName = "Headache"
-        Me.rbFemale.ZControlId = 0
-        Me.rbFemale.ZDatabaseValue = ""
-        Me.rbFemale.ZFamily = 1
-        Me.rbFemale.ZIsKey = False
-        Me.rbFemale.ZSaveValue = ""
-        Me.rbFemale.ZTableName = Nothing
+        Me.rbHeadacheBetter.BackColor = System.Drawing.Color.Transparent
+        Me.rbHeadacheBetter.Location = New System.Drawing.Point(0, -8)
+        Me.rbHeadacheBetter.Name = "rbHeadacheBetter"
+        Me.rbHeadacheBetter.Size = New System.Drawing.Size(80, 32)
+        Me.rbHeadacheBetter.TabIndex = 26
+        Me.rbHeadacheBetter.Text = "Better"
+        Me.rbHeadacheBetter.UseVisualStyleBackColor = False
+        Me.rbHeadacheBetter.ZCheckedColor = 1
+        Me.rbHeadacheBetter.ZColumnName = "Headache"
+        Me.rbHeadacheBetter.ZControlId = 0
+        Me.rbHeadacheBetter.ZDatabaseValue = ""
+        Me.rbHeadacheBetter.ZFamily = 1
+        Me.rbHeadacheBetter.ZIsKey = False
+        Me.rbHeadacheBetter.ZSaveValue = ""
+        Me.rbHeadacheBetter.ZTableName = Nothing
         '
         'txtDiagnosis
         '

@@ -34,9 +34,9 @@ Partial Public Class SOAPSubjective
 		Me.SwRadioButton4 = New melralin.solutions.swWindowControls.swRadioButton
 		Me.SwRadioButton3 = New melralin.solutions.swWindowControls.swRadioButton
 		Me.Panel1 = New melralin.solutions.swWindowControls.swPanel
-		Me.rbMale = New melralin.solutions.swWindowControls.swRadioButton
+		Me.rbHeadacheSame = New melralin.solutions.swWindowControls.swRadioButton
 		Me.rbHeadacheWorse = New melralin.solutions.swWindowControls.swRadioButton
-		Me.rbFemale = New melralin.solutions.swWindowControls.swRadioButton
+		Me.rbHeadacheBetter = New melralin.solutions.swWindowControls.swRadioButton
 		Me.txtDiagnosis = New melralin.solutions.swWindowControls.swTextBox
 		Me.SwLabel16 = New melralin.solutions.swWindowControls.swLabel
 		Me.lblChest = New melralin.solutions.swWindowControls.swLabel

@@ -446,8 +446,8 @@ Partial Public Class SOAPSubjective
     Friend WithEvents SwRadioButton3 As Melralin.Solutions.swWindowControls.swRadioButton
     Friend WithEvents SwRadioButton4 As Melralin.Solutions.swWindowControls.swRadioButton
     Friend WithEvents Panel1 As Melralin.Solutions.swWindowControls.swPanel
-    Friend WithEvents rbFemale As Melralin.Solutions.swWindowControls.swRadioButton
-    Friend WithEvents rbMale As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbHeadacheBetter As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbHeadacheSame As Melralin.Solutions.swWindowControls.swRadioButton
     Friend WithEvents txtDiagnosis As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel16 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents Panel15 As Melralin.Solutions.swWindowControls.swPanel
