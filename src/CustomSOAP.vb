@@ -133,7 +133,7 @@ Public Class CustomSOAP
         Catch oExc As Exception
             GlobalErrorHandler(oExc)
         Finally
-            sngl_drCustomSettings.Close()
+            If sngl_drCustomSettings IsNot Nothing Then sngl_drCustomSettings.Close()
         End Try
     End Sub
 
@@ -174,7 +174,7 @@ Public Class CustomSOAP
         Catch oExc As Exception
             GlobalErrorHandler(oExc)
         Finally
-            sngl_drSelected.Close()
+            If sngl_drSelected IsNot Nothing Then sngl_drSelected.Close()
         End Try
     End Sub
 
