@@ -359,15 +359,17 @@ Partial Public Class DutiesDuress
         Dim sVariable1 As String = "null"
         Dim sVariable2 As String = "null"
         Dim sVariable3 As String = "null"
+        Dim sBatch As String
 
         bSaveOk = True
         Try
 
             Plan_Audit = ""
             ' The visit's rows are deleted and rebuilt from the grid, so a row removed on screen
-            ' disappears from the table.
+            ' disappears from the table. Delete and inserts run as one transaction, so a failed
+            ' insert keeps the saved rows.
             sSql = "delete from phys_exam_duties_duress where visit_id = " & gnCurrentVisitId.ToString
-            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSql)
+            sBatch = "set xact_abort on; begin tran; " & sSql & "; "
 
             For Each r As Row In fgSelectedItems.Rows
                 If r.Index > 0 Then
@@ -395,13 +397,14 @@ Partial Public Class DutiesDuress
                      & "," & sLevelId _
                      & ",1, dbo.offsetdate(" & gTimeOffset.ToString & ")," & sVariable1 & "," & sVariable2 & "," & sVariable3 & ") "
 
-                    dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSql)
+                    sBatch = sBatch & sSql & "; "
 
                     ' Uses the same "id;" format as Prev_Audit so the two can be compared on equal
                     ' terms.
                     Plan_Audit = Plan_Audit & sLevelId.ToString & ";"
                 End If
             Next
+            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
 
         Catch ex As Exception
             bSaveOk = False

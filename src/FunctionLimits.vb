@@ -312,14 +312,16 @@ Public Class FunctionLimits
     Private Sub SaveSelections()
         Dim FuncLimID As String = "null"
         Dim UserData As swglobals.NodeData
+        Dim sBatch As String
 
         bSaveOk = True
         Try
             Plan_Audit = ""
             ' All rows for the visit are deleted and the list is rewritten, so an empty list
-            ' leaves the visit with no rows.
+            ' leaves the visit with no rows. Delete and inserts run as one transaction, so a failed
+            ' insert keeps the saved rows.
             Dim sSQL As String = "delete from phys_exam_function_limits where visit_id = " & swglobals.gnCurrentVisitId.ToString
-            dbHelper.ExecuteNonQuery(swglobals.gDBConnection1, CommandType.Text, sSQL)
+            sBatch = "set xact_abort on; begin tran; " & sSQL & "; "
 
             For Each r As Row In fgSelectedItems.Rows
                 If r.Index > 0 Then
@@ -328,10 +330,11 @@ Public Class FunctionLimits
                         FuncLimID = UserData.ItemLevelId
                     End If
                     sSQL = "insert into phys_exam_function_limits (visit_id, functional_item_id, row_version, create_dt) values (" & swglobals.gnCurrentVisitId.ToString & "," & FuncLimID & ",1, dbo.offsetdate(" & swglobals.gTimeOffset.ToString & ")) "
-                    dbHelper.ExecuteNonQuery(swglobals.gDBConnection1, CommandType.Text, sSQL)
+                    sBatch = sBatch & sSQL & "; "
                     Plan_Audit += FuncLimID.ToString & ";"
                 End If
             Next
+            dbHelper.ExecuteNonQuery(swglobals.gDBConnection1, CommandType.Text, sBatch & "commit tran")
         Catch ex As Exception
             bSaveOk = False
             swglobals.GlobalErrorHandler(ex)

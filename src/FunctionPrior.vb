@@ -285,15 +285,16 @@ Public Class FunctionPrior
         Dim nd As swglobals.NodeData
         Dim sSql As String
         Dim sItem As String = "null"
+        Dim sBatch As String
         bSaveOk = True
         Try
 
             'delete the existing selected items
             Plan_Audit = ""
             ' The visit's stored items are replaced as a whole: all are deleted, then one row is
-            ' inserted per listed item.
+            ' inserted per listed item, in one transaction, so a failed insert keeps the saved rows.
             sSql = "delete from phys_exam_function_prior where visit_id = " & gnCurrentVisitId.ToString
-            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSql)
+            sBatch = "set xact_abort on; begin tran; " & sSql & "; "
 
             For Each r In fgSelectedItems.Rows
                 If r.Index <= 0 Then Continue For
@@ -304,11 +305,12 @@ Public Class FunctionPrior
                 sSql = "insert into phys_exam_function_prior (visit_id, functional_item_id, row_version, create_dt) values (" & _
                         gnCurrentVisitId.ToString & "," & _
                         sItem & ",1, dbo.offsetdate(" & gTimeOffset.ToString() & ")) "
-                dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSql)
+                sBatch = sBatch & sSql & "; "
                 ' Same format as Prev_Audit, in the order of the selected grid. The two are
                 ' compared as text, so the same items in a different order count as a change.
                 Plan_Audit &= sItem.ToString & ";"
             Next
+            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
         Catch x As Exception
             bSaveOk = False
             GlobalErrorHandler(x)

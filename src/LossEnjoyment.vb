@@ -373,15 +373,16 @@ Public Class LossEnjoyment
         Dim variable1 As String = "null"
         Dim variable2 As String = "null"
         Dim variable3 As String = "null"
+        Dim sBatch As String
 
         bSaveOk = True
         Try
             Plan_Audit = ""
             ' Saving replaces every row for the visit. If the selected grid is empty, the visit is
-            ' left with no rows. If an insert throws, the loop stops, the remaining rows are not
-            ' inserted, GlobalErrorHandler gets the error and SaveBegin returns False.
+            ' left with no rows. Delete and inserts run as one transaction: if an insert fails, the
+            ' delete is undone too, GlobalErrorHandler gets the error and SaveBegin returns False.
             s = "delete from phys_exam_loss_enjoyment where visit_id = " & gnCurrentVisitId.ToString
-            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, s)
+            sBatch = "set xact_abort on; begin tran; " & s & "; "
             For Each cr As Row In fgSelectedItems.Rows
                 If cr.Index <= 0 Then Continue For
 
@@ -410,11 +411,12 @@ Public Class LossEnjoyment
                     "(visit_id, duress_loss_item_id, row_version, create_dt, variable1, variable2, variable3) values " & _
                     " (" & gnCurrentVisitId.ToString & "," & levelId & _
                         ",1, dbo.offsetdate(" & gTimeOffset.ToString & ")," & variable1 & "," & variable2 & "," & variable3 & ") "
-                dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, s)
+                sBatch = sBatch & s & "; "
                 ' This builds the same "id;" format as Prev_Audit, so PerformAudit can compare the
                 ' two strings.
                 Plan_Audit = Plan_Audit & levelId.ToString & ";"
             Next cr
+            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
         Catch ex As Exception
             bSaveOk = False
             GlobalErrorHandler(ex)
