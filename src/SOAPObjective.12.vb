@@ -376,13 +376,14 @@ Partial Public Class SOAPObjective
         Dim i As Integer = 1
         Dim r As C1.Win.C1FlexGrid.Row
         Dim sql As String
+        Dim sBatch As String
 
         Try
-            ' Save is delete-then-reinsert for the whole visit. No transaction is opened here, so
-            ' if an insert fails, the delete and any earlier inserts stay applied and the
-            ' exception goes to GlobalErrorHandler.
+            ' Save is delete-then-reinsert for the whole visit, sent as one batch in one
+            ' transaction, so if an insert fails, the delete is undone too, the visit keeps its
+            ' saved rows and the exception goes to GlobalErrorHandler.
             sql = "delete from phys_exam_subluxation where visit_id = " & gnCurrentVisitId.ToString
-            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sql)
+            sBatch = "set xact_abort on; begin tran; " & sql & "; "
             CurrentSubluxations = ""
 
             For Each r In Me.fgSubluxation.Rows
@@ -398,7 +399,7 @@ Partial Public Class SOAPObjective
                         ' is sent as "patient''s".
                         sql += "'" & Me.fgSubluxation(r.Index, 2).ToString.Replace("'", "''") & "', 1)"
 
-                        dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sql)
+                        sBatch = sBatch & sql & "; "
 
                         ' Only Selected rows reach this text, with the same separator and format
                         ' as OriginalSubluxations.
@@ -414,12 +415,15 @@ Partial Public Class SOAPObjective
                         sql += Me.fgSubluxation(r.Index, 0).ToString & ", "
                         sql += "'" & Me.fgSubluxation(r.Index, 2).ToString.Replace("'", "''") & "', 1, 'Y')"
 
-                        dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sql)
+                        sBatch = sBatch & sql & "; "
                     End If
                 End If
                 i += 1
             Next
+            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
         Catch ex As Exception
+            ' Nothing was saved, so SaveComplete audits no change and keeps the saved text.
+            CurrentSubluxations = OriginalSubluxations
             GlobalErrorHandler(ex)
         End Try
     End Sub

@@ -15,15 +15,15 @@ Partial Public Class SOAPObjective
         Dim nRowCnt As Integer = 1
         Dim nVersion As Integer
         Dim sFixSQL As String
+        Dim sBatch As String
 
         Try
             ' Every fixation row for the visit is deleted before the grid is written back, so the
-            ' saved set always matches the grid. A row left unmarked is gone after saving. If an
-            ' exception occurs partway through, the deletes and inserts already run are not undone
-            ' here.
+            ' saved set always matches the grid. A row left unmarked is gone after saving. The
+            ' delete and the inserts go in one batch in one transaction, so if an exception occurs
+            ' partway through, none of them is applied.
             sFixSQL = "delete from phys_exam_fixation where visit_id = " & gnCurrentVisitId.ToString()
-            dbHelper.ExecuteNonQuery(gDBConnection1, _
-                   CommandType.Text, sFixSQL)
+            sBatch = "set xact_abort on; begin tran; " & sFixSQL & "; "
             CurrentFixations = ""
 
             For Each rRow In fgFixation.Rows
@@ -41,8 +41,7 @@ Partial Public Class SOAPObjective
                         ' Column 2 is the free-text description. Single quotes are doubled for the
                         ' SQL literal, so can't is stored from 'can''t'.
                         sFixSQL &= "'" & fgFixation.Item(rRow.Index, 2).ToString().Replace("'", "''") & "', 1)"
-                        dbHelper.ExecuteNonQuery(gDBConnection1, _
-                        CommandType.Text, sFixSQL)
+                        sBatch = sBatch & sFixSQL & "; "
                         ' A line break goes only between entries. For example, rows "C1" and "C2"
                         ' with description "tender" give "C1" CrLf "C2 - tender".
                         If Not CurrentFixations = "" Then CurrentFixations &= ControlChars.CrLf
@@ -57,13 +56,13 @@ Partial Public Class SOAPObjective
                            "values (" & gnCurrentVisitId.ToString() & ","
                         sFixSQL &= fgFixation.Item(rRow.Index, 0).ToString() & ", "
                         sFixSQL &= "'" & fgFixation.Item(rRow.Index, 2).ToString().Replace("'", "''") & "', 1, 'Y')"
-                        dbHelper.ExecuteNonQuery(gDBConnection1, _
-                        CommandType.Text, sFixSQL)
+                        sBatch = sBatch & sFixSQL & "; "
                     End If
                 End If
 
                 nRowCnt += 1
             Next
+            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
         Catch ex As Exception
             GlobalErrorHandler(ex)
         End Try
