@@ -173,6 +173,7 @@ Partial Public Class SOAPObjective
 		Dim oRow As Row
 		Dim nRow As Integer = 1
 		Dim sValue, sSQL As String
+		Dim sBatch As String
 		Try
 
 
@@ -180,7 +181,7 @@ Partial Public Class SOAPObjective
 			' row left as "Normal" is dropped.
 			sSQL = "delete from phys_exam_subluxation" & _
 				   " where visit_id = " & gnCurrentVisitId.ToString
-            dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+            sBatch = "set xact_abort on; begin tran; " & sSQL & "; "
 
 			For Each oRow In fgSubluxation.Rows
 				If oRow.Index <> 0 Then
@@ -191,7 +192,7 @@ Partial Public Class SOAPObjective
 						' Doubling single quotes keeps the description a single SQL string
 						' literal.
 						sSQL &= "'" & fgSubluxation(oRow.Index, 2).ToString.Replace("'", "''") & "', 1)"
-                        dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+                        sBatch = sBatch & sSQL & "; "
                         If CurrentSubluxations <> "" Then
 							CurrentSubluxations &= vbCrLf
 						End If
@@ -205,13 +206,16 @@ Partial Public Class SOAPObjective
                                                "(" & gnCurrentVisitId.ToString & ","
                         sSQL &= fgSubluxation(oRow.Index, 0).ToString & ", "
                         sSQL &= "'" & fgSubluxation(oRow.Index, 2).ToString.Replace("'", "''") & "', 1, 'Y')"
-                        dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+                        sBatch = sBatch & sSQL & "; "
                     End If
 				End If
 				nRow += 1
 			Next
+			dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
 
 		Catch ex As Exception
+			' Nothing was saved, so SaveComplete audits no change.
+			CurrentSubluxations = OriginalSubluxations
 			GlobalErrorHandler(ex)
 
 		End Try
