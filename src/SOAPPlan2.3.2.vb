@@ -457,12 +457,14 @@ Partial Public Class SOAPPlan2
             Dim sSQL As String
             Dim sDiagnosisId As String
             Dim sPurpose As String
+            Dim sBatch As String
 
             ' Saving replaces the visit's whole plan: every stored row is deleted and each grid
-            ' row is inserted again. The delete and the inserts are separate statements, so if one
-            ' fails part way, the handler reports it and the rows written so far stay as they are.
+            ' row is inserted again. The delete and the inserts are sent as one batch in one
+            ' transaction, so if one fails, the handler reports it and the stored rows stay as
+            ' they were.
             sSQL = "delete from phys_exam_treatments where visit_id = " & gnCurrentVisitId.ToString
-            dbhelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+            sBatch = "set xact_abort on; begin tran; " & sSQL & "; "
 
             For Each r In fgSelectedTreatments.Rows
 
@@ -487,9 +489,10 @@ Partial Public Class SOAPPlan2
                 FixQuotesForSql(fgSelectedTreatments.Item(r.Index, 3) & "") & "','" & FixQuotesForSql(fgSelectedTreatments.Item(r.Index, 4) & "") & "','" & _
                 FixQuotesForSql(fgSelectedTreatments.Item(r.Index, 5) & "") & "','" & FixQuotesForSql(fgSelectedTreatments.Item(r.Index, 6) & "") & "'," & sDiagnosisId & "," & sPurpose & ",1)"
 
-                dbhelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sSQL)
+                sBatch = sBatch & sSQL & "; "
                 rowcount += 1
             Next
+            dbhelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch & "commit tran")
 
             ' Runs only after every insert succeeds. An exception skips it and leaves PlanAudit
             ' unprocessed.

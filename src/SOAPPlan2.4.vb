@@ -263,7 +263,7 @@ Partial Public Class SOAPPlan2
 
     ''' <summary>
     ''' The grid is the whole plan for the visit. All saved rows for the visit are deleted, then
-    ''' every grid row is inserted again.
+    ''' every grid row is inserted again, in one transaction.
     ''' </summary>
     Private Sub UpdateTreatmentInfo()
         Dim nRow As Integer = 1
@@ -271,14 +271,16 @@ Partial Public Class SOAPPlan2
         Dim lvItem As ListViewItem
         Dim sTxPurposes As String
         Dim sSql As String
+        Dim sBatch As String
         Dim cur_row As C1.Win.C1FlexGrid.Row
 
 
         Try
-            ' If any later statement throws, GlobalErrorHandler receives it. The delete has
-            ' already run, and PerformAudits is skipped.
+            ' The delete and the inserts go to the server as one batch in one transaction, so a
+            ' failing insert undoes the delete and an exception while building the batch runs
+            ' none of it. GlobalErrorHandler receives the error, and PerformAudits is skipped.
             sSql = "delete from phys_exam_treatments where visit_id = " + gnCurrentVisitId.ToString
-            ExecuteNonQuery(gDBConnection1, CommandType.Text, sSql)
+            sBatch = "set xact_abort on; begin tran; " + sSql + "; "
 
             For Each cur_row In Me.fgSelectedTreatments.Rows
                 If Me.fgSelectedTreatments.Item(cur_row.Index, 7) <> Nothing Then
@@ -307,9 +309,10 @@ Partial Public Class SOAPPlan2
                         sDiagnosticId + "," + _
                         sTxPurposes + _
                         ",1)"
-                ExecuteNonQuery(gDBConnection1, CommandType.Text, sSql)
+                sBatch = sBatch + sSql + "; "
                 nRow += 1
             Next cur_row
+            ExecuteNonQuery(gDBConnection1, CommandType.Text, sBatch + "commit tran")
 
             'Perform auditing here
             PerformAudits()
